@@ -1,0 +1,50 @@
+Partial Class frmGlavna
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents faVrstaForme As DevExpress.XtraBars.FormAssistant
+    Friend WithEvents rcRibon As DevExpress.XtraBars.Ribbon.RibbonControl
+    Friend WithEvents rpVagar As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents rpgMerenje As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonStatusBar1 As DevExpress.XtraBars.Ribbon.RibbonStatusBar
+    Friend WithEvents RibbonPage2 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents rpSef As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents rpServiser As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents btnOsnovnoMerenje As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnPrvoMerenje As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnDrugoMerenje As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnMerenjeSaTarom As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents DefaultLookAndFeel1 As DevExpress.LookAndFeel.DefaultLookAndFeel
+    Friend WithEvents rpgPodaciOKorisniku As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rpgOpcijeKorisnika As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rpgOpcije As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents bbiUnosPodataka As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbiOperateri As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rpgMerenja As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents bbiVagarPregled As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbpZavrsenaMerenja As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rbpSifarnici As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents bbiImeIPrezimeRadnika As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbiPodesavanjeVaga As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbiIzvestaji As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbiOpcijePrograma As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbiKomitenti As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbiPrevoznici As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbiRoba As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbiServiseri As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem1 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem2 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem3 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbiKorisnickoPodesavanje As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rpgPodesavanjeAdm As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItem4 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbiSerijskiBroj As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbiRezervnaKopija As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rpgKopija As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents bbiPodesavanjeDispleja As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbiRucnoOsnovno As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbiRucnoPrvo As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbiRucnoDrugo As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbiRucnoSaTarom As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbiPregledPoKomitentu As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbiPregledPoRobi As DevExpress.XtraBars.BarButtonItem
+End Class

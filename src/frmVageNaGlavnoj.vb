@@ -1,0 +1,6 @@
+''' <summary>
+''' Controls, layout and button tags are all set in InitializeComponent.
+''' </summary>
+Public Class frmVageNaGlavnoj
+
+End Class
