@@ -76,6 +76,23 @@ Public NotInheritable Class clsDFWL
     Private intCekaoPuta As Integer
     Private strStabilnost As String
 
+    Public Sub New(ByVal intIntervalOsvezavanja As Int32, ByVal intBrzinaKomunikacije As Int32, ByVal strKomPort As String, ByVal intBrojBitova As Int32, ByVal intStopBitova As Int32, ByVal intParnost As Int32, ByVal dtrPodesavanjeDispleja As DataRow, ByVal intOpsegOd As Int32, ByVal intOpsegDo As Int32, ByVal bytAdresaVage As Byte, ByVal blnKontinualanPrenos As Boolean)
+        intIntervalOsvezavanjaVage = intIntervalOsvezavanja
+        objSerijskiPort = New clsSerijskiPortString(intBrzinaKomunikacije, intBrojBitova, intStopBitova, 2000, 2000, strKomPort, intParnost, False)
+        _InstanciranaVaga = objSerijskiPort.InstanciranPort
+        If Not IsNothing(dtrPodesavanjeDispleja) Then
+            blnEksterniDisplej = True
+            objSerijskiPortDisplej = New clsSerijskiPortString(CInt(dtrPodesavanjeDispleja("Brzina")), CInt(dtrPodesavanjeDispleja("BrojBitova")), CInt(dtrPodesavanjeDispleja("BrojStopBitova")), 2000, 2000, CStr(dtrPodesavanjeDispleja("Port")), CInt(dtrPodesavanjeDispleja("Parnost")), True)
+            _InstanciranDisplej = objSerijskiPortDisplej.InstanciranPort
+        End If
+        Stoperica = New Timers.Timer
+        PozadinacPort = New BackgroundWorker With {.WorkerReportsProgress = True, .WorkerSupportsCancellation = True}
+        intOpsegDonjaGranica = intOpsegOd
+        intOpsegGornjaGranica = intOpsegDo
+        blnStalanPrenos = blnKontinualanPrenos
+        Adresa(bytAdresaVage)
+    End Sub
+
     Public Sub Adresa(ByVal bytAdresa As Byte)
         ' 255 means no address, so commands go out without a prefix.
         If bytAdresa = 255 Then

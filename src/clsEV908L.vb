@@ -1,5 +1,4 @@
 Option Compare Text
-Imports System.IO.Ports.SerialPort
 Imports System.IO.Ports
 Imports System.Timers
 Imports System.ComponentModel
@@ -132,8 +131,8 @@ Public NotInheritable Class clsEV908L
         ' OverflowException. 77 is ASCII "M".
         bytKomanda(0) = CByte(Me.bytAdresaVage + 128)
         bytKomanda(1) = 77
-        Me.objSerijskiPort.UpisiNaPort(bytKomanda)
         Me.blnZapocetaKomanda = True
+        Me.objSerijskiPort.UpisiNaPort(bytKomanda)
     End Sub
 
     Public Sub Tara()
@@ -147,8 +146,8 @@ Public NotInheritable Class clsEV908L
         bytKomanda(0) = CByte(Me.bytAdresaVage + 128)
         ' 84 is ASCII "T".
         bytKomanda(1) = 84
-        Me.objSerijskiPort.UpisiNaPort(bytKomanda)
         Me.blnZapocetaKomanda = True
+        Me.objSerijskiPort.UpisiNaPort(bytKomanda)
     End Sub
 
     Public Sub Nula()
@@ -162,8 +161,8 @@ Public NotInheritable Class clsEV908L
         bytKomanda(0) = CByte(Me.bytAdresaVage + 128)
         ' 79 is ASCII "O".
         bytKomanda(1) = 79
-        Me.objSerijskiPort.UpisiNaPort(bytKomanda)
         Me.blnZapocetaKomanda = True
+        Me.objSerijskiPort.UpisiNaPort(bytKomanda)
     End Sub
 
     Public Sub ResetMedjuspoja()

@@ -62,6 +62,8 @@ Public NotInheritable Class clsEV909
 #End Region
 
     Public Sub UkljuciVagu()
+        Me.objSerijskiPort.OtvoriPort()
+        Me.objSerijskiPort.NastavitiDalje = True
         Me.Stoperica.Interval = Me.intIntervalOsvezavanjaVage
         Me.Stoperica.Start()
         Me.blnNastavitiDalje = True

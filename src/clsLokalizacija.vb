@@ -150,8 +150,8 @@ Public NotInheritable Class clsLokalizacija
         ' designer text.
         PristupBazi.dtJezik.Clear()
         ' An empty setting means no language was chosen.
-        If get_Podesavanje("Jezik", False) = "" Then Exit Sub
-        Dim strJezik As String = get_Podesavanje("Jezik", False)
+        If Podesavanje("Jezik", False) = "" Then Exit Sub
+        Dim strJezik As String = Podesavanje("Jezik", False)
         If strJezik = "0" Then Exit Sub
         Dim SQLCommand As New OleDb.OleDbCommand("SELECT IDKontrole, Fraza " &
                                                  "FROM tblJezikDetalji WHERE JezikFK=@JezikFK", cnDoBaze)

@@ -66,9 +66,9 @@ Public NotInheritable Class clsVaga
                 Case 1
                     Return objDFWL.InstanciranaVaga
                 Case 2
-
+                    Return True
                 Case 3
-
+                    Return True
                 Case Else
 
             End Select

@@ -74,7 +74,6 @@ Partial Public Class frmGlavna
     Private dtrPrijavljenOperater As DataRow
     Private objSifarnici As clsSifarnici
     Private blnJednaVaga As Boolean
-    Private Property DveAdrese As Boolean
     ''' <summary>
     ''' Both fields on this line are DataRow and start as Nothing, so any member access before they
     ''' are assigned throws NullReferenceException.
@@ -106,7 +105,6 @@ Partial Public Class frmGlavna
     ''' code sets them.
     ''' </summary>
     Private blnZatvaranje As Boolean
-    Private Property KontinualanPrenos As Boolean
 
 #End Region
 

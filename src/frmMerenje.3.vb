@@ -107,7 +107,7 @@ Partial Public Class frmMerenje
 #Region "Metode forme"
 
 
-    Private Sub frmMerenje_Closed(sender As Object, e As System.EventArgs)
+    Private Sub frmMerenje_Closed(sender As Object, e As System.EventArgs) Handles Me.Closed
         dtTipoviMerenja.Dispose()
         dtKomitenti.Dispose()
         dtPrevoznici.Dispose()
@@ -125,7 +125,7 @@ Partial Public Class frmMerenje
         End If
     End Sub
 
-    Private Sub frmMerenje_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs)
+    Private Sub frmMerenje_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         ' The timer is stopped first so a tick does not write to controls while the form is
         ' closing.
         tmrOsvezavanje.Enabled = False

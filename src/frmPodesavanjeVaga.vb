@@ -22,7 +22,7 @@ Public Class frmPodesavanjeVaga
         If Not IsNothing(dtEksterniDispleji) Then dtEksterniDispleji.Dispose()
 
         If Me.Modal Then
-            frmGlavna.IskljuciRibon(True)
+            frmGlavna.IskljuciRibon(True, False)
         Else
             frmGlavna.IskljuciRibon(False, True)
         End If

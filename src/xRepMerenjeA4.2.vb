@@ -4,7 +4,7 @@ Imports DevExpress.XtraReports.UI
 Partial Public Class xRepMerenjeA4
     Inherits DevExpress.XtraReports.UI.XtraReport
 
-    Private Sub xRepMerenjeA4_BeforePrint(ByVal sender As Object, ByVal e As CancelEventArgs)
+    Private Sub xRepMerenjeA4_BeforePrint(ByVal sender As Object, ByVal e As CancelEventArgs) Handles Me.BeforePrint
         PrimeniJezik(Me)
         ' With an empty header, the company table and logo are hidden. The manual-weighing mark is
         ' then not set either, because it lives in the Else branch.

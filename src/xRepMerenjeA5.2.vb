@@ -5,7 +5,7 @@ Imports System.ComponentModel
 Partial Public Class xRepMerenjeA5
     Inherits DevExpress.XtraReports.UI.XtraReport
 
-    Private Sub xRepMerenjeA5_BeforePrint(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub xRepMerenjeA5_BeforePrint(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.BeforePrint
 
         PristupBazi.PrimeniJezik(Me)
 

@@ -1,7 +1,7 @@
 Partial Public Class xRepMerenje_170x127_
     Inherits DevExpress.XtraReports.UI.XtraReport
 
-    Private Sub xRepMerenjeA5_BeforePrint(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub xRepMerenjeA5_BeforePrint(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.BeforePrint
         PrimeniJezik(Me)
 
         ' An empty header hides both the table and the logo, and it also skips the manual-entry
