@@ -45,7 +45,7 @@ Public Module PristupBazi
     End Sub
 
     ' Podesavanja se cuvaju van baze (HKCU\FM2), jer se LokalnaBaza i PutanjaDoBaze citaju pre otvaranja baze.
-    Public Property Podesavanje(ByVal strNaziv As String, ByVal blnBroj As Boolean) As String
+    Public Property Podesavanje(ByVal strNaziv As String, Optional ByVal blnBroj As Boolean = True) As String
         Get
             Dim objVrednost As Object = My.Computer.Registry.GetValue(strKljucPodesavanja, strNaziv, Nothing)
             If objVrednost Is Nothing Then Return If(blnBroj, "0", "")

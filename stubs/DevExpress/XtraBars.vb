@@ -288,7 +288,7 @@ Namespace DevExpress.XtraBars.Ribbon
         Inherits Panel
         Implements ISupportInitialize
         Private ReadOnly tabs As New TabControl With {.Dock = DockStyle.Fill}
-        Private ReadOnly header As New FlowLayoutPanel With {.AutoSize = True, .WrapContents = False, .Anchor = AnchorStyles.Top Or AnchorStyles.Right}
+        Private ReadOnly header As New FlowLayoutPanel With {.AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .WrapContents = False, .Anchor = AnchorStyles.Top Or AnchorStyles.Right}
         Private pending As Boolean
         Private _statusBar As RibbonStatusBar
         Public Event ItemClick As ItemClickEventHandler
@@ -400,7 +400,7 @@ Namespace DevExpress.XtraBars.Ribbon
                     b.Image = If(it.ImageOptions.LargeImage, it.ImageOptions.Image)
                     b.TextImageRelation = TextImageRelation.ImageAboveText
                     b.MinimumSize = New Size(70, 66)
-                    b.MaximumSize = New Size(150, 0)
+                    b.MaximumSize = New Size(110, 0)
                 End If
                 AddHandler b.Click, Sub() it.OnClick(l)
                 c = b

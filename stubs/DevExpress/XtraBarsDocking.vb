@@ -89,6 +89,12 @@ Namespace DevExpress.XtraBars.Docking
             e.Graphics.DrawString(p.Text, Font, SystemBrushes.ControlText, 0, 0)
             e.Graphics.ResetTransform()
         End Sub
+        Protected Overrides Sub OnParentChanged(e As EventArgs)
+            MyBase.OnParentChanged(e)
+            For Each p In Controls.OfType(Of DockPanel).ToList()
+                p.Apply()
+            Next
+        End Sub
         Protected Overrides Sub OnClick(e As EventArgs)
             MyBase.OnClick(e)
             Dim p = Controls.OfType(Of DockPanel).FirstOrDefault()
@@ -165,11 +171,11 @@ Namespace DevExpress.XtraBars.Docking
             Return If(OriginalSize.Width > 0, OriginalSize.Width, Math.Max(Width, 200))
         End Function
 
-        Private Sub Apply()
+        Friend Sub Apply()
             Dim f = HostForm
-            If f Is Nothing Then Return
             Select Case _vis
                 Case DockVisibility.Visible
+                    If f Is Nothing Then Return
                     MoveTo(f)
                     If Home IsNot Nothing Then
                         f.Controls.SetChildIndex(Me, f.Controls.GetChildIndex(Home))

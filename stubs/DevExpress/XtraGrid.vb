@@ -46,7 +46,7 @@ Namespace DevExpress.XtraGrid
         Friend ReadOnly FilterRow As New Panel With {.Dock = DockStyle.Top, .Height = 24, .Visible = False}
         Friend ReadOnly Footer As New FooterPanel With {.Dock = DockStyle.Bottom, .Height = 26, .Visible = False, .BorderStyle = BorderStyle.FixedSingle}
         Friend ReadOnly NewRow As New Label With {.Height = 24, .Visible = False, .BorderStyle = BorderStyle.FixedSingle, .TextAlign = ContentAlignment.MiddleCenter, .Cursor = Cursors.Hand, .ForeColor = SystemColors.GrayText, .BackColor = SystemColors.Window}
-        Private _ds As Object, _view As BaseView
+        Private _ds As Object, _view As BaseView, watched As DataView
         Public ReadOnly Property ViewCollection As New ItemList(Of BaseView)
         Public ReadOnly Property RepositoryItems As New ItemList(Of DevExpress.XtraEditors.Repository.RepositoryItem)
 
@@ -106,8 +106,17 @@ Namespace DevExpress.XtraGrid
                 dv.Sort = String.Join(", ", v.SortInfo.Select(Function(s) "[" & s.Column.FieldName & "]" & If(s.SortOrder = DevExpress.Data.ColumnSortOrder.Descending, " DESC", "")))
             End If
             Grid.DataSource = _ds
+            If watched IsNot Nothing Then RemoveHandler watched.ListChanged, AddressOf ListChanged
+            watched = dv
+            If dv IsNot Nothing Then AddHandler dv.ListChanged, AddressOf ListChanged
             v.Sync()
             v.BuildFilterRow()
+        End Sub
+
+        ' A row added to the data source gets the focus (and so the editors bound to the same source) when the view asks so.
+        Private Sub ListChanged(sender As Object, e As ListChangedEventArgs)
+            If e.ListChangedType = ListChangedType.ItemAdded AndAlso View IsNot Nothing AndAlso View.OptionsNavigation.AutoFocusNewRow Then View.FocusedRowHandle = e.NewIndex
+            Footer.Invalidate()
         End Sub
 
         Friend Sub RaiseKeyDown(e As KeyEventArgs)
@@ -189,18 +198,6 @@ Namespace DevExpress.XtraGrid
         Protected Overrides Sub OnScroll(e As ScrollEventArgs)
             MyBase.OnScroll(e)
             owner?.View?.LayoutFilterRow()
-        End Sub
-        Protected Overrides Sub OnRowsAdded(e As DataGridViewRowsAddedEventArgs)
-            MyBase.OnRowsAdded(e)
-            owner?.Footer.Invalidate()
-        End Sub
-        Protected Overrides Sub OnRowsRemoved(e As DataGridViewRowsRemovedEventArgs)
-            MyBase.OnRowsRemoved(e)
-            owner?.Footer.Invalidate()
-        End Sub
-        Protected Overrides Sub OnCellValueChanged(e As DataGridViewCellEventArgs)
-            MyBase.OnCellValueChanged(e)
-            owner?.Footer.Invalidate()
         End Sub
     End Class
 End Namespace

@@ -54,8 +54,7 @@ Namespace DevExpress.XtraLayout
         Public Event Click As EventHandler
         Public Event DoubleClick As EventHandler
         Friend Parent As LayoutControlGroup
-        Friend Abs As Rectangle
-        Friend Shift, AppliedShift As Integer
+        Friend Abs, DesignAbs As Rectangle
         Private _text As String = "", _vis As LayoutVisibility, _enabled As Boolean = True
         Public Property Name As String
         Public Property Tag As Object
@@ -136,6 +135,7 @@ Namespace DevExpress.XtraLayout
     Partial Public Class LayoutControlItem
         Inherits BaseLayoutItem
         Private _control As Control
+        Friend DesignControl As Rectangle?
         Public Property ControlAlignment As ContentAlignment
         Public Property TextAlignMode As TextAlignModeItem
         Public Property StartNewLine As Boolean
@@ -257,8 +257,9 @@ Namespace DevExpress.XtraLayout
             MyBase.ScaleControl(factor, specified)
         End Sub
 
-        ' Computes each item's place (Abs, designer units). A band of rows holding only hidden items is closed up: the items below move up.
-        Private Sub Measure(g As LayoutControlGroup, origin As Point, shift As Integer)
+        ' Computes each item's place in designer units: DesignAbs as designed, Abs stretched across the control's width (by k,
+        ' up to the item's MaxSize) and with bands of rows holding only hidden items closed up.
+        Private Sub Measure(g As LayoutControlGroup, origin As Point, designOrigin As Point, k As Double)
             Dim shown = g.Items.Where(Function(i) i.Shown()).ToList()
             Dim bands As New List(Of Point)
             For Each h In g.Items.Where(Function(i) Not i.Shown()).OrderBy(Function(i) i.Location.Y)
@@ -272,11 +273,13 @@ Namespace DevExpress.XtraLayout
             bands.RemoveAll(Function(b) shown.Any(Function(i) i.Location.Y < b.Y AndAlso b.X < i.Location.Y + i.Size.Height))
             For Each i In g.Items
                 Dim d = bands.Where(Function(b) b.Y <= i.Location.Y).Sum(Function(b) b.Y - b.X)
-                i.Abs = New Rectangle(origin.X + i.Location.X, origin.Y + i.Location.Y - d, i.Size.Width, i.Size.Height)
-                i.Shift = shift + d
+                Dim w = CInt(i.Size.Width * k)
+                If i.MaxSize.Width > 0 Then w = Math.Max(i.Size.Width, Math.Min(w, i.MaxSize.Width))
+                i.Abs = New Rectangle(origin.X + CInt(i.Location.X * k), origin.Y + i.Location.Y - d, w, i.Size.Height)
+                i.DesignAbs = New Rectangle(designOrigin.X + i.Location.X, designOrigin.Y + i.Location.Y, i.Size.Width, i.Size.Height)
                 If TypeOf i Is LayoutControlGroup Then
                     Dim cg = CType(i, LayoutControlGroup), o = cg.ContentOffset()
-                    Measure(cg, New Point(i.Abs.X + o.X, i.Abs.Y + o.Y), i.Shift)
+                    Measure(cg, New Point(i.Abs.X + o.X, i.Abs.Y + o.Y), New Point(i.DesignAbs.X + o.X, i.DesignAbs.Y + o.Y), k)
                 End If
             Next
         End Sub
@@ -290,14 +293,20 @@ Namespace DevExpress.XtraLayout
                 End If
             Next
         End Function
+        ' Places each item's control where its item now is, keeping the control's designed offset from its item.
         Protected Overrides Sub OnLayout(levent As LayoutEventArgs)
             If _root IsNot Nothing Then
-                Measure(_root, _root.ContentOffset(), 0)
+                Dim o = _root.ContentOffset(), contentW = _root.Size.Width - 2 * o.X
+                Dim k = If(contentW > 0, Math.Max(1.0, (ClientSize.Width / _sx - 2 * o.X) / contentW), 1.0)
+                Measure(_root, o, o, k)
                 For Each i In AllItems(_root).OfType(Of LayoutControlItem)()
-                    If i.Control IsNot Nothing AndAlso i.Shift <> i.AppliedShift Then
-                        i.Control.Top -= CInt((i.Shift - i.AppliedShift) * _sy)
-                        i.AppliedShift = i.Shift
-                    End If
+                    Dim c = i.Control
+                    If c Is Nothing Then Continue For
+                    If i.DesignControl Is Nothing Then i.DesignControl = New Rectangle(CInt((c.Left - AutoScrollPosition.X) / _sx), CInt((c.Top - AutoScrollPosition.Y) / _sy), CInt(c.Width / _sx), CInt(c.Height / _sy))
+                    Dim dc = i.DesignControl.Value
+                    Dim r = Scaled(New Rectangle(i.Abs.X + dc.X - i.DesignAbs.X, dc.Y - i.DesignAbs.Y + i.Abs.Y, dc.Width + i.Abs.Width - i.DesignAbs.Width, dc.Height))
+                    r.Offset(AutoScrollPosition)
+                    If c.Bounds <> r Then c.Bounds = r
                 Next
             End If
             MyBase.OnLayout(levent)
@@ -330,10 +339,19 @@ Namespace DevExpress.XtraLayout
                 ElseIf TypeOf i Is SimpleSeparator Then
                     g.DrawLine(SystemPens.ControlDark, r.X, r.Y + r.Height \ 2, r.Right, r.Y + r.Height \ 2)
                 ElseIf TypeOf i Is LayoutControlItem AndAlso i.TextVisible AndAlso i.Text <> "" Then
+                    ' The caption sits left of the control, on the control's rows, using the room up to the control.
                     Dim f = If(i.AppearanceItemCaption.HasFont, i.AppearanceItemCaption.Font, Font)
                     Dim w = If(i.TextSize.Width > 0, CInt(i.TextSize.Width * _sx), TextRenderer.MeasureText(i.Text, f).Width)
+                    Dim c = CType(i, LayoutControlItem).Control, tr As New Rectangle(r.X + 2, r.Y + 2, w, r.Height - 4)
+                    If c IsNot Nothing Then
+                        tr = New Rectangle(tr.X, c.Top - AutoScrollPosition.Y, Math.Max(w, c.Left - AutoScrollPosition.X - tr.X - 2), c.Height)
+                    End If
                     Dim flags = TextFormatFlags.EndEllipsis Or TextFormatFlags.NoPrefix Or If(i.AppearanceItemCaption.TextOptions.VAlignment = VertAlignment.Top, TextFormatFlags.Top, TextFormatFlags.VerticalCenter)
-                    TextRenderer.DrawText(g, i.Text, f, New Rectangle(r.X + 2, r.Y + 2, w, r.Height - 4), If(i.IsEnabled(), ForeColor, SystemColors.GrayText), flags)
+                    ' Mono's stand-in for the designers' font is wider: a caption that does not fit is drawn a little smaller.
+                    Dim need = TextRenderer.MeasureText(i.Text, f).Width
+                    Dim small = If(need > tr.Width AndAlso tr.Width > 0, New Font(f.FontFamily, f.Size * Math.Max(0.75F, CSng(tr.Width / need)), f.Style), Nothing)
+                    TextRenderer.DrawText(g, i.Text, If(small, f), tr, If(i.IsEnabled(), ForeColor, SystemColors.GrayText), flags)
+                    small?.Dispose()
                 End If
             Next
         End Sub

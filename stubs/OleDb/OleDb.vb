@@ -278,7 +278,7 @@ Namespace Global.System.Data.OleDb
         Public Shadows Function ExecuteReader(behavior As CommandBehavior) As OleDbDataReader
             Dim sc As SqliteCommand = Naredba()
             Try
-                Return New OleDbDataReader(sc, sc.ExecuteReader(behavior))
+                Return New OleDbDataReader(sc, sc.ExecuteReader(behavior And Not CommandBehavior.CloseConnection), If(behavior.HasFlag(CommandBehavior.CloseConnection), cn, Nothing))
             Catch ex As SqliteException
                 sc.Dispose()
                 Throw New OleDbException(ex.Message, ex)
@@ -440,10 +440,12 @@ Namespace Global.System.Data.OleDb
         Inherits DbDataReader
         Private ReadOnly sc As SqliteCommand
         Private ReadOnly r As SqliteDataReader
+        Private ReadOnly cnZatvoriti As OleDbConnection
 
-        Friend Sub New(naredba As SqliteCommand, citac As SqliteDataReader)
+        Friend Sub New(naredba As SqliteCommand, citac As SqliteDataReader, veza As OleDbConnection)
             sc = naredba
             r = citac
+            cnZatvoriti = veza
         End Sub
         ' Like OleDb without KeyInfo: names and types only, no keys, every column nullable.
         Public Overrides Function GetSchemaTable() As DataTable
@@ -463,6 +465,7 @@ Namespace Global.System.Data.OleDb
         Public Overrides Sub Close()
             r.Close()
             sc.Dispose()
+            If cnZatvoriti IsNot Nothing Then cnZatvoriti.Close()
         End Sub
         Protected Overrides Sub Dispose(disposing As Boolean)
             If disposing Then Close()
