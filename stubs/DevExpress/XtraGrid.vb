@@ -99,6 +99,7 @@ Namespace DevExpress.XtraGrid
                 dc.Name = If(c.Name <> "", c.Name, c.FieldName)
                 If dv IsNot Nothing AndAlso dv.Table.Columns.Contains(c.FieldName) Then dc.DataPropertyName = c.FieldName
                 dc.Tag = c
+                If c.Width > 0 Then dc.Width = c.Width
                 c.GridColumn = dc
                 Grid.Columns.Add(dc)
             Next
@@ -273,11 +274,6 @@ Namespace DevExpress.XtraGrid.Columns
                 _width = value
                 If GridColumn IsNot Nothing Then GridColumn.Width = value
             End Set
-        End Property
-        Friend ReadOnly Property DesignWidth As Integer
-            Get
-                Return _width
-            End Get
         End Property
     End Class
 
@@ -475,9 +471,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Property
         Public Property ActiveFilterEnabled As Boolean = True
 
-        Public Sub New()
-        End Sub
-
         Private Sub ColumnAdded(c As GridColumn)
             c.View = Me
         End Sub
@@ -595,7 +588,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 If dc Is Nothing Then Continue For
                 dc.HeaderText = If(c.Caption <> "", c.Caption, c.FieldName)
                 dc.Visible = c.Visible
-                If c.DesignWidth > 0 AndAlso dc.Width <> c.DesignWidth AndAlso Not g.IsHandleCreated Then dc.Width = c.DesignWidth
                 dc.ReadOnly = Not c.OptionsColumn.AllowEdit
                 dc.DefaultCellStyle.Format = c.DisplayFormat.FormatString
                 Select Case c.AppearanceCell.TextOptions.HAlignment

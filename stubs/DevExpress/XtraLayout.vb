@@ -258,9 +258,13 @@ Namespace DevExpress.XtraLayout
         End Sub
 
         ' Computes each item's place in designer units: DesignAbs as designed, Abs stretched across the control's width (by k,
-        ' up to the item's MaxSize) and with bands of rows holding only hidden items closed up.
-        Private Sub Measure(g As LayoutControlGroup, origin As Point, designOrigin As Point, k As Double)
+        ' up to the item's MaxSize), grids taking the spare height, and bands of rows holding only hidden items closed up.
+        Private Sub Measure(g As LayoutControlGroup, origin As Point, designOrigin As Point, k As Double, extraH As Integer)
             Dim shown = g.Items.Where(Function(i) i.Shown()).ToList()
+            ' Spare height goes to the grids, in proportion to their height; what lies below a grid moves down.
+            Dim grids = shown.Where(Function(i) i.MaxSize.Height = 0 AndAlso TypeOf i Is LayoutControlItem AndAlso TypeOf CType(i, LayoutControlItem).Control Is DevExpress.XtraGrid.GridControl).ToList()
+            Dim total = grids.Sum(Function(i) i.Size.Height)
+            Dim grow = grids.ToDictionary(Function(i) i, Function(i) extraH * i.Size.Height \ Math.Max(1, total))
             Dim bands As New List(Of Point)
             For Each h In g.Items.Where(Function(i) Not i.Shown()).OrderBy(Function(i) i.Location.Y)
                 Dim b As New Point(h.Location.Y, h.Location.Y + h.Size.Height)
@@ -273,13 +277,15 @@ Namespace DevExpress.XtraLayout
             bands.RemoveAll(Function(b) shown.Any(Function(i) i.Location.Y < b.Y AndAlso b.X < i.Location.Y + i.Size.Height))
             For Each i In g.Items
                 Dim d = bands.Where(Function(b) b.Y <= i.Location.Y).Sum(Function(b) b.Y - b.X)
+                Dim it = i
+                d -= grids.Where(Function(j) j IsNot it AndAlso j.Location.Y + j.Size.Height <= it.Location.Y AndAlso j.Location.X < it.Location.X + it.Size.Width AndAlso it.Location.X < j.Location.X + j.Size.Width).Sum(Function(j) grow(j))
                 Dim w = CInt(i.Size.Width * k)
                 If i.MaxSize.Width > 0 Then w = Math.Max(i.Size.Width, Math.Min(w, i.MaxSize.Width))
-                i.Abs = New Rectangle(origin.X + CInt(i.Location.X * k), origin.Y + i.Location.Y - d, w, i.Size.Height)
+                i.Abs = New Rectangle(origin.X + CInt(i.Location.X * k), origin.Y + i.Location.Y - d, w, i.Size.Height + If(grow.ContainsKey(i), grow(i), 0))
                 i.DesignAbs = New Rectangle(designOrigin.X + i.Location.X, designOrigin.Y + i.Location.Y, i.Size.Width, i.Size.Height)
                 If TypeOf i Is LayoutControlGroup Then
                     Dim cg = CType(i, LayoutControlGroup), o = cg.ContentOffset()
-                    Measure(cg, New Point(i.Abs.X + o.X, i.Abs.Y + o.Y), New Point(i.DesignAbs.X + o.X, i.DesignAbs.Y + o.Y), k)
+                    Measure(cg, New Point(i.Abs.X + o.X, i.Abs.Y + o.Y), New Point(i.DesignAbs.X + o.X, i.DesignAbs.Y + o.Y), k, 0)
                 End If
             Next
         End Sub
@@ -298,13 +304,14 @@ Namespace DevExpress.XtraLayout
             If _root IsNot Nothing Then
                 Dim o = _root.ContentOffset(), contentW = _root.Size.Width - 2 * o.X
                 Dim k = If(contentW > 0, Math.Max(1.0, (ClientSize.Width / _sx - 2 * o.X) / contentW), 1.0)
-                Measure(_root, o, o, k)
+                Dim extraH = Math.Max(0, CInt(ClientSize.Height / _sy) - _root.Size.Height)
+                Measure(_root, o, o, k, extraH)
                 For Each i In AllItems(_root).OfType(Of LayoutControlItem)()
                     Dim c = i.Control
                     If c Is Nothing Then Continue For
                     If i.DesignControl Is Nothing Then i.DesignControl = New Rectangle(CInt((c.Left - AutoScrollPosition.X) / _sx), CInt((c.Top - AutoScrollPosition.Y) / _sy), CInt(c.Width / _sx), CInt(c.Height / _sy))
                     Dim dc = i.DesignControl.Value
-                    Dim r = Scaled(New Rectangle(i.Abs.X + dc.X - i.DesignAbs.X, dc.Y - i.DesignAbs.Y + i.Abs.Y, dc.Width + i.Abs.Width - i.DesignAbs.Width, dc.Height))
+                    Dim r = Scaled(New Rectangle(i.Abs.X + dc.X - i.DesignAbs.X, dc.Y - i.DesignAbs.Y + i.Abs.Y, dc.Width + i.Abs.Width - i.DesignAbs.Width, dc.Height + i.Abs.Height - i.DesignAbs.Height))
                     r.Offset(AutoScrollPosition)
                     If c.Bounds <> r Then c.Bounds = r
                 Next
