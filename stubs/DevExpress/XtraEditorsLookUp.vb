@@ -76,6 +76,20 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
             MyBase.OnKeyDown(e)
             If e.Handled OrElse Properties.ReadOnly Then Return
+            If _popup IsNot Nothing AndAlso _popup.Visible Then
+                ' While the list is open the editor keeps the keyboard: arrows move in the list, Enter picks, Esc closes.
+                Dim cur = If(_grid.CurrentRow Is Nothing, -1, _grid.CurrentRow.Index)
+                If e.KeyCode = Keys.Down OrElse e.KeyCode = Keys.Up Then
+                    Dim n = Math.Max(0, Math.Min(_grid.Rows.Count - 1, cur + If(e.KeyCode = Keys.Down, 1, -1)))
+                    If n < _grid.Rows.Count Then _grid.CurrentCell = _grid.Rows(n).Cells(0)
+                    e.Handled = True
+                ElseIf e.KeyCode = Keys.Enter AndAlso cur >= 0 Then
+                    PickGridRow(cur) : e.Handled = True : e.SuppressKeyPress = True
+                ElseIf e.KeyCode = Keys.Escape Then
+                    ClosePopup() : e.Handled = True
+                End If
+                Return
+            End If
             If e.KeyCode = Keys.F4 OrElse (e.Alt AndAlso e.KeyCode = Keys.Down) Then
                 ShowPopup() : e.Handled = True
             ElseIf e.KeyCode = Keys.Up OrElse e.KeyCode = Keys.Down Then
@@ -137,7 +151,16 @@ Namespace DevExpress.XtraEditors
             Next
             Dim rowH = _grid.RowTemplate.Height + 2
             Dim shown = Math.Max(1, Math.Min(_rows.Count, If(p.DropDownRows > 0, p.DropDownRows, 7)))
-            Dim w = Math.Max(Width, p.PopupFormMinSize.Width)
+            Dim need = 24
+            For ci = 0 To cols.Count - 1
+                Dim cw = If(p.ShowHeader, TextRenderer.MeasureText(cols(ci).Value, _grid.Font).Width, 0)
+                For Each r As DataGridViewRow In _grid.Rows
+                    cw = Math.Max(cw, TextRenderer.MeasureText(CStr(r.Cells(ci).Value), _grid.Font).Width)
+                Next
+                need += cw + 12
+                _grid.Columns(ci).FillWeight = Math.Max(1, cw)
+            Next
+            Dim w = Math.Max(Math.Max(Width, p.PopupFormMinSize.Width), Math.Min(need, 900))
             _grid.Size = New Size(w, shown * rowH + If(p.ShowHeader, _grid.ColumnHeadersHeight, 0) + 4)
             AddHandler _grid.CellMouseClick, Sub(s, e)
                                                  If e.RowIndex >= 0 Then PickGridRow(e.RowIndex)
@@ -155,7 +178,7 @@ Namespace DevExpress.XtraEditors
             _popup.Show(Me, New Point(0, Height))
             Dim si = _rows.IndexOf(sel)
             If si >= 0 Then _grid.CurrentCell = _grid.Rows(si).Cells(0)
-            _grid.Focus()
+            Focus()
         End Sub
         Private Sub PickGridRow(i As Integer)
             Dim r = _rows(i)
