@@ -451,7 +451,7 @@ Partial Public Class frmGlavna
         Dim operater As Byte = CByte(dtrPrijavljenOperater(2))
 
         Select Case operater
-            ' Role 1 skips every licence check and does not reload AutoPanel here.
+            ' Role 1 skips every licence check.
             Case 1
                 rcRibon.Enabled = True
 
@@ -462,6 +462,7 @@ Partial Public Class frmGlavna
                 End If
                 PristupBazi.ZatvoriVezu()
 
+                blnAutoPanel = CBool(PristupBazi.Podesavanje("AutoPanel", True))
                 IskljuciOnogSaStrane(False)
             Case Else
 

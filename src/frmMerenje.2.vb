@@ -318,7 +318,7 @@ Partial Public Class frmMerenje
         End If
 
         'ako se radi sa ambalazom i ako proracun tezine ne radi
-        If CBool(PristupBazi.Podesavanje("RadSaAmbalazom", False)) = True AndAlso Not intVrstaMerenje = 2 Then
+        If CBool(PristupBazi.Podesavanje("RadSaAmbalazom", True)) = True AndAlso Not intVrstaMerenje = 2 Then
             lcTezinaAmbalaze.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Always
         Else
             lcTezinaAmbalaze.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Never

@@ -1,20 +1,42 @@
 Imports System.IO
+Imports System.Reflection
 
-' The weighings overview (frmMerenjePregled): the views, cancel and restore, open, reprint, overview report, XLSX, delete.
+' The weighings overview (frmMerenjePregled, opened by the ribbon's overview buttons with views 1-11): the lists,
+' cancel and restore, open, reprint, the overview report, XLSX export, the parameter columns and delete.
 Public Class PregledTests
     Implements IDisposable
 
-    Private ReadOnly strBaza As String
-    Private ReadOnly datDanas As Date = Today.AddHours(8)
+    Private Class Merenje
+        Public ID As Integer, Datum As Date, Komitent, Roba, Prevoznik, Vrsta, Operater As Integer, Storno, Arhiva As Boolean
+    End Class
+
+    Private ReadOnly lstMerenja As New List(Of Merenje)
+    Private ReadOnly intGodina As Integer = Today.Year
+    Private A, B, C, D, E, F As Merenje
 
     Public Sub New()
-        strBaza = NovaBaza()
+        NovaBaza()
         Upit("INSERT INTO tblKomitenti (ID, Naziv, Aktivan) VALUES (1, 'Agro', 1), (2, 'Zito', 1);" &
              "INSERT INTO tblRobe (ID, Naziv, Aktivna) VALUES (1, 'Kukuruz', 1), (2, 'Psenica', 1);" &
              "INSERT INTO tblPrevoznici (ID, Naziv, Aktivan) VALUES (1, 'Trans', 1), (2, 'Kamion', 1);" &
              "INSERT INTO tblVage (Sifra, Naziv, Model, Aktivna) VALUES (1, 'Vaga A', 1, 1);")
-        PristupBazi.OtvoriVezu()
         Prijavi("servis")
+        PristupBazi.OtvoriVezu()
+        E = Sacuvaj(New Date(intGodina - 1, 6, 1, 9, 0, 0), 1, 1, 2, 1, 1, 1100)
+        F = Sacuvaj(New Date(intGodina - 1, 6, 2, 9, 0, 0), 2, 2, 1, 1, 3, 1300)
+        A = Sacuvaj(Today.AddHours(8), 1, 1, 1, 1, 1, 500)
+        B = Sacuvaj(New Date(intGodina, Today.Month, 1, 7, 0, 0), 2, 2, 2, 2, 3, 700)
+        C = Sacuvaj(New Date(intGodina, 1, 1, 9, 0, 0), 1, 2, 2, 4, 2, 300)
+        D = Sacuvaj(New Date(intGodina, 1, 1, 10, 0, 0), 2, 1, 1, 1, 3, 900)
+        Using oMerenje As New clsMerenje
+            Assert.True(oMerenje.fncStorniranjeMerenje(C.ID, intGodina, True))
+        End Using
+        C.Storno = True
+        Using oSifarnici As New clsSifarnici
+            Assert.True(oSifarnici.fncArhivirajPodatke())
+        End Using
+        E.Arhiva = True : F.Arhiva = True
+        PristupBazi.OtvoriVezu()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -32,28 +54,26 @@ Public Class PregledTests
         End Using
     End Sub
 
-    ' A one-step weighing saved as the weighing window saves it. Returns its ID.
-    Private Shared Function Sacuvaj(ByVal datVreme As Date, ByVal intKomitent As Integer, ByVal intRoba As Integer, ByVal intPrevoznik As Integer,
-                                    ByVal intVrsta As Integer, ByVal intOperater As Integer, ByVal sngNeto As Single, Optional ByVal strParametar1 As String = Nothing) As Integer
+    ' A one-step weighing saved as the weighing window saves it.
+    Private Function Sacuvaj(ByVal datVreme As Date, ByVal intKomitent As Integer, ByVal intRoba As Integer, ByVal intPrevoznik As Integer,
+                             ByVal intVrsta As Integer, ByVal intOperater As Integer, ByVal sngNeto As Single) As Merenje
+        Dim intID As Integer
         Using oMerenje As New clsMerenje
             Dim ds As DataSet = oMerenje.MerenjeDataset
-            Dim intID As Integer = oMerenje.fncNarednoMerenje
-            Dim dr As DataRow = ds.Tables(0).NewRow
-            dr("Godina") = datVreme.Year : dr("ID") = intID : dr("Komitent") = intKomitent : dr("Roba") = intRoba
-            dr("Prevoznik") = intPrevoznik : dr("Zakljuceno") = True : dr("UpisanoRucno") = False
-            If strParametar1 IsNot Nothing Then dr("Parametar1") = strParametar1
-            ds.Tables(0).Rows.Add(dr)
-            Dim drD As DataRow = ds.Tables(1).NewRow
-            drD("GodinaFK") = datVreme.Year : drD("IDFk") = intID : drD("RBrMerenja") = 1 : drD("DatumIVreme") = datVreme
-            drD("VrstaMerenja") = intVrsta : drD("TipMerenja") = 1 : drD("Vozac") = "Vozac " & intID : drD("RegistarskaOznaka") = "NS-" & intID
-            drD("Izmereno") = sngNeto + 1000 : drD("Vaga") = 1 : drD("Operater") = intOperater : drD("Neto") = sngNeto
-            ds.Tables(1).Rows.Add(drD)
+            intID = oMerenje.fncNarednoMerenje
+            ds.Tables(0).Rows.Add(datVreme.Year, intID, intKomitent, intPrevoznik, intRoba, 0, "P" & intID, Nothing, Nothing, Nothing, True, False)
+            ds.Tables(1).Rows.Add(datVreme.Year, intID, 1, datVreme, intVrsta, 1, "Vozac " & intID, "", "NS-" & intID, sngNeto + 1000, 0, 1, "", intOperater, sngNeto)
             Assert.True(oMerenje.SacuvajMerenje(ds))
-            Return intID
         End Using
+        Dim m As New Merenje With {.ID = intID, .Datum = datVreme, .Komitent = intKomitent, .Roba = intRoba, .Prevoznik = intPrevoznik, .Vrsta = intVrsta, .Operater = intOperater}
+        lstMerenja.Add(m)
+        Return m
     End Function
 
+    ' What the ribbon's overview buttons do (frmGlavna.bbiVagarPregled_ItemClick), but shown on its own: an MDI child
+    ' of the hidden main window does not load under Mono.
     Private Shared Function Otvori(ByVal intVrsta As Integer) As frmMerenjePregled
+        Assert.False(PristupBazi.OtvoriVezu())
         Dim frm As New frmMerenjePregled
         frm.VrstaPregleda = intVrsta
         frm.Show()
@@ -64,12 +84,128 @@ Public Class PregledTests
         Return Enumerable.Range(0, frm.GridView1.RowCount).Select(Function(i) CInt(frm.GridView1.GetRowCellValue(i, "ID"))).ToList
     End Function
 
+    Private Function Ocekivani(ByVal uslov As Func(Of Merenje, Boolean), Optional ByVal blnArhiva As Boolean = False) As List(Of Integer)
+        Return lstMerenja.Where(Function(m) m.Arhiva = blnArhiva AndAlso uslov(m)).OrderByDescending(Function(m) m.Datum.Year).ThenByDescending(Function(m) m.ID).Select(Function(m) m.ID).ToList
+    End Function
+
+    Private Shared Sub Fokusiraj(ByVal frm As frmMerenjePregled, ByVal intID As Integer)
+        frm.GridView1.FocusedRowHandle = Redovi(frm).IndexOf(intID)
+        Assert.Equal(intID, CInt(frm.GridView1.GetRowCellValue(frm.GridView1.FocusedRowHandle, "ID")))
+    End Sub
+
+    ' The base window's buttons (frmOsnovna) are Protected: they are clicked by name.
+    Private Shared Sub Klik(ByVal frm As Form, ByVal strDugme As String)
+        CType(frm.Controls.Find(strDugme, True)(0), Button).PerformClick()
+    End Sub
+
+    ' A key pressed on the grid reaches the form's PreviewKeyDown and KeyDown handlers as the grid raises them.
+    Private Shared Sub Taster(ByVal frm As frmMerenjePregled, ByVal key As Keys)
+        Dim t As Type = GetType(Control)
+        t.GetMethod("OnPreviewKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm.grdPodaci, {New PreviewKeyDownEventArgs(key)})
+        t.GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm.grdPodaci, {New KeyEventArgs(key)})
+    End Sub
+
     <Fact>
-    Public Sub Probe()
-        Dim a = Sacuvaj(datDanas, 1, 1, 1, 1, 1, 500)
-        Dim b = Sacuvaj(datDanas.AddDays(-3), 2, 2, 2, 2, 3, 700)
+    Public Sub EachViewListsWhatItsFilterSelects()
+        Dim mesec As New Date(intGodina, Today.Month, 1)
+        Dim slucajevi As New List(Of Tuple(Of Integer, Integer, Func(Of Merenje, Boolean))) From {
+            Tuple.Create(1, 0, CType(Function(m As Merenje) Not m.Storno, Func(Of Merenje, Boolean))),
+            Tuple.Create(2, 2, CType(Function(m As Merenje) Not m.Storno AndAlso m.Komitent = 2, Func(Of Merenje, Boolean))),
+            Tuple.Create(3, 1, CType(Function(m As Merenje) Not m.Storno AndAlso m.Roba = 1, Func(Of Merenje, Boolean))),
+            Tuple.Create(4, 2, CType(Function(m As Merenje) Not m.Storno AndAlso m.Vrsta = 2, Func(Of Merenje, Boolean))),
+            Tuple.Create(5, 2, CType(Function(m As Merenje) Not m.Storno AndAlso m.Prevoznik = 2, Func(Of Merenje, Boolean))),
+            Tuple.Create(6, 3, CType(Function(m As Merenje) Not m.Storno AndAlso m.Operater = 3, Func(Of Merenje, Boolean))),
+            Tuple.Create(7, 0, CType(Function(m As Merenje) m.Storno, Func(Of Merenje, Boolean))),
+            Tuple.Create(8, 0, CType(Function(m As Merenje) Not m.Storno AndAlso m.Datum.Date = Today, Func(Of Merenje, Boolean))),
+            Tuple.Create(9, 0, CType(Function(m As Merenje) Not m.Storno AndAlso m.Datum >= mesec, Func(Of Merenje, Boolean))),
+            Tuple.Create(10, 0, CType(Function(m As Merenje) Not m.Storno AndAlso m.Datum.Year = intGodina, Func(Of Merenje, Boolean)))}
+        For Each s In slucajevi
+            Dim frm = Otvori(s.Item1)
+            If s.Item2 <> 0 Then
+                ' A view with a condition lists every weighing until one is picked.
+                Assert.Equal(Ocekivani(Function(m) Not m.Storno), Redovi(frm))
+                frm.leUslov.EditValue = s.Item2
+            End If
+            Assert.Equal(Ocekivani(s.Item3), Redovi(frm))
+            frm.Close()
+        Next
+        Dim frmArhiva = Otvori(11)
+        Assert.Equal(Ocekivani(Function(m) True, True), Redovi(frmArhiva))
+        frmArhiva.Close()
+
+        ' The date editors reload the list, and the footer counts the rows and sums the net.
+        Dim frmSve = Otvori(1)
+        frmSve.deOd.DateTime = Today
+        Assert.Equal({A.ID}.ToList, Redovi(frmSve))
+        frmSve.deOd.DateTime = New Date(intGodina, 1, 1)
+        frmSve.deDo.DateTime = Today.AddDays(-1)
+        Assert.Equal(Ocekivani(Function(m) Not m.Storno AndAlso m.Datum < Today), Redovi(frmSve))
+        Dim dicPodnozje As New Dictionary(Of String, String)
+        AddHandler frmSve.GridView1.CustomDrawFooterCell, Sub(o, e) dicPodnozje(e.Column.FieldName) = e.Info.DisplayText
+        frmSve.grdPodaci.Controls.OfType(Of Panel).First(Function(p) p.Dock = DockStyle.Bottom).Refresh()
+        Application.DoEvents()
+        Assert.Equal(Redovi(frmSve).Count.ToString, dicPodnozje("ID"))
+        Assert.Equal(lstMerenja.Where(Function(m) Redovi(frmSve).Contains(m.ID)).Sum(Function(m) CInt(Upit("SELECT Neto FROM tblDetaljiMerenja WHERE IDFk = " & m.ID).Rows(0)(0))).ToString, dicPodnozje("Neto"))
+        frmSve.Close()
+    End Sub
+
+    <Fact>
+    Public Sub DeleteKeyCancelsAfterTheQuestionAndRestoresInViewSeven()
         Dim frm = Otvori(1)
-        Assert.Equal({b, a}.ToList, Redovi(frm))
+        Fokusiraj(frm, A.ID)
+        Dim lstPoruke = Odgovori(Sub() Taster(frm, Keys.Delete), DialogResult.No)
+        Assert.Contains(lstPoruke, Function(p) p.Contains("Jeste li sigurni da želite da stornirate merenje?"))
+        Assert.Contains(A.ID, Redovi(frm))
+        Odgovori(Sub() Taster(frm, Keys.Delete), DialogResult.Yes)
+        Assert.DoesNotContain(A.ID, Redovi(frm))
+        Assert.True(CBool(Upit("SELECT Stornirano FROM tblMerenje WHERE ID = " & A.ID).Rows(0)(0)))
+        frm.Close()
+
+        frm = Otvori(7)
+        Assert.Equal({A.ID, C.ID}.OrderByDescending(Function(i) i).ToList, Redovi(frm))
+        Fokusiraj(frm, C.ID)
+        lstPoruke = Odgovori(Sub() Taster(frm, Keys.Delete), DialogResult.Yes)
+        Assert.Contains(lstPoruke, Function(p) p.Contains("Jeste li sigurni da želite da poništite storniranje merenja?"))
+        Assert.Equal({A.ID}.ToList, Redovi(frm))
+        Assert.False(CBool(Upit("SELECT Stornirano FROM tblMerenje WHERE ID = " & C.ID).Rows(0)(0)))
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub EnterOpensTheWeighingAndItsSavedChangesShowAfterwards()
+        Dim frm = Otvori(1)
+        Fokusiraj(frm, B.ID)
+        Dim strVozac As String = Nothing
+        Dim lstPoruke = Odgovori(Sub() Taster(frm, Keys.Enter),
+                                 Function(f)
+                                     Dim frmM = TryCast(f, frmMerenje)
+                                     If frmM Is Nothing Then Return DialogResult.Yes
+                                     If strVozac Is Nothing Then
+                                         strVozac = frmM.txtImeIPrezime.Text : frmM.txtImeIPrezime.Text = "Petar Petrovic"
+                                         Klik(frmM, "btnSnimi")
+                                         Klik(frmM, "btnZatvori")
+                                     End If
+                                     Return DialogResult.None
+                                 End Function)
+        Assert.Equal("Vozac " & B.ID, strVozac)
+        Assert.Contains(lstPoruke, Function(p) p.Contains("Želite li da snimite promene?"))
+        Fokusiraj(frm, B.ID)
+        Assert.Equal("Petar Petrovic", frm.GridView1.GetRowCellValue(frm.GridView1.FocusedRowHandle, "Vozac"))
+        frm.Close()
+
+        ' From the archive the weighing opens read-only.
+        frm = Otvori(11)
+        Fokusiraj(frm, E.ID)
+        Dim blnMenja As Boolean = True
+        Odgovori(Sub() Taster(frm, Keys.Enter),
+                 Function(f)
+                     Dim frmM = CType(f, frmMerenje)
+                     strVozac = frmM.txtImeIPrezime.Text
+                     blnMenja = frmM.LayoutControl1.Enabled
+                     Return DialogResult.Cancel
+                 End Function)
+        Assert.Equal("Vozac " & E.ID, strVozac)
+        Assert.False(blnMenja)
         frm.Close()
     End Sub
 End Class

@@ -61,7 +61,6 @@ Namespace DevExpress.Utils
         Public Property UseTextOptions As Boolean
         Public Property UseImage As Boolean
         Public Property UseImageAlign As Boolean
-        Public Property UseBorderColor As Boolean
     End Class
 
     Partial Public Class TextOptions
@@ -85,8 +84,6 @@ Namespace DevExpress.Utils
         Private _font As Font, _fore As Color = Color.Empty, _back As Color = Color.Empty
         Public ReadOnly Property Options As New AppearanceOptions
         Public ReadOnly Property TextOptions As New TextOptions
-        Public Property BackColor2 As Color
-        Public Property BorderColor As Color
         Public Property GradientMode As Drawing2D.LinearGradientMode
         Private _image As Image, _imageAlign As ContentAlignment
         Public Property Image As Image
@@ -147,7 +144,7 @@ Namespace DevExpress.Utils
             If Not _fore.IsEmpty Then c.ForeColor = _fore
             If Not _back.IsEmpty AndAlso _back <> Color.Transparent Then c.BackColor = _back
         End Sub
-        Public Function GetStringFormat() As StringFormat
+        Private Function GetStringFormat() As StringFormat
             Dim sf As New StringFormat
             sf.Alignment = If(TextOptions.HAlignment = HorzAlignment.Far, StringAlignment.Far, If(TextOptions.HAlignment = HorzAlignment.Center, StringAlignment.Center, StringAlignment.Near))
             sf.LineAlignment = StringAlignment.Center
@@ -178,15 +175,6 @@ Namespace DevExpress.Utils
             Return value.ToString()
         End Function
     End Class
-
-    Partial Public Class ToolTipController
-        Inherits Component
-        Public Sub New()
-        End Sub
-        Public Sub New(container As IContainer)
-            container?.Add(Me)
-        End Sub
-    End Class
 End Namespace
 
 Namespace DevExpress.Utils.Drawing
@@ -204,8 +192,8 @@ Namespace DevExpress.Utils.Drawing.Helpers
 End Namespace
 
 Namespace DevExpress.Utils.Svg
-    Partial Public Class SvgImage
-    End Class
+    Friend Module NamespaceHolder
+    End Module
 End Namespace
 
 Namespace DevExpress.Utils.MVVM
@@ -275,12 +263,12 @@ Namespace DevExpress.Utils.Behaviors.Common
         FileSystem
         Directory
     End Enum
-    Public NotInheritable Class OpenFileBehavior
+    Partial Public NotInheritable Class OpenFileBehavior
         Public Shared Function Create(sourceType As Type, showIcon As Boolean, iconSize As FileIconSize, a As Object, b As Object, mode As CompletionMode, filter As String, c As Object, style As DevExpress.Utils.CommonDialogs.FileBrowserStyle) As Behavior
             Return New Behavior With {.Filter = filter}
         End Function
     End Class
-    Public NotInheritable Class OpenFolderBehavior
+    Partial Public NotInheritable Class OpenFolderBehavior
         Public Shared Function Create(sourceType As Type, showIcon As Boolean, iconSize As FileIconSize, a As Object, b As Object, mode As CompletionMode, c As Object, style As DevExpress.Utils.CommonDialogs.FolderBrowserStyle) As Behavior
             Return New Behavior With {.Folder = True}
         End Function
@@ -292,19 +280,7 @@ Namespace DevExpress.LookAndFeel
         Public Property SkinName As String = ""
         Public Property UseDefaultLookAndFeel As Boolean = True
         Public Property TouchUIMode As DevExpress.Utils.DefaultBoolean
-        Public Property Style As LookAndFeelStyle
-        Public Sub SetSkinStyle(name As String)
-            SkinName = name
-        End Sub
     End Class
-    Public Enum LookAndFeelStyle
-        Flat
-        UltraFlat
-        Style3D
-        Office2003
-        WindowsXP
-        Skin
-    End Enum
     Partial Public Class DefaultLookAndFeel
         Inherits Component
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel
@@ -361,7 +337,7 @@ Namespace DevExpress.Data.Filtering
             Return FilterString
         End Function
     End Class
-    Public NotInheritable Class CriteriaToWhereClauseHelper
+    Partial Public NotInheritable Class CriteriaToWhereClauseHelper
         Public Shared Function GetDataSetWhere(criteria As CriteriaOperator) As String
             Return If(criteria Is Nothing, "", criteria.FilterString)
         End Function

@@ -174,7 +174,7 @@ Namespace DevExpress.XtraBars
         Public Sub New(container As IContainer)
             container?.Add(Me)
         End Sub
-        Public Sub ShowPopup(control As Control, location As Point)
+        Friend Sub ShowPopup(control As Control, location As Point)
             Dim m As New ContextMenuStrip
             For Each l In ItemLinks
                 If Not l.Item.Shown Then Continue For

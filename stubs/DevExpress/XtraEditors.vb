@@ -159,12 +159,9 @@ Namespace DevExpress.XtraEditors
     Partial Public Class SeparatorControl
         Inherits Control
         Implements ISupportInitialize
-        Public Property LineColor As Color = SystemColors.ControlDark
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
-            Using p As New Pen(LineColor)
-                e.Graphics.DrawLine(p, 0, Height \ 2, Width, Height \ 2)
-            End Using
+            e.Graphics.DrawLine(SystemPens.ControlDark, 0, Height \ 2, Width, Height \ 2)
         End Sub
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
@@ -179,6 +176,5 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property Appearance As New AppearanceObject
         Public Property Condition As FormatCondition
         Public Property Value1 As Object
-        Public Property Value2 As Object
     End Class
 End Namespace

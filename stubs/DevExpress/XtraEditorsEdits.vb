@@ -72,10 +72,9 @@ Namespace DevExpress.XtraEditors
             End Get
             Set(value As Object)
                 If Object.Equals(value, _value) Then Return
-                Dim changed = Not Object.Equals(value, _value)
                 _value = value
                 ShowValue()
-                If changed Then OnEditValueChanged()
+                OnEditValueChanged()
             End Set
         End Property
         Protected Sub OnEditValueChanged()
@@ -92,9 +91,7 @@ Namespace DevExpress.XtraEditors
             End Try
         End Sub
         Protected Overridable Function FormatValue(v As Object) As String
-            If v Is Nothing OrElse IsDBNull(v) Then Return ""
-            If _props.DisplayFormat.FormatString <> "" Then Return _props.DisplayFormat.GetDisplayText(v)
-            Return v.ToString()
+            Return If(v Is Nothing OrElse IsDBNull(v), "", v.ToString())
         End Function
         ' The type of the data column that EditValue is bound to, if any.
         Protected Function BoundType() As Type
@@ -126,12 +123,8 @@ Namespace DevExpress.XtraEditors
             MyBase.OnKeyDown(e)
             If Not e.Handled AndAlso EnterMoveNextControl AndAlso e.KeyCode = Keys.Enter AndAlso Not Multiline Then
                 e.Handled = True : e.SuppressKeyPress = True
-                MoveNext()
+                FindForm()?.SelectNextControl(Me, True, True, True, True)
             End If
-        End Sub
-        Protected Sub MoveNext()
-            Dim f = FindForm()
-            If f IsNot Nothing Then f.SelectNextControl(Me, True, True, True, True)
         End Sub
     End Class
 
@@ -189,9 +182,9 @@ Namespace DevExpress.XtraEditors
         Private Shared Sub PaintGlyph(g As Graphics, r As Rectangle, kind As ButtonPredefines)
             Dim cx = r.Width \ 2, cy = r.Height \ 2
             Select Case kind
-                Case ButtonPredefines.Combo, ButtonPredefines.DropDown
+                Case ButtonPredefines.Combo
                     g.FillPolygon(Brushes.Black, {New Point(cx - 4, cy - 2), New Point(cx + 4, cy - 2), New Point(cx, cy + 2)})
-                Case ButtonPredefines.Delete, ButtonPredefines.Clear
+                Case ButtonPredefines.Delete
                     g.DrawLine(Pens.Black, cx - 3, cy - 3, cx + 3, cy + 3) : g.DrawLine(Pens.Black, cx - 3, cy + 3, cx + 3, cy - 3)
                 Case Else
                     For i = -1 To 1

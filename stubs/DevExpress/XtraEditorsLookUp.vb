@@ -1,13 +1,14 @@
 ' Stand-in for DevExpress.XtraEditors lookups: LookUpEdit and GridLookUpEdit as a TextBox showing the chosen row's DisplayMember,
 ' with a drop-down list of the data source's rows; choosing a row sets EditValue to its ValueMember.
-Imports System.ComponentModel
 Imports DevExpress.XtraEditors.Controls
 Imports DevExpress.XtraEditors.Repository
 
 Namespace DevExpress.XtraEditors
     Partial Public Class LookUpEditBase
         Inherits ButtonEdit
-        Private _popup As ToolStripDropDown
+        Private _popup As Form
+        Private _closedAt As Date
+        Private _clicks As OutsideClick
         Private _grid As DataGridView
         Private _rows As New List(Of Object)
 
@@ -18,7 +19,7 @@ Namespace DevExpress.XtraEditors
         End Property
         Protected Overrides Function ShownButtons() As List(Of EditorButton)
             Dim l = MyBase.ShownButtons()
-            If Not l.Any(Function(b) b.Kind = ButtonPredefines.Combo OrElse b.Kind = ButtonPredefines.DropDown) Then l.Add(New EditorButton(ButtonPredefines.Combo))
+            If Not l.Any(Function(b) b.Kind = ButtonPredefines.Combo) Then l.Add(New EditorButton(ButtonPredefines.Combo))
             Return l
         End Function
         Protected Overrides Sub ApplyProperties()
@@ -59,16 +60,25 @@ Namespace DevExpress.XtraEditors
             Properties.ForceInitialize()
         End Sub
         Public Sub ClosePopup()
-            If _popup IsNot Nothing AndAlso _popup.Visible Then _popup.Close()
+            Dim p = _popup
+            _popup = Nothing
+            If p Is Nothing Then Return
+            _closedAt = Date.Now
+            Application.RemoveMessageFilter(_clicks)
+            p.Close() : p.Dispose()
         End Sub
         Private Sub Choose(r As Object)
             EditValue = If(r Is Nothing, Nothing, RepositoryItemLookUpEditBase.FieldOf(r, Properties.ValueMember))
         End Sub
 
         Protected Overrides Sub OnClickButton(b As EditorButton)
-            If b.Kind = ButtonPredefines.Combo OrElse b.Kind = ButtonPredefines.DropDown Then
-                If _popup IsNot Nothing AndAlso _popup.Visible Then ClosePopup() Else ShowPopup()
-            ElseIf (b.Kind = ButtonPredefines.Delete OrElse b.Kind = ButtonPredefines.Clear) AndAlso Not Properties.ReadOnly Then
+            If b.Kind = ButtonPredefines.Combo Then
+                If _popup IsNot Nothing AndAlso _popup.Visible Then
+                    ClosePopup()
+                ElseIf (Date.Now - _closedAt).TotalMilliseconds > 300 Then
+                    ShowPopup()
+                End If
+            ElseIf b.Kind = ButtonPredefines.Delete AndAlso Not Properties.ReadOnly Then
                 EditValue = Nothing
             End If
             MyBase.OnClickButton(b)
@@ -76,20 +86,6 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
             MyBase.OnKeyDown(e)
             If e.Handled OrElse Properties.ReadOnly Then Return
-            If _popup IsNot Nothing AndAlso _popup.Visible Then
-                ' While the list is open the editor keeps the keyboard: arrows move in the list, Enter picks, Esc closes.
-                Dim cur = If(_grid.CurrentRow Is Nothing, -1, _grid.CurrentRow.Index)
-                If e.KeyCode = Keys.Down OrElse e.KeyCode = Keys.Up Then
-                    Dim n = Math.Max(0, Math.Min(_grid.Rows.Count - 1, cur + If(e.KeyCode = Keys.Down, 1, -1)))
-                    If n < _grid.Rows.Count Then _grid.CurrentCell = _grid.Rows(n).Cells(0)
-                    e.Handled = True
-                ElseIf e.KeyCode = Keys.Enter AndAlso cur >= 0 Then
-                    PickGridRow(cur) : e.Handled = True : e.SuppressKeyPress = True
-                ElseIf e.KeyCode = Keys.Escape Then
-                    ClosePopup() : e.Handled = True
-                End If
-                Return
-            End If
             If e.KeyCode = Keys.F4 OrElse (e.Alt AndAlso e.KeyCode = Keys.Down) Then
                 ShowPopup() : e.Handled = True
             ElseIf e.KeyCode = Keys.Up OrElse e.KeyCode = Keys.Down Then
@@ -133,7 +129,7 @@ Namespace DevExpress.XtraEditors
             Dim p = Properties
             Dim cols = PopupColumns()
             If cols.Count = 0 Then cols.Add(New KeyValuePair(Of String, String)("", ""))
-            _grid = New DataGridView With {.ReadOnly = True, .AllowUserToAddRows = False, .AllowUserToDeleteRows = False, .AllowUserToResizeRows = False,
+            _grid = New PopupGrid With {.Owner = Me, .ReadOnly = True, .AllowUserToAddRows = False, .AllowUserToDeleteRows = False, .AllowUserToResizeRows = False,
                 .RowHeadersVisible = False, .SelectionMode = DataGridViewSelectionMode.FullRowSelect, .MultiSelect = False, .ColumnHeadersVisible = p.ShowHeader,
                 .BackgroundColor = SystemColors.Window, .BorderStyle = BorderStyle.FixedSingle, .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill,
                 .Font = If(p.AppearanceDropDown.HasFont, p.AppearanceDropDown.Font, Font)}
@@ -163,24 +159,57 @@ Namespace DevExpress.XtraEditors
             Dim w = Math.Max(Math.Max(Width, p.PopupFormMinSize.Width), Math.Min(need, 900))
             _grid.Size = New Size(w, shown * rowH + If(p.ShowHeader, _grid.ColumnHeadersHeight, 0) + 4)
             AddHandler _grid.CellMouseClick, Sub(s, e)
-                                                 If e.RowIndex >= 0 Then PickGridRow(e.RowIndex)
+                                                 Dim i = e.RowIndex
+                                                 If i >= 0 Then BeginInvoke(New Action(Sub() PickGridRow(i)))
                                              End Sub
-            AddHandler _grid.KeyDown, Sub(s, e)
-                                          If e.KeyCode = Keys.Enter AndAlso _grid.CurrentRow IsNot Nothing Then
-                                              e.Handled = True : PickGridRow(_grid.CurrentRow.Index)
-                                          ElseIf e.KeyCode = Keys.Escape Then
-                                              e.Handled = True : ClosePopup()
-                                          End If
-                                      End Sub
-            Dim host As New ToolStripControlHost(_grid) With {.Margin = Padding.Empty, .Padding = Padding.Empty, .AutoSize = False, .Size = _grid.Size}
-            _popup = New ToolStripDropDown With {.Padding = Padding.Empty}
-            _popup.Items.Add(host)
-            _popup.Show(Me, New Point(0, Height))
+            ' A borderless window below the editor holds the list (a ToolStripDropDown would keep the keyboard to itself under Mono).
+            _grid.Dock = DockStyle.Fill
+            _popup = New Form With {.FormBorderStyle = FormBorderStyle.None, .ShowInTaskbar = False, .StartPosition = FormStartPosition.Manual,
+                .Location = PointToScreen(New Point(0, Height)), .Size = _grid.Size}
+            _popup.Controls.Add(_grid)
+            AddHandler _popup.Deactivate, Sub() ClosePopup()
+            _popup.Show(TryCast(TopLevelControl, Form))
+            _clicks = New OutsideClick With {.Owner = Me}
+            Application.AddMessageFilter(_clicks)
             Dim si = _rows.IndexOf(sel)
-            If si >= 0 Then _grid.CurrentCell = _grid.Rows(si).Cells(0)
-            Focus()
+            _grid.ClearSelection()
+            If si >= 0 Then _grid.Rows(si).Selected = True : _grid.CurrentCell = _grid.Rows(si).Cells(0)
+            _grid.Focus()
         End Sub
+        ' A mouse press outside the open list closes it (Mono does not deactivate the list's window on such a click).
+        Private Class OutsideClick
+            Implements IMessageFilter
+            Friend Owner As LookUpEditBase
+            Public Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
+                If m.Msg = &H201 OrElse m.Msg = &H204 OrElse m.Msg = &HA1 Then
+                    Dim c = Control.FromHandle(m.HWnd)
+                    If Owner._popup IsNot Nothing AndAlso (c Is Nothing OrElse c.TopLevelControl IsNot Owner._popup) Then Owner.ClosePopup()
+                End If
+                Return False
+            End Function
+        End Class
+        ' Enter picks the selected row and Esc closes, when the list itself has the keyboard.
+        Private Class PopupGrid
+            Inherits DataGridView
+            Friend Owner As LookUpEditBase
+            Private Function HandleKey(keyData As Keys) As Boolean
+                If keyData = Keys.Enter AndAlso SelectedRows.Count > 0 Then
+                    Dim i = SelectedRows(0).Index
+                    Owner.BeginInvoke(New Action(Sub() Owner.PickGridRow(i))) : Return True
+                ElseIf keyData = Keys.Escape Then
+                    Owner.BeginInvoke(New Action(AddressOf Owner.ClosePopup)) : Return True
+                End If
+                Return False
+            End Function
+            Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
+                Return HandleKey(keyData) OrElse MyBase.ProcessDialogKey(keyData)
+            End Function
+            Protected Overrides Function ProcessDataGridViewKey(e As KeyEventArgs) As Boolean
+                Return HandleKey(e.KeyData) OrElse MyBase.ProcessDataGridViewKey(e)
+            End Function
+        End Class
         Private Sub PickGridRow(i As Integer)
+            If _popup Is Nothing Then Return
             Dim r = _rows(i)
             ClosePopup()
             Choose(r)

@@ -50,8 +50,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property NullValuePrompt As String
         Public Property NullValuePromptShowForEmptyValue As Boolean
         Public Property ShowNullValuePromptWhenFocused As Boolean
-        Public ReadOnly Property DisplayFormat As New FormatInfo
-        Public ReadOnly Property EditFormat As New FormatInfo
         Public Property MaxLength As Integer
             Get
                 Return _max
@@ -86,7 +84,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public ReadOnly Property AppearanceDropDown As New AppearanceObject
         Public Property PopupSizeable As Boolean = True
         Public Property PopupFormMinSize As Size
-        Public Property ShowPopupShadow As Boolean = True
     End Class
 
     Partial Public Class RepositoryItemComboBox
@@ -268,13 +265,6 @@ Namespace DevExpress.XtraEditors.Controls
         Ellipsis
         Combo
         Delete
-        OK
-        Close
-        Plus
-        Minus
-        Search
-        Clear
-        DropDown
     End Enum
     Public Enum SearchMode
         OnlyInPopup
@@ -308,7 +298,6 @@ Namespace DevExpress.XtraEditors.Controls
         Public Property Caption As String = ""
         Public Property Visible As Boolean = True
         Public Property Enabled As Boolean = True
-        Public Property Tag As Object
         Public Sub New()
         End Sub
         Public Sub New(kind As ButtonPredefines)
@@ -356,7 +345,7 @@ Namespace DevExpress.XtraEditors.Controls
         End Sub
     End Class
 
-    Public Class ButtonPressedEventArgs
+    Partial Public Class ButtonPressedEventArgs
         Inherits EventArgs
         Public ReadOnly Property Button As EditorButton
         Public Sub New(button As EditorButton)
@@ -419,7 +408,6 @@ Namespace DevExpress.XtraEditors.Mask
     Partial Public Class MaskProperties
         Public Property EditMask As String = ""
         Public Property MaskType As MaskType
-        Public Property UseMaskAsDisplayFormat As Boolean
     End Class
 End Namespace
 
@@ -429,8 +417,8 @@ Namespace DevExpress.XtraEditors.DXErrorProvider
 End Namespace
 
 Namespace DevExpress.XtraEditors.Behaviors
-    Public NotInheritable Class OpenFileBehaviorSourceForButtonEdit
+    Partial Public NotInheritable Class OpenFileBehaviorSourceForButtonEdit
     End Class
-    Public NotInheritable Class OpenFolderBehaviorSourceForButtonEdit
+    Partial Public NotInheritable Class OpenFolderBehaviorSourceForButtonEdit
     End Class
 End Namespace

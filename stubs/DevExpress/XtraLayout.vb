@@ -10,8 +10,6 @@ Namespace DevExpress.XtraLayout.Utils
     Public Enum LayoutVisibility
         Always
         Never
-        OnlyInCustomization
-        OnlyInRuntime
     End Enum
 End Namespace
 
@@ -112,7 +110,7 @@ Namespace DevExpress.XtraLayout
             End Get
         End Property
         Friend Function Shown() As Boolean
-            Return (_vis = LayoutVisibility.Always OrElse _vis = LayoutVisibility.OnlyInRuntime) AndAlso (Parent Is Nothing OrElse Parent.Shown())
+            Return _vis = LayoutVisibility.Always AndAlso (Parent Is Nothing OrElse Parent.Shown())
         End Function
         Friend Function IsEnabled() As Boolean
             Return _enabled AndAlso (Parent Is Nothing OrElse Parent.IsEnabled())
@@ -368,9 +366,9 @@ Namespace DevExpress.XtraLayout
             Dim q As New Point(p.X - AutoScrollPosition.X, p.Y - AutoScrollPosition.Y)
             Return AllItems(_root).OfType(Of T)().Where(Function(i) i.Shown() AndAlso Scaled(i.Abs).Contains(q)).LastOrDefault()
         End Function
-        Protected Overrides Sub OnMouseClick(e As MouseEventArgs)
-            MyBase.OnMouseClick(e)
-            HitItem(Of LayoutControlGroup)(e.Location)?.RaiseClick()
+        Protected Overrides Sub OnMouseUp(e As MouseEventArgs)
+            MyBase.OnMouseUp(e)
+            If e.Button = MouseButtons.Left Then HitItem(Of LayoutControlGroup)(e.Location)?.RaiseClick()
         End Sub
         Protected Overrides Sub OnMouseDoubleClick(e As MouseEventArgs)
             MyBase.OnMouseDoubleClick(e)
