@@ -333,7 +333,7 @@ Public NotInheritable Class clsDFWL
         ' With an address set, the first two characters of the reply are the echoed address and
         ' are removed before any length check.
         If Len(strAdresa) <> 0 Then
-            If Len(strDonetPodatak) <> 0 Then
+            If Len(strDonetPodatak) > 3 Then
                 strDonetPodatak = Mid(strDonetPodatak, 3, Len(strDonetPodatak) - 2)
             End If
         End If

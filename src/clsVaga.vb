@@ -58,7 +58,7 @@ Public NotInheritable Class clsVaga
     End Property
 
     ''' <summary>
-    ''' Always False for models 2 and 3, whatever their state.
+    ''' Models 2 and 3 report no port state of their own and count as instantiated.
     ''' </summary>
     Public ReadOnly Property InstanciranaVaga As Boolean
         Get

@@ -106,6 +106,8 @@ Namespace DevExpress.XtraEditors
         Public Property AutoWidthInLayoutControl As Boolean
         Public Property StyleController As Object
         Public Sub New()
+            ' A skinned button keeps its own colours rather than its container's.
+            ForeColor = SystemColors.ControlText : BackColor = SystemColors.Control
             AddHandler Appearance.Changed, Sub() Appearance.ApplyTo(Me)
             AddHandler ImageOptions.Changed, Sub() ApplyImage()
         End Sub

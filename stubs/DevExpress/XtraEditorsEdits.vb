@@ -35,6 +35,26 @@ Namespace DevExpress.XtraEditors
         Public Sub New()
             _props = CreateProperties()
             AddHandler _props.Changed, Sub() ApplyProperties()
+            AddHandler DataBindings.CollectionChanged, Sub() PratiListu()
+        End Sub
+        ' Mono's CurrencyManager passes no ItemChanged on once its list started empty, so a value that code sets in the
+        ' bound row would not show: the editor re-reads it.
+        Private _lista As IBindingList
+        Protected Overrides Sub OnBindingContextChanged(e As EventArgs)
+            MyBase.OnBindingContextChanged(e)
+            PratiListu()
+        End Sub
+        Private Sub PratiListu()
+            Dim b = DataBindings("EditValue")
+            Dim l = TryCast(TryCast(b?.BindingManagerBase, CurrencyManager)?.List, IBindingList)
+            If l Is Nothing OrElse l Is _lista Then Return
+            If _lista IsNot Nothing Then RemoveHandler _lista.ListChanged, AddressOf ListaPromenjena
+            _lista = l
+            AddHandler l.ListChanged, AddressOf ListaPromenjena
+        End Sub
+        Private Sub ListaPromenjena(sender As Object, e As ListChangedEventArgs)
+            Dim b = DataBindings("EditValue")
+            If e.ListChangedType = ListChangedType.ItemChanged AndAlso b?.BindingManagerBase IsNot Nothing AndAlso e.NewIndex = b.BindingManagerBase.Position Then b.ReadValue()
         End Sub
         Protected Overridable Function CreateProperties() As RepositoryItemTextEdit
             Return New RepositoryItemTextEdit

@@ -57,7 +57,7 @@ Namespace Global.System.IO.Ports
         Public Shared Function GetPortNames() As String()
             Dim l = New String() {"ttyS*", "ttyUSB*", "ttyACM*"}.SelectMany(Function(m) Directory.GetFiles("/dev", m)).ToList()
             If Directory.Exists("/dev/pts") Then l.AddRange(Directory.GetFiles("/dev/pts").Where(Function(f) Char.IsDigit(f.Last())))
-            Return l.ToArray()
+            Return l.OrderBy(Function(f) f.Length).ThenBy(Function(f) f).ToArray()
         End Function
 
         Public Property PortName As String
