@@ -447,6 +447,11 @@ Partial Public Class frmGlavna
         PristupBazi.OtvoriVezu()
 
         PodesiKontrole()
+        Using objMerenje As New clsMerenje
+            Dim dtOtvorena As DataTable = objMerenje.PocetaMerenja
+            objMerenje.UcitajPocetaMerenja(dtOtvorena)
+            Otvorenih = dtOtvorena.Rows.Count
+        End Using
 
         Dim operater As Byte = CByte(dtrPrijavljenOperater(2))
 

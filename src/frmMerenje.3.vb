@@ -278,6 +278,10 @@ Partial Public Class frmMerenje
                     'nastavi unos
                 End If
             Else
+                ' The main window shows how many weighings are left open.
+                Dim dtOtvorena As DataTable = objMerenje.PocetaMerenja
+                objMerenje.UcitajPocetaMerenja(dtOtvorena)
+                frmGlavna.Otvorenih = dtOtvorena.Rows.Count
                 If Not blnZatvaraLiSeForma Then
                     SnimiVozilaPoznateTare(False)
                     ' The started-weighings list is reloaded after a second weighing has been

@@ -18,7 +18,7 @@ Public Class GlavnaTests
     Private socat As Process
 
     Public Sub New()
-        For Each s As String In {"Lokacija", "AutoPanel", "PutanjaZaKopiju", "BootCheck", "RadSaAmbalazom"}
+        For Each s As String In {"Lokacija", "AutoPanel", "PutanjaZaKopiju", "BootCheck", "RadSaAmbalazom", "Parametar1", "Parametar2", "Parametar3", "Parametar4"}
             dicPodesavanja(s) = My.Computer.Registry.GetValue(strKljuc, s, Nothing)
         Next
         Global.Braroza.My.MyProject.Forms.frmGlavna = Nothing
@@ -33,6 +33,7 @@ Public Class GlavnaTests
             For Each p In dicPodesavanja
                 If p.Value Is Nothing Then k.DeleteValue(p.Key, False) Else k.SetValue(p.Key, p.Value)
             Next
+            k.Flush()
         End Using
     End Sub
 
@@ -254,8 +255,12 @@ Public Class GlavnaTests
 
     <Fact>
     Public Sub SidePanelAndRibbonStepAsideWhileAWindowIsOpen()
+        ' The weighing window needs a scale and reads these settings as numbers.
+        Vaga()
+        For Each s As String In {"RadSaAmbalazom", "Parametar1", "Parametar2", "Parametar3", "Parametar4"}
+            PristupBazi.Podesavanje(s) = "0"
+        Next
         PristupBazi.Podesavanje("AutoPanel") = "1"
-        PristupBazi.Podesavanje("RadSaAmbalazom") = "0"
         Otvori("servis")
         Assert.Equal(DevExpress.XtraBars.Docking.DockVisibility.Visible, Glavna.dpVage.Visibility)
         For Each dugme As DevExpress.XtraBars.BarItem In {Glavna.bbiVagarPregled, Glavna.btnOsnovnoMerenje}

@@ -106,7 +106,7 @@ Public Class MerenjeTests
     Private Sub Postavi(ByVal frm As frmMerenje, ByVal intKg As Integer)
         intTezina = intKg
         Cekaj(Function() frm.lblVaga.Text = intKg.ToString)
-        If frm.lblVaga.Text <> intKg.ToString Then Assert.Equal(intKg.ToString, frm.lblVaga.Text & " DBG " & Glavna.TezinaVaga1 & " " & Glavna.lblStatusVaga1.Text & " " & lstKomande.Count & " " & String.Join(",", lstKomande.Distinct))
+        Assert.Equal(intKg.ToString, frm.lblVaga.Text)
     End Sub
 
     ' The buttons of the base window (frmOsnovna) are Protected: they are found by name.
@@ -149,26 +149,6 @@ Public Class MerenjeTests
         Postavi(frm, 8000)
         frm.txtBrojVozila.Text = "NS-222-BB"
         Assert.Empty(Snimi(frm))
-        Dim ds As DataSet = CType(GetType(frmMerenje).GetField("dsMerenje", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frm), DataSet)
-        Console.WriteLine("DBG broj=" & frm.txtBrojMerenja.Text & " izm=" & frm.txtIzmereno.Text & " changes=" & ds.HasChanges & " row=" & String.Join("|", ds.Tables(0).Rows(0).ItemArray) & " / " & String.Join("|", ds.Tables(1).Rows(0).ItemArray))
-        frm.BindingContext.Item(ds.Tables(0)).EndCurrentEdit()
-        frm.BindingContext.Item(ds.Tables(1)).EndCurrentEdit()
-        If ds.HasChanges Then
-            For Each t As DataTable In ds.GetChanges.Tables
-                For Each r As DataRow In t.Rows
-                    Console.WriteLine("DBG " & t.TableName & " " & r.RowState.ToString & " " & String.Join("|", r.ItemArray))
-                    If r.RowState = DataRowState.Modified Then Console.WriteLine("DBG orig " & String.Join("|", t.Columns.Cast(Of DataColumn).Select(Function(c) r(c, DataRowVersion.Original))))
-                Next
-            Next
-        End If
-        AddHandler frm.FormClosing, Sub()
-                                      For Each t As DataTable In ds.Tables
-                                          For Each r As DataRow In t.Rows
-                                              If r.RowState <> DataRowState.Unchanged Then Console.WriteLine("DBG " & t.TableName & " " & r.RowState.ToString & " " & String.Join("|", r.ItemArray))
-                                              If r.RowState = DataRowState.Modified Then Console.WriteLine("DBG orig " & String.Join("|", t.Columns.Cast(Of DataColumn).Select(Function(c) r(c, DataRowVersion.Original))))
-                                          Next
-                                      Next
-                                  End Sub
         Zatvori(frm)
         Assert.Equal(Today.Year & "|1|1|1|1|14%|True|False|False",
                      Red("SELECT Godina, ID, Komitent, Prevoznik, Roba, Parametar1, Zakljuceno, UpisanoRucno, Stornirano FROM tblMerenje WHERE ID = 1"))
@@ -183,5 +163,168 @@ Public Class MerenjeTests
             o.UcitajPregledaMerenja(dt, 1, 0, Today.AddDays(-1), Today)
         End Using
         Assert.Equal({2, 1}, dt.Rows.Cast(Of DataRow).Select(Function(r) CInt(r!ID)))
+    End Sub
+
+    <Fact>
+    Public Sub FirstWeighingStaysOpenAndTheSecondClosesItWithTheNet()
+        PristupBazi.Podesavanje("RadSaAmbalazom") = "1"
+        Dim frm As frmMerenje = Otvori(Glavna.btnPrvoMerenje)
+        Assert.Contains(Snimi(frm), Function(s) s.Contains("Za prvo merenje morate uneti registraciju vozila."))
+        frm.txtBrojVozila.Text = "NS-111-AA"
+        frm.txtImeIPrezime.Text = "Marko"
+        frm.leKomitent.EditValue = 1
+        Assert.Empty(Snimi(frm))
+        Assert.Equal("1", Glavna.bsiBrojOtvorenih.Caption)
+        Zatvori(frm)
+        Assert.Equal("False", Red("SELECT Zakljuceno FROM tblMerenje WHERE ID = 1"))
+        Assert.Equal("1|2|12340", Red("SELECT RBrMerenja, VrstaMerenja, Izmereno FROM tblDetaljiMerenja WHERE IDFk = 1"))
+
+        intTezina = 4000
+        frm = Otvori(Glavna.btnDrugoMerenje)
+        ' With no first weighing picked there is nothing to save.
+        Assert.Contains(Snimi(frm), Function(s) s.Contains("Nema podataka za snimanje."))
+        Assert.Equal("NS-111-AA", CType(frm.leIzborVozila.Properties.DataSource, DataTable).Rows(0)!RegistarskaOznaka)
+        frm.leIzborVozila.EditValue = 1
+        Assert.Equal("12340", frm.txtPrvoMerenjeMasa.Text)
+        Assert.Equal("Marko", frm.txtImeIPrezime.Text)
+        frm.txtTezinaAmbalaze.Text = "150"
+        Assert.Empty(Snimi(frm))
+        Assert.Equal("0", Glavna.bsiBrojOtvorenih.Caption)
+        Zatvori(frm)
+        Assert.Equal("True|1", Red("SELECT Zakljuceno, Komitent FROM tblMerenje WHERE ID = 1"))
+        ' |4000 - 12340| - 150 of packaging
+        Assert.Equal("3|4000|150|8190|NS-111-AA|1", Red("SELECT VrstaMerenja, Izmereno, Ambalaza, Neto, RegistarskaOznaka, Vaga FROM tblDetaljiMerenja WHERE IDFk = 1 AND RBrMerenja = 2"))
+    End Sub
+
+    <Fact>
+    Public Sub WeighingWithTareUsesTheVehiclesTareAndKeepsANewOne()
+        Upit("INSERT INTO tblVozila (ID, RegistarskaOznaka, Tezina) VALUES (1, 'NS-555-TT', 7000)")
+        Dim frm As frmMerenje = Otvori(Glavna.btnMerenjeSaTarom)
+        frm.leIzborVozila.EditValue = 1
+        Assert.Equal("NS-555-TT", frm.txtBrojVozila.Text)
+        Assert.Equal("7000", frm.txtPoznataTara.Text)
+        Assert.Empty(Snimi(frm))
+        Dugme(frm, "btnNovi").PerformClick()
+        Postavi(frm, 9000)
+        frm.txtBrojVozila.Text = "NS-666-NN"
+        frm.txtPoznataTara.Text = "2500"
+        Assert.Empty(Snimi(frm))
+        Zatvori(frm)
+        Assert.Equal("7000|True", Red("SELECT PoznataTara, Zakljuceno FROM tblMerenje WHERE ID = 1"))
+        Assert.Equal("4|12340|5340", Red("SELECT VrstaMerenja, Izmereno, Neto FROM tblDetaljiMerenja WHERE IDFk = 1"))
+        Assert.Equal("2500|9000|6500", Red("SELECT PoznataTara, Izmereno, Neto FROM tblMerenje JOIN tblDetaljiMerenja ON IDFk = ID WHERE ID = 2"))
+        Assert.Equal("2500", Red("SELECT Tezina FROM tblVozila WHERE RegistarskaOznaka = 'NS-666-NN'"))
+    End Sub
+
+    <Fact>
+    Public Sub ManualWeighingsOfEachKindStoreTheTypedWeight()
+        Upit("INSERT INTO tblVozila (ID, RegistarskaOznaka, Tezina) VALUES (1, 'NS-555-TT', 7000)")
+        For Each k In {Tuple.Create(Glavna.bbiRucnoOsnovno, 3000), Tuple.Create(Glavna.bbiRucnoPrvo, 15000), Tuple.Create(Glavna.bbiRucnoDrugo, 5000), Tuple.Create(Glavna.bbiRucnoSaTarom, 9000)}
+            k.Item1.PerformClick()
+            Dim frm As frmMerenje = Glavna.MdiChildren.OfType(Of frmMerenje).Single
+            Assert.False(frm.txtIzmereno.ReadOnly)
+            Assert.False(frm.btnTara.Enabled)
+            If k.Item1 Is Glavna.bbiRucnoDrugo OrElse k.Item1 Is Glavna.bbiRucnoSaTarom Then frm.leIzborVozila.EditValue = 1 Else frm.txtBrojVozila.Text = "NS-555-TT"
+            frm.txtIzmereno.Text = k.Item2.ToString
+            Assert.Empty(Snimi(frm))
+            Zatvori(frm)
+        Next
+        Assert.Equal({"1|True|True", "2|True|True", "3|True|True"}, Upit("SELECT ID, Zakljuceno, UpisanoRucno FROM tblMerenje ORDER BY ID").Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)))
+        Assert.Equal({"1|1|1|3000|0", "2|1|2|15000|0", "2|2|3|5000|10000", "3|1|4|9000|2000"},
+                     Upit("SELECT IDFk, RBrMerenja, VrstaMerenja, Izmereno, Neto FROM tblDetaljiMerenja ORDER BY IDFk, RBrMerenja").Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)))
+    End Sub
+
+    <Fact>
+    Public Sub NewClientCarrierAndGoodsAreEnteredFromTheWeighingAndSelected()
+        Dim frm As frmMerenje = Otvori(Glavna.btnOsnovnoMerenje)
+        For Each k In {Tuple.Create(frm.btnNoviKomitent, CType(frm.leKomitent, DevExpress.XtraEditors.LookUpEdit), "Zito"),
+                       Tuple.Create(frm.btnNoviPrevnoznik, frm.lePrevoznik, "Kamion"), Tuple.Create(frm.btnNovaRoba, frm.leRoba, "Psenica")}
+            Dim blnSamoUnos As Boolean
+            Odgovori(Sub() k.Item1.PerformClick(),
+                     Function(f)
+                         If TypeOf f Is Poruka Then Return DialogResult.No
+                         blnSamoUnos = Not Dugme(f, "btnNovi").Enabled
+                         CType(f.Controls.Find("txtNaziv", True).Single, DevExpress.XtraEditors.TextEdit).Text = k.Item3
+                         Dugme(f, "btnSnimi").PerformClick()
+                         Return DialogResult.OK
+                     End Function)
+            Assert.True(blnSamoUnos)
+            Assert.Equal(2, CInt(k.Item2.EditValue))
+            Assert.Equal(k.Item3, k.Item2.Text)
+        Next
+        Assert.Empty(Snimi(frm))
+        Zatvori(frm)
+        Assert.Equal("2|2|2", Red("SELECT Komitent, Prevoznik, Roba FROM tblMerenje"))
+        Assert.Equal("Zito|Kamion|Psenica", Red("SELECT k.Naziv, p.Naziv, r.Naziv FROM tblKomitenti k, tblPrevoznici p, tblRobe r WHERE k.ID = 2 AND p.ID = 2 AND r.ID = 2"))
+    End Sub
+
+    <Fact>
+    Public Sub PrintGoesThroughTheLayoutOpcijaStampeChooses()
+        PristupBazi.Podesavanje("PrikazStampe") = "0"
+        Dim frm As frmMerenje = Otvori(Glavna.btnOsnovnoMerenje)
+        frm.txtBrojVozila.Text = "NS-111-AA"
+        frm.leKomitent.EditValue = 1
+        Assert.False(Dugme(frm, "btnStampa").Enabled)
+        Assert.Empty(Snimi(frm))
+        ' Under MONO_IOMAP the code's C:\temp\MerenjeStampa.txt is written below the working folder
+        ' when C:/temp exists there (see the README).
+        Directory.CreateDirectory("C:/temp")
+        For i As Integer = 0 To 5
+            PristupBazi.Podesavanje("OpcijaStampe") = i.ToString
+            Dim strFajl As String = If(i < 4, "Stampa.txt", "C:/temp/MerenjeStampa.txt")
+            File.Delete(strFajl)
+            Assert.Empty(Odgovori(Sub() Dugme(frm, "btnStampa").PerformClick(), DialogResult.OK))
+            Dim strTekst As String = File.ReadAllText(strFajl)
+            Assert.Contains("Agro", strTekst)
+            Assert.Contains("NS-111-AA", strTekst)
+            Assert.Contains("12340", strTekst)
+            If i >= 4 Then Assert.Contains("PROTOKOL O MERENJU BROJ:1/" & Today.Year, strTekst)
+        Next
+        Zatvori(frm)
+        Assert.Equal("1", Red("SELECT COUNT(*) FROM tblMerenje"))
+    End Sub
+
+    <Fact>
+    Public Sub ClosingWithUnsavedChangesAsksAndADeclinedSaveStoresNothing()
+        Dim frm As frmMerenje = Otvori(Glavna.btnOsnovnoMerenje)
+        frm.txtImeIPrezime.Text = "Neko"
+        Assert.Contains(Odgovori(Sub() frm.Close(), DialogResult.No), Function(s) s.Contains("Želite li da snimite promene?"))
+        Assert.Empty(Glavna.MdiChildren)
+        Assert.Equal("0", Red("SELECT COUNT(*) FROM tblMerenje"))
+        frm = Otvori(Glavna.btnOsnovnoMerenje)
+        frm.txtImeIPrezime.Text = "Drugi"
+        Assert.Contains(Odgovori(Sub() frm.Close(), DialogResult.Yes), Function(s) s.Contains("Želite li da snimite promene?"))
+        Assert.Empty(Glavna.MdiChildren)
+        Assert.Equal("1|Drugi|12340", Red("SELECT IDFk, Vozac, Izmereno FROM tblDetaljiMerenja"))
+    End Sub
+
+    <Fact>
+    Public Sub TareZeroAndResetReachTheScale()
+        Dim frm As frmMerenje = Otvori(Glavna.btnOsnovnoMerenje)
+        Assert.Equal("Vaga A", frm.lcgKontroleVage.Text)
+        Dim fncKomande = Function()
+                             SyncLock lstKomande
+                                 Return String.Join(",", lstKomande.Where(Function(s) s <> "READ"))
+                             End SyncLock
+                         End Function
+        For Each k In {Tuple.Create(frm.btnTara, "TARE"), Tuple.Create(frm.btnNula, "TARE,ZERO"), Tuple.Create(frm.btnReset, "TARE,ZERO,CLEAR")}
+            k.Item1.PerformClick()
+            Cekaj(Function() fncKomande() = k.Item2)
+        Next
+        Assert.Equal("TARE,ZERO,CLEAR", fncKomande())
+    End Sub
+
+    <Fact>
+    Public Sub AZeroOrUnstableWeightIsNotSaved()
+        Dim frm As frmMerenje = Otvori(Glavna.btnOsnovnoMerenje)
+        frm.txtImeIPrezime.Text = "Neko"
+        Postavi(frm, 0)
+        Assert.Contains(Snimi(frm), Function(s) s.Contains("Merenje ne može biti snimljeno. Težina je nula (0)."))
+        strStanje = "US"
+        Postavi(frm, 5000)
+        Cekaj(Function() frm.lblVaga.ForeColor = Color.Red)
+        Assert.Contains(Snimi(frm), Function(s) s.Contains("Merenje ne može biti snimljeno. Vaga nije stabilna."))
+        Odgovori(Sub() frm.Close(), DialogResult.No)
+        Assert.Equal("0", Red("SELECT COUNT(*) FROM tblMerenje"))
     End Sub
 End Class

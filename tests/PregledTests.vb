@@ -1,5 +1,6 @@
 Imports System.IO
 Imports System.Reflection
+Imports DevExpress.XtraReports.UI
 
 ' The weighings overview (frmMerenjePregled, opened by the ribbon's overview buttons with views 1-11): the lists,
 ' cancel and restore, open, reprint, the overview report, XLSX export, the parameter columns and delete.
@@ -7,7 +8,7 @@ Public Class PregledTests
     Implements IDisposable
 
     Private Class Merenje
-        Public ID As Integer, Datum As Date, Komitent, Roba, Prevoznik, Vrsta, Operater As Integer, Storno, Arhiva As Boolean
+        Public ID As Integer, Neto As Single, Datum As Date, Komitent, Roba, Prevoznik, Vrsta, Operater As Integer, Storno, Arhiva As Boolean
     End Class
 
     Private ReadOnly lstMerenja As New List(Of Merenje)
@@ -40,10 +41,31 @@ Public Class PregledTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        Using k = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("FM2")
+            For Each p In dicPodesavanja
+                If p.Value Is Nothing Then k.DeleteValue(p.Key, False) Else k.SetValue(p.Key, p.Value)
+            Next
+        End Using
         For Each frm In Application.OpenForms.Cast(Of Form).Where(Function(f) TypeOf f Is frmMerenjePregled).ToList
             frm.Close()
         Next
         PristupBazi.ZatvoriVezu()
+    End Sub
+
+    ' Settings a test changes go back to their earlier values afterwards (they live in the registry).
+    Private ReadOnly dicPodesavanja As New Dictionary(Of String, Object)
+    Private Sub Postavi(ByVal strNaziv As String, ByVal strVrednost As String)
+        If Not dicPodesavanja.ContainsKey(strNaziv) Then dicPodesavanja(strNaziv) = Microsoft.Win32.Registry.GetValue("HKEY_CURRENT_USER\FM2", strNaziv, Nothing)
+        PristupBazi.Podesavanje(strNaziv) = strVrednost
+    End Sub
+
+    ' Holding Shift down: Mono's X11 driver reads Control.ModifierKeys from its key state table, which a key press fills.
+    Private Shared Sub Shift(ByVal blnDole As Boolean)
+        Dim f = BindingFlags.Instance Or BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public
+        Dim drv = GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUI").GetField("driver", f).GetValue(Nothing)
+        Dim fk = drv.GetType.GetField("Keyboard", f)
+        Dim kb = fk.GetValue(If(fk.IsStatic, Nothing, drv))
+        CType(kb.GetType.GetField("key_state_table", f).GetValue(kb), Byte())(Keys.ShiftKey) = If(blnDole, CByte(&H80), CByte(0))
     End Sub
 
     Private Shared Sub Prijavi(ByVal strLozinka As String)
@@ -65,7 +87,7 @@ Public Class PregledTests
             ds.Tables(1).Rows.Add(datVreme.Year, intID, 1, datVreme, intVrsta, 1, "Vozac " & intID, "", "NS-" & intID, sngNeto + 1000, 0, 1, "", intOperater, sngNeto)
             Assert.True(oMerenje.SacuvajMerenje(ds))
         End Using
-        Dim m As New Merenje With {.ID = intID, .Datum = datVreme, .Komitent = intKomitent, .Roba = intRoba, .Prevoznik = intPrevoznik, .Vrsta = intVrsta, .Operater = intOperater}
+        Dim m As New Merenje With {.ID = intID, .Neto = sngNeto, .Datum = datVreme, .Komitent = intKomitent, .Roba = intRoba, .Prevoznik = intPrevoznik, .Vrsta = intVrsta, .Operater = intOperater}
         lstMerenja.Add(m)
         Return m
     End Function
@@ -145,7 +167,7 @@ Public Class PregledTests
         frmSve.grdPodaci.Controls.OfType(Of Panel).First(Function(p) p.Dock = DockStyle.Bottom).Refresh()
         Application.DoEvents()
         Assert.Equal(Redovi(frmSve).Count.ToString, dicPodnozje("ID"))
-        Assert.Equal(lstMerenja.Where(Function(m) Redovi(frmSve).Contains(m.ID)).Sum(Function(m) CInt(Upit("SELECT Neto FROM tblDetaljiMerenja WHERE IDFk = " & m.ID).Rows(0)(0))).ToString, dicPodnozje("Neto"))
+        Assert.Equal(lstMerenja.Where(Function(m) Redovi(frmSve).Contains(m.ID)).Sum(Function(m) m.Neto).ToString, dicPodnozje("Neto"))
         frmSve.Close()
     End Sub
 
@@ -182,8 +204,7 @@ Public Class PregledTests
                                      If frmM Is Nothing Then Return DialogResult.Yes
                                      If strVozac Is Nothing Then
                                          strVozac = frmM.txtImeIPrezime.Text : frmM.txtImeIPrezime.Text = "Petar Petrovic"
-                                         Klik(frmM, "btnSnimi")
-                                         Klik(frmM, "btnZatvori")
+                                         frmM.BeginInvoke(Sub() Klik(frmM, "btnZatvori"))
                                      End If
                                      Return DialogResult.None
                                  End Function)
@@ -206,6 +227,126 @@ Public Class PregledTests
                  End Function)
         Assert.Equal("Vozac " & E.ID, strVozac)
         Assert.False(blnMenja)
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub StampaReprintsTheFocusedWeighing()
+        Postavi("PrikazStampe", "0") : Postavi("OpcijaStampe", "0")
+        File.Delete(ReportPrintTool.PrintFile)
+        Dim frm = Otvori(1)
+        Fokusiraj(frm, D.ID)
+        Klik(frm, "btnStampa")
+        Dim strIspis = File.ReadAllText(ReportPrintTool.PrintFile)
+        Assert.Contains("Zito", strIspis)
+        Assert.Contains("NS-" & D.ID, strIspis)
+        Assert.DoesNotContain("NS-" & B.ID, strIspis)
+        frm.Close()
+
+        ' In the archive view the archived weighing is printed.
+        File.Delete(ReportPrintTool.PrintFile)
+        frm = Otvori(11)
+        Fokusiraj(frm, F.ID)
+        Klik(frm, "btnStampa")
+        Assert.Contains("NS-" & F.ID, File.ReadAllText(ReportPrintTool.PrintFile))
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub OverviewReportPrintsTheFilteredRowsWithTitlePeriodAndCondition()
+        Postavi("PrikazStampe", "0")
+        File.Delete(ReportPrintTool.PrintFile)
+        Dim frm = Otvori(2)
+        Dim lstPoruke = Odgovori(Sub() frm.SimpleButton1.PerformClick(), DialogResult.OK)
+        Assert.Contains(lstPoruke, Function(p) p.Contains("Odaberite uslov za pretragu."))
+        Assert.False(File.Exists(ReportPrintTool.PrintFile))
+
+        frm.leUslov.EditValue = 2
+        frm.deOd.DateTime = New Date(intGodina, 1, 1)
+        frm.deDo.DateTime = Today
+        ' The user types into the grid's auto-filter row above the goods column.
+        frm.grdPodaci.Controls.Find("filter_RobaNaziv", True)(0).Text = "Psen"
+        Assert.Equal({B.ID}.ToList, Redovi(frm))
+        frm.SimpleButton1.PerformClick()
+        Dim strIspis = File.ReadAllText(ReportPrintTool.PrintFile)
+        Assert.Contains("Pregled merenja po komitentu", strIspis)
+        Assert.Contains("Komitent:", strIspis)
+        Assert.Contains("Zito", strIspis)
+        Assert.Contains("01.01." & intGodina, strIspis)
+        Assert.Contains("NS-" & B.ID, strIspis)
+        Assert.DoesNotContain("NS-" & D.ID, strIspis)
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub XlsxWritesTheListedRows()
+        Dim strFajl = Path.Combine(Path.GetTempPath(), "pregled-" & Guid.NewGuid.ToString("N") & ".xlsx")
+        Dim frm = Otvori(10)
+        ' Mono's save dialog: the file name typed into its name box, then Save.
+        Dim blnUneto As Boolean
+        Odgovori(Sub() frm.btnXLSX.PerformClick(),
+                 Function(f)
+                     If Not blnUneto Then
+                         blnUneto = True
+                         f.Controls.OfType(Of ComboBox).First(Function(c) c.Text.EndsWith(".xlsx") AndAlso Not c.Text.StartsWith("Excel")).Text = strFajl
+                         f.BeginInvoke(Sub() f.Controls.OfType(Of Button).First(Function(b) b.Text = "Save").PerformClick())
+                     End If
+                     Return DialogResult.None
+                 End Function)
+        frm.Close()
+        Using doc = DocumentFormat.OpenXml.Packaging.SpreadsheetDocument.Open(strFajl, False)
+            Dim redovi = doc.WorkbookPart.WorksheetParts.First.Worksheet.Descendants(Of DocumentFormat.OpenXml.Spreadsheet.Row).ToList
+            Assert.Equal(1 + Ocekivani(Function(m) Not m.Storno AndAlso m.Datum.Year = intGodina).Count, redovi.Count)
+            Assert.Contains("NS-" & B.ID, redovi(2).InnerText)
+        End Using
+        File.Delete(strFajl)
+    End Sub
+
+    <Fact>
+    Public Sub ParameterCheckShowsTheSwitchedOnParameterColumnsWithTheirNames()
+        Postavi("Parametar1", "0") : Postavi("Parametar2", "1") : Postavi("NazivParametar2", "Vlaga")
+        Postavi("Parametar3", "0") : Postavi("Parametar4", "0")
+        Dim frm = Otvori(1)
+        frm.CheckEdit1.Checked = True
+        Assert.False(frm.GridView1.Columns("Parametar1").Visible)
+        Assert.True(frm.GridView1.Columns("Parametar2").Visible)
+        Assert.Equal("Vlaga", frm.GridView1.Columns("Parametar2").Caption)
+        frm.CheckEdit1.Checked = False
+        Assert.False(frm.GridView1.Columns("Parametar2").Visible)
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ObrisiDeletesTheFocusedOrWithShiftEveryListedWeighing()
+        Dim frm = Otvori(2)
+        Assert.True(frm.btnObrisi.Visible)
+        frm.leUslov.EditValue = 2
+        Fokusiraj(frm, D.ID)
+        Dim lstPoruke = Odgovori(Sub() frm.btnObrisi.PerformClick(), DialogResult.No)
+        Assert.Contains(lstPoruke, Function(p) p.Contains("Jeste li sigurni da želite da obrišete zapis?"))
+        Assert.Equal(1, Upit("SELECT * FROM tblMerenje WHERE ID = " & D.ID).Rows.Count)
+        lstPoruke = Odgovori(Sub() frm.btnObrisi.PerformClick(), DialogResult.Yes)
+        Assert.Contains(lstPoruke, Function(p) p.Contains("Uspešno"))
+        Assert.Equal({B.ID}.ToList, Redovi(frm))
+        Assert.Equal(0, Upit("SELECT * FROM tblDetaljiMerenja WHERE IDFk = " & D.ID).Rows.Count)
+
+        frm.leUslov.EditValue = 1
+        Shift(True)
+        Try
+            lstPoruke = Odgovori(Sub() frm.btnObrisi.PerformClick(), DialogResult.Yes)
+        Finally
+            Shift(False)
+        End Try
+        Assert.Contains(lstPoruke, Function(p) p.Contains("Jeste li sigurni da želite da obrišete sve zapise?"))
+        Assert.Empty(Redovi(frm))
+        ' Only the listed weighings go: client 2's B and the cancelled C stay.
+        Assert.Equal({B.ID, C.ID}.ToList, Upit("SELECT ID FROM tblMerenje ORDER BY ID").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))).ToList)
+        frm.Close()
+
+        ' Only operator 1 gets the button.
+        Prijavi("vagar")
+        frm = Otvori(1)
+        Assert.False(frm.btnObrisi.Visible)
         frm.Close()
     End Sub
 End Class

@@ -38,7 +38,8 @@ Namespace DevExpress.XtraEditors
             AddHandler DataBindings.CollectionChanged, Sub() PratiListu()
         End Sub
         ' Mono's CurrencyManager passes no ItemChanged on once its list started empty, so a value that code sets in the
-        ' bound row would not show: the editor re-reads it.
+        ' bound row would not show: the editor re-reads it. Mono's pull on validation writes even an unchanged value and
+        ' marks the row Modified; PushEditValue already writes each change, so that pull is switched off.
         Private _lista As IBindingList
         Protected Overrides Sub OnBindingContextChanged(e As EventArgs)
             MyBase.OnBindingContextChanged(e)
@@ -46,6 +47,7 @@ Namespace DevExpress.XtraEditors
         End Sub
         Private Sub PratiListu()
             Dim b = DataBindings("EditValue")
+            If b IsNot Nothing Then b.DataSourceUpdateMode = DataSourceUpdateMode.Never
             Dim l = TryCast(TryCast(b?.BindingManagerBase, CurrencyManager)?.List, IBindingList)
             If l Is Nothing OrElse l Is _lista Then Return
             If _lista IsNot Nothing Then RemoveHandler _lista.ListChanged, AddressOf ListaPromenjena
