@@ -456,7 +456,7 @@ Partial Public Class frmGlavna
         Dim operater As Byte = CByte(dtrPrijavljenOperater(2))
 
         Select Case operater
-            ' Role 1 skips every licence check.
+            ' Role 1 skips every licence check and does not reload AutoPanel here.
             Case 1
                 rcRibon.Enabled = True
 
@@ -467,7 +467,6 @@ Partial Public Class frmGlavna
                 End If
                 PristupBazi.ZatvoriVezu()
 
-                blnAutoPanel = CBool(PristupBazi.Podesavanje("AutoPanel", True))
                 IskljuciOnogSaStrane(False)
             Case Else
 

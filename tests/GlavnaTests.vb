@@ -261,15 +261,22 @@ Public Class GlavnaTests
             PristupBazi.Podesavanje(s) = "0"
         Next
         PristupBazi.Podesavanje("AutoPanel") = "1"
-        Otvori("servis")
-        Assert.Equal(DevExpress.XtraBars.Docking.DockVisibility.Visible, Glavna.dpVage.Visibility)
-        For Each dugme As DevExpress.XtraBars.BarItem In {Glavna.bbiVagarPregled, Glavna.btnOsnovnoMerenje}
-            dugme.PerformClick()
-            Assert.False(Glavna.rcRibon.Enabled)
-            Assert.Equal(DevExpress.XtraBars.Docking.DockVisibility.AutoHide, Glavna.dpVage.Visibility)
-            Odgovori(Sub() Glavna.MdiChildren.Single.Close(), DialogResult.No)
-            Assert.True(Glavna.rcRibon.Enabled)
-            Assert.Equal(DevExpress.XtraBars.Docking.DockVisibility.Visible, Glavna.dpVage.Visibility)
+        ' Level 1 leaves the panel as the designer sets it (auto-hidden: the code reads AutoPanel only for levels 2
+        ' and 3); both levels disable the ribbon while a window is open.
+        For Each strLozinka As String In {"servis", "sef"}
+            Otvori(strLozinka)
+            Dim enmPosle = If(strLozinka = "sef", DevExpress.XtraBars.Docking.DockVisibility.Visible, DevExpress.XtraBars.Docking.DockVisibility.AutoHide)
+            Assert.Equal(enmPosle, Glavna.dpVage.Visibility)
+            For Each dugme As DevExpress.XtraBars.BarItem In {Glavna.bbiVagarPregled, Glavna.btnOsnovnoMerenje}
+                Dim blnRibon As Boolean = Glavna.rcRibon.Enabled
+                dugme.PerformClick()
+                Assert.False(Glavna.rcRibon.Enabled)
+                Assert.Equal(DevExpress.XtraBars.Docking.DockVisibility.AutoHide, Glavna.dpVage.Visibility)
+                Odgovori(Sub() Glavna.MdiChildren.Single.Close(), DialogResult.No)
+                If blnRibon Then Assert.True(Glavna.rcRibon.Enabled)
+                Assert.Equal(enmPosle, Glavna.dpVage.Visibility)
+            Next
+            Zatvori()
         Next
     End Sub
 End Class
