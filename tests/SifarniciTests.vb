@@ -13,7 +13,7 @@ Public Class SifarniciTests
     Private Shared ReadOnly lstNazivi As String() = {"Jezik", "Lokacija", "Parametar1", "Parametar2", "Parametar3", "Parametar4", "NazivParametar1",
         "NazivParametar2", "NazivParametar3", "NazivParametar4", "PitanjeKodZatvaranja", "LokalnaBaza", "PutanjaDoBaze", "RadSaAmbalazom", "TezinaUTonama",
         "PraznoZaglavlje", "PonistavanjeBrojaMerenjaZaNovuGodinu", "AutoPanel", "PutanjaZaKopiju", "LogoLevo", "PrikazStampe", "OpcijaStampe",
-        "PodrazumevanaVaga", "BootCheck"}
+        "PodrazumevanaVaga"}
 
     Public Sub New()
         For Each s As String In lstNazivi
@@ -66,10 +66,11 @@ Public Class SifarniciTests
         Return Odgovori(Sub() frm.Close(), odgovor)
     End Function
 
-    ' Types into an editor and leaves it, as the user does (its Validated handler commits the row).
+    ' Types into an editor and leaves it, as the user does (validating it writes its binding, its Validated handler commits the row).
     Private Shared Sub Upisi(ByVal ctl As Control, ByVal vrednost As Object)
         Dim o As Object = ctl
         o.EditValue = vrednost
+        GetType(Control).GetMethod("OnValidating", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(ctl, {New ComponentModel.CancelEventArgs})
         GetType(Control).GetMethod("OnValidated", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(ctl, {EventArgs.Empty})
     End Sub
 
@@ -228,7 +229,18 @@ Public Class SifarniciTests
         Upisi(frm.chkAktivan, False)
         Zatvori(frm, DialogResult.Yes)
         Assert.Equal("False", Red("SELECT Aktivan FROM tblOperateri WHERE ID = 4"))
-        Upit("UPDATE tblOperateri SET Aktivan = 1 WHERE ID = 4")
+        ' An inactive operator's password does not log in; switched on again, it does (below).
+        Using frmL As New frmLogin
+            frmL.Show()
+            frmL.txtSifra.Text = "nova"
+            Assert.Contains(Odgovori(Sub() frmL.btnPrijava.PerformClick(), DialogResult.OK), Function(s) s.Contains("Pogrešna lozinka."))
+        End Using
+        frm = CType(Otvori(Glavna.bbiOperateri), frmOperateri)
+        frm.GridView1.FocusedRowHandle = 2
+        Upisi(frm.chkAktivan, True)
+        Klik(frm, "btnSnimi")
+        Zatvori(frm, DialogResult.No)
+        Assert.Equal("True", Red("SELECT Aktivan FROM tblOperateri WHERE ID = 4"))
         ' Service staff: the list shows level 1 only, and a new row takes level 1.
         frm = CType(Otvori(Glavna.bbiServiseri), frmOperateri)
         Assert.Equal(1, frm.GridView1.DataRowCount)
