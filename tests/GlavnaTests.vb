@@ -1,108 +1,47 @@
 Imports System.IO
 Imports System.Reflection
-Imports System.Text
-Imports System.Threading
 Imports Microsoft.VisualBasic.ApplicationServices
 
 ' The main window (frmGlavna, My/MyApplication.vb): access levels, scales and the licence on start, the improper-close
-' flag, archiving, backup copy, help, and the side panel and ribbon while a window is open. The main window is the
-' default instance (My.Forms), as the login and the child windows name it.
+' flag, archiving, backup copy, help, and the side panel and ribbon while a window is open.
 Public Class GlavnaTests
     Implements IDisposable
 
-    Private Const strKljuc As String = "HKEY_CURRENT_USER\FM2"
     Private ReadOnly strFolder As String = NovaBaza()
     Private ReadOnly strRadniFolder As String = Environment.CurrentDirectory
-    Private ReadOnly dicPodesavanja As New Dictionary(Of String, Object)
-    Private ReadOnly lstKomande As New List(Of String)
-    Private socat As Process
+    Private ReadOnly dicPodesavanja As Dictionary(Of String, Object)
+    Private oIndikator As Indikator
 
     Public Sub New()
-        For Each s As String In {"Lokacija", "AutoPanel", "PutanjaZaKopiju", "BootCheck", "RadSaAmbalazom", "Parametar1", "Parametar2", "Parametar3", "Parametar4"}
-            dicPodesavanja(s) = My.Computer.Registry.GetValue(strKljuc, s, Nothing)
-        Next
-        Global.Braroza.My.MyProject.Forms.frmGlavna = Nothing
+        dicPodesavanja = ZapamtiPodesavanja("Lokacija", "AutoPanel", "PutanjaZaKopiju", "BootCheck", "RadSaAmbalazom", "Parametar1", "Parametar2", "Parametar3", "Parametar4")
+        Glavna = Nothing
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Zatvori()
-        If socat IsNot Nothing Then socat.Kill() : socat.WaitForExit()
+        ZatvoriGlavnu()
+        oIndikator?.Dispose()
         PristupBazi.ZatvoriVezu()
         Environment.CurrentDirectory = strRadniFolder
-        Using k = My.Computer.Registry.CurrentUser.CreateSubKey("FM2")
-            For Each p In dicPodesavanja
-                If p.Value Is Nothing Then k.DeleteValue(p.Key, False) Else k.SetValue(p.Key, p.Value)
-            Next
-            k.Flush()
-        End Using
-    End Sub
-
-    Private Shared ReadOnly Property Glavna As frmGlavna
-        Get
-            Return Global.Braroza.My.MyProject.Forms.frmGlavna
-        End Get
-    End Property
-
-    ' Closed as the user closes it (its Closing handler switches the scale off), then released.
-    Private Shared Sub Zatvori()
-        If Glavna.Visible Then Glavna.Close()
-        Global.Braroza.My.MyProject.Forms.frmGlavna = Nothing
-    End Sub
-
-    ' Logs in as the login window does (it hands the operator to the main window), then shows the main window.
-    Private Shared Function Otvori(ByVal strLozinka As String) As List(Of String)
-        Using frm As New frmLogin
-            frm.Show()
-            frm.txtSifra.Text = strLozinka
-            frm.btnPrijava.PerformClick()
-        End Using
-        Return Odgovori(Sub() Glavna.Show(), DialogResult.OK)
-    End Function
-
-    Private Shared Sub Cekaj(ByVal uslov As Func(Of Boolean))
-        Dim sw As Stopwatch = Stopwatch.StartNew
-        While Not uslov() AndAlso sw.ElapsedMilliseconds < 5000
-            Application.DoEvents()
-            Thread.Sleep(20)
-        End While
+        VratiPodesavanja(dicPodesavanja)
     End Sub
 
     ' A model 1 scale at location 1 on a socat pseudo-terminal; the test plays the indicator and answers SN with a
     ' serial number (the seed stores none, so the licence check fails).
     Private Sub Vaga()
-        Dim a As String = Path.Combine(strFolder, "a"), b As String = Path.Combine(strFolder, "b")
-        socat = Process.Start(New ProcessStartInfo("socat", "pty,raw,echo=0,link=" & a & " pty,raw,echo=0,link=" & b) With {.UseShellExecute = False})
-        Cekaj(Function() File.Exists(a) AndAlso File.Exists(b))
-        Dim izlaz As New FileStream(b, FileMode.Open, FileAccess.Write, FileShare.ReadWrite, 8)
-        Dim citac As New StreamReader(New FileStream(b, FileMode.Open, FileAccess.Read, FileShare.ReadWrite, 8), Encoding.ASCII)
-        Call New Thread(Sub()
-                            Try
-                                Dim red As String = citac.ReadLine()
-                                While red IsNot Nothing
-                                    SyncLock lstKomande
-                                        lstKomande.Add(red.Trim)
-                                    End SyncLock
-                                    If red.Trim = "SN" Then izlaz.Write(Encoding.ASCII.GetBytes("SN20731544" & vbCrLf), 0, 12) : izlaz.Flush()
-                                    red = citac.ReadLine()
-                                End While
-                            Catch ex As Exception
-                            End Try
-                        End Sub) With {.IsBackground = True}.Start()
-        Upit("INSERT INTO tblVage (Sifra, Naziv, Model, Port, Brzina, Parnost, BrojBitova, BrojStopBitova, Uzorkovanje, MerniOpsegOd, MerniOpsegDo, Lokacija, Aktivna) VALUES (1, 'Vaga A', 1, '" & a & "', 9600, 0, 8, 1, 500, 0, 0, 1, 1)")
+        oIndikator = New Indikator(strFolder, Function(k) If(k = "SN", "SN20731544", Nothing))
+        Upit("INSERT INTO tblVage (Sifra, Naziv, Model, Port, Brzina, Parnost, BrojBitova, BrojStopBitova, Uzorkovanje, MerniOpsegOd, MerniOpsegDo, Lokacija, Aktivna) VALUES (1, 'Vaga A', 1, '" & oIndikator.Port & "', 9600, 0, 8, 1, 500, 0, 0, 1, 1)")
         PristupBazi.Podesavanje("Lokacija") = "1"
     End Sub
 
     Private Function BrojSN() As Integer
-        SyncLock lstKomande
-            Return lstKomande.Where(Function(k) k = "SN").Count
-        End SyncLock
+        Return oIndikator.Komande.Where(Function(k) k = "SN").Count
     End Function
 
     <Fact>
     Public Sub LevelsHidePagesAndNameTheOperatorWithAScale()
         Vaga()
         For Each slucaj In {Tuple.Create("servis", "Serviser (1)", True, True), Tuple.Create("sef", "Šef vage (2)", True, False), Tuple.Create("vagar", "Vagar (3)", False, False)}
-            Assert.Empty(Otvori(slucaj.Item1))
+            Assert.Empty(Prijavi(slucaj.Item1))
             Assert.Equal("Prijavljen operater: " & slucaj.Item2, Glavna.bbiImeIPrezimeRadnika.Caption)
             Assert.StartsWith("Verzija: ", Glavna.bsiVerzija.Caption)
             Assert.True(Glavna.rpVagar.Visible)
@@ -112,17 +51,15 @@ Public Class GlavnaTests
             Assert.Equal(slucaj.Item4, Glavna.rcRibon.Enabled)
             If Not slucaj.Item4 Then Cekaj(Function() BrojSN() > 0)
             Assert.Equal(If(slucaj.Item4, 0, 1), BrojSN())
-            Zatvori()
-            SyncLock lstKomande
-                lstKomande.Clear()
-            End SyncLock
+            ZatvoriGlavnu()
+            oIndikator.Obrisi()
         Next
     End Sub
 
     <Fact>
     Public Sub WithoutTheStoredSerialTheLicenceFailsAndIsAskedAgain()
         Vaga()
-        Otvori("vagar")
+        Prijavi("vagar")
         Cekaj(Function() Glavna.bbiSerijskiBroj.Caption = "Neodgovarajuća licenca.")
         Assert.Equal("Neodgovarajuća licenca.", Glavna.bbiSerijskiBroj.Caption)
         Assert.Equal(DevExpress.XtraBars.BarItemVisibility.Always, Glavna.bbiSerijskiBroj.Visibility)
@@ -139,14 +76,14 @@ Public Class GlavnaTests
 
     <Fact>
     Public Sub WithoutAScaleLevelsTwoAndThreeGetTheMessageAndNoRibbon()
-        Assert.Empty(Otvori("servis"))
+        Assert.Empty(Prijavi("servis"))
         Assert.True(Glavna.rcRibon.Enabled)
         Assert.False(Glavna.rpVagar.Visible)
         Assert.False(Glavna.rpSef.Visible)
         Assert.False(Glavna.chkKomunikacija.Enabled)
         For Each strLozinka As String In {"sef", "vagar"}
-            Zatvori()
-            Assert.Contains(Otvori(strLozinka), Function(s) s.Contains("Nema podešena ni jedna vaga. Merenje nije moguće."))
+            ZatvoriGlavnu()
+            Assert.Contains(Prijavi(strLozinka), Function(s) s.Contains("Nema podešena ni jedna vaga. Merenje nije moguće."))
             Assert.False(Glavna.rcRibon.Enabled)
         Next
     End Sub
@@ -204,7 +141,7 @@ Public Class GlavnaTests
              "INSERT INTO tblDetaljiMerenja (GodinaFK, IDFk, RBrMerenja, DatumIVreme, VrstaMerenja, TipMerenja, Izmereno, Vaga, Operater, Neto) VALUES " &
              "(" & g - 1 & ", 1, 1, '" & g - 1 & "-03-01 10:00:00', 1, 1, 12000, 1, 1, 12000), (" & g & ", 1, 1, '" & g & "-03-01 10:00:00', 1, 1, 8000, 1, 1, 8000);" &
              "INSERT INTO tblLog (Tip, Poruka) VALUES ('x', 'y');")
-        Otvori("servis")
+        Prijavi("servis")
         ' Answered No: nothing moves.
         Assert.Contains(Odgovori(Sub() Glavna.bbiArhiviranje.PerformClick(), DialogResult.No), Function(s) s.Contains("Podaci o merenjima će biti arhivirani."))
         Assert.Equal(2, CInt(Upit("SELECT Count(*) FROM tblMerenje").Rows(0)(0)))
@@ -232,7 +169,7 @@ Public Class GlavnaTests
     Public Sub BackupCopiesTheDatabaseUnderTodaysDate()
         Environment.CurrentDirectory = strFolder
         PristupBazi.Podesavanje("PutanjaZaKopiju") = ""
-        Otvori("servis")
+        Prijavi("servis")
         Assert.Contains(Odgovori(Sub() Glavna.bbiRezervnaKopija.PerformClick(), DialogResult.OK), Function(s) s.Contains("Putanja za kopiju nije definisana."))
         ' A folder that cannot be made (its parent is a file).
         PristupBazi.Podesavanje("PutanjaZaKopiju") = Path.Combine(strFolder, "Merenja.accdb", "kopija")
@@ -246,7 +183,7 @@ Public Class GlavnaTests
     <Fact>
     Public Sub HelpOpensHelpPdfFromTheWorkingFolderOrSaysWhy()
         Environment.CurrentDirectory = strFolder
-        Otvori("servis")
+        Prijavi("servis")
         Assert.Contains(Odgovori(Sub() Glavna.bbiHelp.PerformClick(), DialogResult.OK), Function(s) s.Contains("Uputstvo nije pronađeno."))
         File.WriteAllText(Path.Combine(strFolder, "Help.pdf"), "%PDF-1.4")
         ' Mono hands the file to a desktop opener; without one (as here) the code says it cannot be opened.
@@ -264,7 +201,7 @@ Public Class GlavnaTests
         ' Level 1 leaves the panel as the designer sets it (auto-hidden: the code reads AutoPanel only for levels 2
         ' and 3); both levels disable the ribbon while a window is open.
         For Each strLozinka As String In {"servis", "sef"}
-            Otvori(strLozinka)
+            Prijavi(strLozinka)
             Dim enmPosle = If(strLozinka = "sef", DevExpress.XtraBars.Docking.DockVisibility.Visible, DevExpress.XtraBars.Docking.DockVisibility.AutoHide)
             Assert.Equal(enmPosle, Glavna.dpVage.Visibility)
             For Each dugme As DevExpress.XtraBars.BarItem In {Glavna.bbiVagarPregled, Glavna.btnOsnovnoMerenje}
@@ -276,7 +213,7 @@ Public Class GlavnaTests
                 If blnRibon Then Assert.True(Glavna.rcRibon.Enabled)
                 Assert.Equal(enmPosle, Glavna.dpVage.Visibility)
             Next
-            Zatvori()
+            ZatvoriGlavnu()
         Next
     End Sub
 End Class

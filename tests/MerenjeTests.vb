@@ -1,37 +1,27 @@
 Imports System.IO
-Imports System.Text
-Imports System.Threading
 
 ' The weighing jobs (frmMerenje opened by the main window's weighing buttons): basic, first, second, with tare and by
 ' hand, saved with the live weight of the scale; new master data from inside, print, closing with unsaved changes,
-' and the scale buttons. The main window is the default instance (My.Forms), logged in at level 1 with the scale on.
+' and the scale buttons. The main window is logged in at level 1 with the scale on.
 Public Class MerenjeTests
     Implements IDisposable
 
-    Private Const strKljuc As String = "HKEY_CURRENT_USER\FM2"
     Private ReadOnly strFolder As String = NovaBaza()
     Private ReadOnly strRadniFolder As String = Environment.CurrentDirectory
-    Private ReadOnly dicPodesavanja As New Dictionary(Of String, Object)
-    Private ReadOnly lstKomande As New List(Of String)
-    Private socat As Process
+    Private ReadOnly dicPodesavanja As Dictionary(Of String, Object)
+    Private oIndikator As Indikator
     Private intTezina As Integer = 12340
     Private strStanje As String = "ST"
 
     Public Sub New()
-        For Each s As String In {"Lokacija", "AutoPanel", "OpcijaStampe", "PrikazStampe", "RadSaAmbalazom", "Parametar1", "NazivParametar1"}
-            dicPodesavanja(s) = My.Computer.Registry.GetValue(strKljuc, s, Nothing)
-        Next
+        dicPodesavanja = ZapamtiPodesavanja("Lokacija", "AutoPanel", "OpcijaStampe", "PrikazStampe", "RadSaAmbalazom", "Parametar1", "NazivParametar1")
         Environment.CurrentDirectory = strFolder
-        Global.Braroza.My.MyProject.Forms.frmGlavna = Nothing
+        Glavna = Nothing
         Vaga()
         Upit("INSERT INTO tblKomitenti (ID, Naziv, Aktivan) VALUES (1, 'Agro', 1);" &
              "INSERT INTO tblPrevoznici (ID, Naziv, Aktivan) VALUES (1, 'Trans', 1);" &
              "INSERT INTO tblRobe (ID, Naziv, Aktivna) VALUES (1, 'Kukuruz', 1);")
-        Using frm As New frmLogin
-            frm.Show()
-            frm.txtSifra.Text = "servis"
-            frm.btnPrijava.PerformClick()
-        End Using
+        Prijavi("servis", False)
         Glavna.Show()
         Glavna.chkKomunikacija.Checked = True
         Cekaj(Function() Glavna.TezinaVaga1 = intTezina)
@@ -41,57 +31,18 @@ Public Class MerenjeTests
         For Each frm In Glavna.MdiChildren
             Odgovori(Sub() frm.Close(), DialogResult.No)
         Next
-        Glavna.Close()
-        Global.Braroza.My.MyProject.Forms.frmGlavna = Nothing
-        socat.Kill() : socat.WaitForExit()
+        ZatvoriGlavnu()
+        oIndikator.Dispose()
         PristupBazi.ZatvoriVezu()
         Environment.CurrentDirectory = strRadniFolder
-        Using k = My.Computer.Registry.CurrentUser.CreateSubKey("FM2")
-            For Each p In dicPodesavanja
-                If p.Value Is Nothing Then k.DeleteValue(p.Key, False) Else k.SetValue(p.Key, p.Value)
-            Next
-        End Using
-    End Sub
-
-    Private Shared ReadOnly Property Glavna As frmGlavna
-        Get
-            Return Global.Braroza.My.MyProject.Forms.frmGlavna
-        End Get
-    End Property
-
-    Private Shared Sub Cekaj(ByVal uslov As Func(Of Boolean))
-        Dim sw As Stopwatch = Stopwatch.StartNew
-        While Not uslov() AndAlso sw.ElapsedMilliseconds < 5000
-            Application.DoEvents()
-            Thread.Sleep(20)
-        End While
+        VratiPodesavanja(dicPodesavanja)
     End Sub
 
     ' A model 1 scale at location 1 on a socat pseudo-terminal, with the row the scale settings window writes; the test
     ' plays the indicator: READ gets the current weight in the model's format, every command is noted.
     Private Sub Vaga()
-        Dim a As String = Path.Combine(strFolder, "a"), b As String = Path.Combine(strFolder, "b")
-        socat = Process.Start(New ProcessStartInfo("socat", "pty,raw,echo=0,link=" & a & " pty,raw,echo=0,link=" & b) With {.UseShellExecute = False})
-        Cekaj(Function() File.Exists(a) AndAlso File.Exists(b))
-        Dim izlaz As New FileStream(b, FileMode.Open, FileAccess.Write, FileShare.ReadWrite, 8)
-        Dim citac As New StreamReader(New FileStream(b, FileMode.Open, FileAccess.Read, FileShare.ReadWrite, 8), Encoding.ASCII)
-        Call New Thread(Sub()
-                            Try
-                                Dim red As String = citac.ReadLine()
-                                While red IsNot Nothing
-                                    If red.Trim <> "" Then
-                                        SyncLock lstKomande
-                                            lstKomande.Add(red.Trim)
-                                        End SyncLock
-                                        Dim strOdgovor As String = If(red.Trim = "READ", String.Format("{0},GS,{1,8} kg", strStanje, intTezina), "OK")
-                                        izlaz.Write(Encoding.ASCII.GetBytes(strOdgovor & vbCrLf), 0, strOdgovor.Length + 2) : izlaz.Flush()
-                                    End If
-                                    red = citac.ReadLine()
-                                End While
-                            Catch ex As Exception
-                            End Try
-                        End Sub) With {.IsBackground = True}.Start()
-        Upit("INSERT INTO tblVage (Sifra, Naziv, Model, Port, Brzina, Parnost, BrojBitova, BrojStopBitova, Uzorkovanje, MerniOpsegOd, MerniOpsegDo, Lokacija, UpotrebaDispleja, Aktivna, Pretovar) VALUES (1, 'Vaga A', 1, '" & a & "', 9600, 0, 8, 1, 200, 0, 0, 1, 0, 1, 0)")
+        oIndikator = New Indikator(strFolder, Function(k) If(k = "READ", String.Format("{0},GS,{1,8} kg", strStanje, intTezina), "OK"))
+        Upit("INSERT INTO tblVage (Sifra, Naziv, Model, Port, Brzina, Parnost, BrojBitova, BrojStopBitova, Uzorkovanje, MerniOpsegOd, MerniOpsegDo, Lokacija, UpotrebaDispleja, Aktivna, Pretovar) VALUES (1, 'Vaga A', 1, '" & oIndikator.Port & "', 9600, 0, 8, 1, 200, 0, 0, 1, 0, 1, 0)")
         PristupBazi.Podesavanje("Lokacija") = "1"
     End Sub
 
@@ -302,11 +253,7 @@ Public Class MerenjeTests
     Public Sub TareZeroAndResetReachTheScale()
         Dim frm As frmMerenje = Otvori(Glavna.btnOsnovnoMerenje)
         Assert.Equal("Vaga A", frm.lcgKontroleVage.Text)
-        Dim fncKomande = Function()
-                             SyncLock lstKomande
-                                 Return String.Join(",", lstKomande.Where(Function(s) s <> "READ"))
-                             End SyncLock
-                         End Function
+        Dim fncKomande = Function() String.Join(",", oIndikator.Komande.Where(Function(s) s <> "READ"))
         For Each k In {Tuple.Create(frm.btnTara, "TARE"), Tuple.Create(frm.btnNula, "TARE,ZERO"), Tuple.Create(frm.btnReset, "TARE,ZERO,CLEAR")}
             k.Item1.PerformClick()
             Cekaj(Function() fncKomande() = k.Item2)

@@ -1,8 +1,10 @@
 Imports System.IO
+Imports System.Text
 Imports Mono.Data.Sqlite
 
 ' Shared set-up of the tests: a fresh database made from src/Merenja.sql for each test class,
-' and answers to the program's modal windows (Poruka, dialogs) while a test's action runs.
+' answers to the program's modal windows (Poruka, dialogs) while a test's action runs, the main window and the login,
+' the settings a test changes, and a scale indicator played on a socat pseudo-terminal.
 ' The tests share one database connection and the registry, so they run one at a time.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -64,4 +66,105 @@ Public Module Okruzenje
     Public Function Odgovori(ByVal akcija As Action, ByVal rezultat As DialogResult) As List(Of String)
         Return Odgovori(akcija, Function(frm) rezultat)
     End Function
+
+    ' The main window is the default instance (My.Forms), as the login and the child windows name it.
+    Public Property Glavna As frmGlavna
+        Get
+            Return Global.Braroza.My.MyProject.Forms.frmGlavna
+        End Get
+        Set(ByVal value As frmGlavna)
+            Global.Braroza.My.MyProject.Forms.frmGlavna = value
+        End Set
+    End Property
+
+    ' Logs in as the login window does (it hands the operator to the main window); then, unless told not to, shows the
+    ' main window and returns the messages answered meanwhile.
+    Public Function Prijavi(ByVal strLozinka As String, Optional ByVal blnPrikazi As Boolean = True) As List(Of String)
+        Using frm As New frmLogin
+            frm.Show()
+            frm.txtSifra.Text = strLozinka
+            frm.btnPrijava.PerformClick()
+        End Using
+        Return If(blnPrikazi, Odgovori(Sub() Glavna.Show(), DialogResult.OK), Nothing)
+    End Function
+
+    ' Closed as the user closes it (its Closing handler switches the scale off), then released.
+    Public Sub ZatvoriGlavnu()
+        If Glavna.Visible Then Glavna.Close()
+        Glavna = Nothing
+    End Sub
+
+    Public Sub Cekaj(ByVal uslov As Func(Of Boolean))
+        Dim sw As Stopwatch = Stopwatch.StartNew
+        While Not uslov() AndAlso sw.ElapsedMilliseconds < 5000
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+    End Sub
+
+    ' The named settings (HKCU\FM2) as they are now, Nothing where missing; VratiPodesavanja puts them back.
+    Public Function ZapamtiPodesavanja(ByVal ParamArray lstNazivi As String()) As Dictionary(Of String, Object)
+        Return lstNazivi.ToDictionary(Function(s) s, Function(s) My.Computer.Registry.GetValue("HKEY_CURRENT_USER\FM2", s, Nothing))
+    End Function
+
+    Public Sub VratiPodesavanja(ByVal dicPodesavanja As Dictionary(Of String, Object))
+        Using k = My.Computer.Registry.CurrentUser.CreateSubKey("FM2")
+            For Each p In dicPodesavanja
+                If p.Value Is Nothing Then k.DeleteValue(p.Key, False) Else k.SetValue(p.Key, p.Value)
+            Next
+            k.Flush()
+        End Using
+    End Sub
 End Module
+
+' A scale indicator on a socat pseudo-terminal pair in the given folder: the program's side is Port; each non-empty
+' command line is noted and answered with what odgovor returns for it (Nothing: no answer).
+Public Class Indikator
+    Implements IDisposable
+
+    Public ReadOnly Port As String
+    Private ReadOnly lstKomande As New List(Of String)
+    Private ReadOnly socat As Process
+
+    Public Sub New(ByVal strFolder As String, ByVal odgovor As Func(Of String, String))
+        Port = Path.Combine(strFolder, "a")
+        Dim b As String = Path.Combine(strFolder, "b")
+        socat = Process.Start(New ProcessStartInfo("socat", "pty,raw,echo=0,link=" & Port & " pty,raw,echo=0,link=" & b) With {.UseShellExecute = False})
+        Cekaj(Function() File.Exists(Port) AndAlso File.Exists(b))
+        Dim izlaz As New FileStream(b, FileMode.Open, FileAccess.Write, FileShare.ReadWrite, 8)
+        Dim citac As New StreamReader(New FileStream(b, FileMode.Open, FileAccess.Read, FileShare.ReadWrite, 8), Encoding.ASCII)
+        Call New Threading.Thread(Sub()
+                                      Try
+                                          Dim red As String = citac.ReadLine()
+                                          While red IsNot Nothing
+                                              If red.Trim <> "" Then
+                                                  SyncLock lstKomande
+                                                      lstKomande.Add(red.Trim)
+                                                  End SyncLock
+                                                  Dim strOdgovor As String = odgovor(red.Trim)
+                                                  If strOdgovor IsNot Nothing Then izlaz.Write(Encoding.ASCII.GetBytes(strOdgovor & vbCrLf), 0, strOdgovor.Length + 2) : izlaz.Flush()
+                                              End If
+                                              red = citac.ReadLine()
+                                          End While
+                                      Catch ex As Exception
+                                      End Try
+                                  End Sub) With {.IsBackground = True}.Start()
+    End Sub
+
+    ' The commands received so far; Obrisi forgets them.
+    Public Function Komande() As String()
+        SyncLock lstKomande
+            Return lstKomande.ToArray
+        End SyncLock
+    End Function
+
+    Public Sub Obrisi()
+        SyncLock lstKomande
+            lstKomande.Clear()
+        End SyncLock
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        socat.Kill() : socat.WaitForExit()
+    End Sub
+End Class

@@ -14,6 +14,8 @@ Public Class PregledTests
     Private ReadOnly lstMerenja As New List(Of Merenje)
     Private ReadOnly intGodina As Integer = Today.Year
     Private A, B, C, D, E, F As Merenje
+    ' Settings a test changes go back to their earlier values afterwards (they live in the registry).
+    Private ReadOnly dicPodesavanja As Dictionary(Of String, Object) = ZapamtiPodesavanja("PrikazStampe", "OpcijaStampe", "Parametar1", "Parametar2", "Parametar3", "Parametar4", "NazivParametar2")
 
     Public Sub New()
         NovaBaza()
@@ -21,7 +23,7 @@ Public Class PregledTests
              "INSERT INTO tblRobe (ID, Naziv, Aktivna) VALUES (1, 'Kukuruz', 1), (2, 'Psenica', 1);" &
              "INSERT INTO tblPrevoznici (ID, Naziv, Aktivan) VALUES (1, 'Trans', 1), (2, 'Kamion', 1);" &
              "INSERT INTO tblVage (Sifra, Naziv, Model, Aktivna) VALUES (1, 'Vaga A', 1, 1);")
-        Prijavi("servis")
+        Prijavi("servis", False)
         PristupBazi.OtvoriVezu()
         E = Sacuvaj(New Date(intGodina - 1, 6, 1, 9, 0, 0), 1, 1, 2, 1, 1, 1100)
         F = Sacuvaj(New Date(intGodina - 1, 6, 2, 9, 0, 0), 2, 2, 1, 1, 3, 1300)
@@ -41,22 +43,11 @@ Public Class PregledTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Using k = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("FM2")
-            For Each p In dicPodesavanja
-                If p.Value Is Nothing Then k.DeleteValue(p.Key, False) Else k.SetValue(p.Key, p.Value)
-            Next
-        End Using
+        VratiPodesavanja(dicPodesavanja)
         For Each frm In Application.OpenForms.Cast(Of Form).Where(Function(f) TypeOf f Is frmMerenjePregled).ToList
             frm.Close()
         Next
         PristupBazi.ZatvoriVezu()
-    End Sub
-
-    ' Settings a test changes go back to their earlier values afterwards (they live in the registry).
-    Private ReadOnly dicPodesavanja As New Dictionary(Of String, Object)
-    Private Sub Postavi(ByVal strNaziv As String, ByVal strVrednost As String)
-        If Not dicPodesavanja.ContainsKey(strNaziv) Then dicPodesavanja(strNaziv) = Microsoft.Win32.Registry.GetValue("HKEY_CURRENT_USER\FM2", strNaziv, Nothing)
-        PristupBazi.Podesavanje(strNaziv) = strVrednost
     End Sub
 
     ' Holding Shift down: Mono's X11 driver reads Control.ModifierKeys from its key state table, which a key press fills.
@@ -66,14 +57,6 @@ Public Class PregledTests
         Dim fk = drv.GetType.GetField("Keyboard", f)
         Dim kb = fk.GetValue(If(fk.IsStatic, Nothing, drv))
         CType(kb.GetType.GetField("key_state_table", f).GetValue(kb), Byte())(Keys.ShiftKey) = If(blnDole, CByte(&H80), CByte(0))
-    End Sub
-
-    Private Shared Sub Prijavi(ByVal strLozinka As String)
-        Using frm As New frmLogin
-            frm.Show()
-            frm.txtSifra.Text = strLozinka
-            frm.btnPrijava.PerformClick()
-        End Using
     End Sub
 
     ' A one-step weighing saved as the weighing window saves it.
@@ -232,7 +215,7 @@ Public Class PregledTests
 
     <Fact>
     Public Sub StampaReprintsTheFocusedWeighing()
-        Postavi("PrikazStampe", "0") : Postavi("OpcijaStampe", "0")
+        PristupBazi.Podesavanje("PrikazStampe") = "0" : PristupBazi.Podesavanje("OpcijaStampe") = "0"
         File.Delete(ReportPrintTool.PrintFile)
         Dim frm = Otvori(1)
         Fokusiraj(frm, D.ID)
@@ -254,7 +237,7 @@ Public Class PregledTests
 
     <Fact>
     Public Sub OverviewReportPrintsTheFilteredRowsWithTitlePeriodAndCondition()
-        Postavi("PrikazStampe", "0")
+        PristupBazi.Podesavanje("PrikazStampe") = "0"
         File.Delete(ReportPrintTool.PrintFile)
         Dim frm = Otvori(2)
         Dim lstPoruke = Odgovori(Sub() frm.SimpleButton1.PerformClick(), DialogResult.OK)
@@ -304,8 +287,8 @@ Public Class PregledTests
 
     <Fact>
     Public Sub ParameterCheckShowsTheSwitchedOnParameterColumnsWithTheirNames()
-        Postavi("Parametar1", "0") : Postavi("Parametar2", "1") : Postavi("NazivParametar2", "Vlaga")
-        Postavi("Parametar3", "0") : Postavi("Parametar4", "0")
+        PristupBazi.Podesavanje("Parametar1") = "0" : PristupBazi.Podesavanje("Parametar2") = "1" : PristupBazi.Podesavanje("NazivParametar2") = "Vlaga"
+        PristupBazi.Podesavanje("Parametar3") = "0" : PristupBazi.Podesavanje("Parametar4") = "0"
         Dim frm = Otvori(1)
         frm.CheckEdit1.Checked = True
         Assert.False(frm.GridView1.Columns("Parametar1").Visible)
@@ -344,7 +327,7 @@ Public Class PregledTests
         frm.Close()
 
         ' Only operator 1 gets the button.
-        Prijavi("vagar")
+        Prijavi("vagar", False)
         frm = Otvori(1)
         Assert.False(frm.btnObrisi.Visible)
         frm.Close()

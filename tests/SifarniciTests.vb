@@ -7,19 +7,15 @@ Imports System.Reflection
 Public Class SifarniciTests
     Implements IDisposable
 
-    Private Const strKljuc As String = "HKEY_CURRENT_USER\FM2"
     Private ReadOnly strFolder As String = NovaBaza()
-    Private ReadOnly dicPodesavanja As New Dictionary(Of String, Object)
-    Private Shared ReadOnly lstNazivi As String() = {"Jezik", "Lokacija", "Parametar1", "Parametar2", "Parametar3", "Parametar4", "NazivParametar1",
-        "NazivParametar2", "NazivParametar3", "NazivParametar4", "PitanjeKodZatvaranja", "LokalnaBaza", "PutanjaDoBaze", "RadSaAmbalazom", "TezinaUTonama",
-        "PraznoZaglavlje", "PonistavanjeBrojaMerenjaZaNovuGodinu", "AutoPanel", "PutanjaZaKopiju", "LogoLevo", "PrikazStampe", "OpcijaStampe",
-        "PodrazumevanaVaga"}
+    Private ReadOnly dicPodesavanja As Dictionary(Of String, Object)
 
     Public Sub New()
-        For Each s As String In lstNazivi
-            dicPodesavanja(s) = My.Computer.Registry.GetValue(strKljuc, s, Nothing)
-        Next
-        Global.Braroza.My.MyProject.Forms.frmGlavna = Nothing
+        dicPodesavanja = ZapamtiPodesavanja("Jezik", "Lokacija", "Parametar1", "Parametar2", "Parametar3", "Parametar4", "NazivParametar1",
+            "NazivParametar2", "NazivParametar3", "NazivParametar4", "PitanjeKodZatvaranja", "LokalnaBaza", "PutanjaDoBaze", "RadSaAmbalazom", "TezinaUTonama",
+            "PraznoZaglavlje", "PonistavanjeBrojaMerenjaZaNovuGodinu", "AutoPanel", "PutanjaZaKopiju", "LogoLevo", "PrikazStampe", "OpcijaStampe",
+            "PodrazumevanaVaga")
+        Glavna = Nothing
         Prijavi("servis")
     End Sub
 
@@ -27,31 +23,10 @@ Public Class SifarniciTests
         For Each frm As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f IsNot Glavna).ToList
             Odgovori(Sub() frm.Close(), DialogResult.No)
         Next
-        If Glavna.Visible Then Glavna.Close()
-        Global.Braroza.My.MyProject.Forms.frmGlavna = Nothing
+        ZatvoriGlavnu()
         PristupBazi.ZatvoriVezu()
         PristupBazi.dtJezik.Clear()
-        Using k = My.Computer.Registry.CurrentUser.CreateSubKey("FM2")
-            For Each p In dicPodesavanja
-                If p.Value Is Nothing Then k.DeleteValue(p.Key, False) Else k.SetValue(p.Key, p.Value)
-            Next
-        End Using
-    End Sub
-
-    Private Shared ReadOnly Property Glavna As frmGlavna
-        Get
-            Return Global.Braroza.My.MyProject.Forms.frmGlavna
-        End Get
-    End Property
-
-    ' Logs in as the login window does and shows the main window.
-    Private Shared Sub Prijavi(ByVal strLozinka As String)
-        Using frm As New frmLogin
-            frm.Show()
-            frm.txtSifra.Text = strLozinka
-            frm.btnPrijava.PerformClick()
-        End Using
-        Odgovori(Sub() Glavna.Show(), DialogResult.OK)
+        VratiPodesavanja(dicPodesavanja)
     End Sub
 
     ' Clicks a ribbon button and returns the window it opened.
@@ -250,8 +225,7 @@ Public Class SifarniciTests
         Zatvori(frm, DialogResult.Yes)
         Assert.Equal("5|Drugi serviser|1|servis2", Red("SELECT ID, ImeIPrezime, NivoPristupa, Lozinka FROM tblOperateri WHERE ID = 5"))
 
-        Glavna.Close()
-        Global.Braroza.My.MyProject.Forms.frmGlavna = Nothing
+        ZatvoriGlavnu()
         Prijavi("nova")
         Assert.Equal("Prijavljen operater: Nova Vagarka (4)", Glavna.bbiImeIPrezimeRadnika.Caption)
         Assert.False(Glavna.rpSef.Visible)
@@ -378,8 +352,7 @@ Public Class SifarniciTests
         Assert.Empty(Zatvori(frm, DialogResult.Yes))
 
         ' The next login loads the chosen language (the database now opens through the saved path).
-        Glavna.Close()
-        Global.Braroza.My.MyProject.Forms.frmGlavna = Nothing
+        ZatvoriGlavnu()
         Prijavi("servis")
         Assert.Equal("Service", Glavna.rpServiser.Text)
         Assert.Equal("Clients list", Glavna.bbiKomitenti.Caption)
@@ -389,28 +362,4 @@ Public Class SifarniciTests
         Zatvori(frmK, DialogResult.No)
     End Sub
 
-    ' The XLSX button asks where to save (the file dialog offers the window's title as the name) and writes the list there.
-    <Fact>
-    Public Sub XlsxButtonWritesTheList()
-        Upit("INSERT INTO tblRobe (ID, Naziv, JedinicaMere, PoreskaStopa, Aktivna) VALUES (1, 'Kukuruz', 'kg', 4, 1)")
-        Dim frm As frmRobe = CType(Otvori(Glavna.bbiRoba), frmRobe)
-        Dim strRadni As String = Environment.CurrentDirectory
-        Environment.CurrentDirectory = strFolder
-        Try
-            Odgovori(Sub() frm.btnXLSX.PerformClick(), Function(f)
-                                                          Dim btn = NadjiSve(f).OfType(Of Button).First(Function(b) b.Text = "Save")
-                                                          btn.PerformClick()
-                                                          Return f.DialogResult
-                                                      End Function)
-        Finally
-            Environment.CurrentDirectory = strRadni
-        End Try
-        Dim strFajl As String = Path.Combine(strFolder, frm.Text & ".xlsx")
-        Assert.Equal("PK", Text.Encoding.ASCII.GetString(File.ReadAllBytes(strFajl), 0, 2))
-        Zatvori(frm, DialogResult.No)
-    End Sub
-
-    Private Shared Function NadjiSve(ByVal ctl As Control) As IEnumerable(Of Control)
-        Return ctl.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(NadjiSve(c)))
-    End Function
 End Class

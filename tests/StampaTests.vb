@@ -15,8 +15,7 @@ Public Class StampaTests
              "INSERT INTO tblMerenje (Godina, ID, Komitent, Prevoznik, Roba, Zakljuceno, UpisanoRucno) VALUES (" & g & ", 7, 1, 1, 1, 1, 1);" &
              "INSERT INTO tblDetaljiMerenja (GodinaFK, IDFk, RBrMerenja, DatumIVreme, VrstaMerenja, TipMerenja, RegistarskaOznaka, Izmereno, Ambalaza, Vaga, Operater, Neto) VALUES " &
              "(" & g & ", 7, 1, '" & g & "-03-02 08:00:00', 2, 1, 'NS-111-AA', 15000, 0, 1, 1, 0), (" & g & ", 7, 2, '" & g & "-03-02 09:00:00', 3, 2, 'NS-111-AA', 40000, 200, 1, 1, 0)")
-        Dim lstNazivi As String() = {"PrikazStampe", "OpcijaStampe", "TezinaUTonama"}
-        Dim objStaro As Object() = lstNazivi.Select(Function(s) My.Computer.Registry.GetValue("HKEY_CURRENT_USER\FM2", s, Nothing)).ToArray
+        Dim dicPodesavanja = ZapamtiPodesavanja("PrikazStampe", "OpcijaStampe", "TezinaUTonama")
         Dim strRadniFolder As String = Environment.CurrentDirectory
         Environment.CurrentDirectory = strFolder
         Try
@@ -37,11 +36,7 @@ Public Class StampaTests
             Next
         Finally
             Environment.CurrentDirectory = strRadniFolder
-            Using k = My.Computer.Registry.CurrentUser.CreateSubKey("FM2")
-                For i As Integer = 0 To lstNazivi.Length - 1
-                    If objStaro(i) Is Nothing Then k.DeleteValue(lstNazivi(i), False) Else k.SetValue(lstNazivi(i), objStaro(i))
-                Next
-            End Using
+            VratiPodesavanja(dicPodesavanja)
         End Try
     End Sub
 End Class
