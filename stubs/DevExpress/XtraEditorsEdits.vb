@@ -20,6 +20,11 @@ Namespace DevExpress.XtraEditors
             Catch ex As Exception
             End Try
         End Sub
+        ' Enter moves on to the next control, as EnterMoveNextControl asks.
+        Friend Sub MoveToNextControl(c As Control, e As KeyEventArgs)
+            e.Handled = True
+            c.FindForm()?.SelectNextControl(c, True, True, True, True)
+        End Sub
     End Module
 
     Partial Public Class TextEdit
@@ -144,8 +149,8 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
             MyBase.OnKeyDown(e)
             If Not e.Handled AndAlso EnterMoveNextControl AndAlso e.KeyCode = Keys.Enter AndAlso Not Multiline Then
-                e.Handled = True : e.SuppressKeyPress = True
-                FindForm()?.SelectNextControl(Me, True, True, True, True)
+                e.SuppressKeyPress = True
+                MoveToNextControl(Me, e)
             End If
         End Sub
     End Class
@@ -272,8 +277,7 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
             MyBase.OnKeyDown(e)
             If EnterMoveNextControl AndAlso e.KeyCode = Keys.Enter Then
-                e.Handled = True
-                FindForm()?.SelectNextControl(Me, True, True, True, True)
+                MoveToNextControl(Me, e)
             End If
         End Sub
     End Class
@@ -370,8 +374,7 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
             MyBase.OnKeyDown(e)
             If EnterMoveNextControl AndAlso e.KeyCode = Keys.Enter Then
-                e.Handled = True
-                FindForm()?.SelectNextControl(Me, True, True, True, True)
+                MoveToNextControl(Me, e)
             End If
         End Sub
     End Class
@@ -428,8 +431,7 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
             MyBase.OnKeyDown(e)
             If EnterMoveNextControl AndAlso e.KeyCode = Keys.Enter AndAlso Not DroppedDown Then
-                e.Handled = True
-                FindForm()?.SelectNextControl(Me, True, True, True, True)
+                MoveToNextControl(Me, e)
             End If
         End Sub
     End Class
