@@ -80,8 +80,11 @@ Public NotInheritable Class clsSerijskiPortBajt
         Dim bytZaCitanje(19) As Byte
         Try
             intVelicinaZaCitanje = SPortVaga.BytesToRead
+            ' Replies to commands sent in a row wait together: the older whole replies are passed over, and
+            ' no read takes more than the buffer holds.
+            If intVelicinaZaCitanje > 20 Then intVelicinaZaCitanje -= SPortVaga.Read(New Byte(intVelicinaZaCitanje) {}, 0, (intVelicinaZaCitanje \ 20 - 1) * 20)
             If Not intVelicinaZaCitanje = 0 Then
-                SPortVaga.Read(bytZaCitanje, 0, intVelicinaZaCitanje)
+                SPortVaga.Read(bytZaCitanje, 0, Math.Min(intVelicinaZaCitanje, 20))
                 ' If the first chunk is short, there is one 200 ms wait and whatever arrived is
                 ' appended after it. For example, 8 bytes arrive first, then 12 more land at
                 ' indexes 8 to 19.
@@ -89,7 +92,7 @@ Public NotInheritable Class clsSerijskiPortBajt
                     System.Threading.Thread.Sleep(200)
                     Dim intNewOffset As Integer = intVelicinaZaCitanje
                     intVelicinaZaCitanje = SPortVaga.BytesToRead
-                    SPortVaga.Read(bytZaCitanje, intNewOffset, intVelicinaZaCitanje)
+                    SPortVaga.Read(bytZaCitanje, intNewOffset, Math.Min(intVelicinaZaCitanje, 20 - intNewOffset))
                 End If
             Else
                 ' When nothing is waiting, the first byte is &HFA and the rest are zero; the

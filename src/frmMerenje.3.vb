@@ -532,12 +532,12 @@ Partial Public Class frmMerenje
             Case 3
                 ' This preview takes the absolute value after subtracting packaging and leaves out
                 ' known tare. It can therefore differ from the net that btnSnimi_Click saves.
-                If IsNumeric(lblVaga.Text) AndAlso IsNumeric(txtPrvoMerenjeMasa.Text) Then
+                If IsNumeric(lblVaga.Text) AndAlso IsNumeric(txtPrvoMerenjeMasa.Text) AndAlso IsNumeric(txtTezinaAmbalaze.Text) Then
                     txtNazivIOpseg.Text = "Neto: " & _
                         Math.Abs(CInt(lblVaga.Text) - CInt(txtPrvoMerenjeMasa.Text) - CInt(txtTezinaAmbalaze.Text))
                 End If
             Case 4
-                If IsNumeric(lblVaga.Text) AndAlso IsNumeric(txtPoznataTara.Text) Then
+                If IsNumeric(lblVaga.Text) AndAlso IsNumeric(txtPoznataTara.Text) AndAlso IsNumeric(txtTezinaAmbalaze.Text) Then
                     ' Type 4 subtracts known tare and packaging without Abs, so the preview goes
                     ' negative when the scale reads less than their sum.
                     txtNazivIOpseg.Text = "Neto: " & CInt(lblVaga.Text) - CInt(txtPoznataTara.Text) - CInt(txtTezinaAmbalaze.Text)

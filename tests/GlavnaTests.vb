@@ -56,6 +56,30 @@ Public Class GlavnaTests
         Next
     End Sub
 
+    ' A model 3 scale at level 1: Nula of the weighing window clicked twice in a row queues the replies of both commands in the port together;
+    ' the live weight then goes on following the scale.
+    <Fact>
+    Public Sub Model3FollowsTheScaleAfterTwoCommandsInARow()
+        Dim intTezina As Integer = 12340
+        oIndikator = New Indikator(strFolder, Function(k) " " & k & " " & intTezina.ToString.PadLeft(12) & "  8", True)
+        Upit("INSERT INTO tblVage (Sifra, Naziv, Model, Port, Brzina, Parnost, BrojBitova, BrojStopBitova, AdresaVage, Uzorkovanje, MerniOpsegOd, MerniOpsegDo, Lokacija, UpotrebaDispleja, Aktivna, Pretovar) VALUES (1, 'Vaga A', 3, '" & oIndikator.Port & "', 9600, 0, 8, 1, 1, 200, 0, 0, 1, 0, 1, 0)")
+        PristupBazi.Podesavanje("Lokacija") = "1"
+        Prijavi("servis")
+        Glavna.chkKomunikacija.Checked = True
+        Cekaj(Function() Glavna.TezinaVaga1 = intTezina)
+        Glavna.btnOsnovnoMerenje.PerformClick()
+        Dim frm As frmMerenje = Glavna.MdiChildren.OfType(Of frmMerenje).Single
+        For i As Integer = 1 To 3
+            frm.btnNula.PerformClick()
+            frm.btnNula.PerformClick()
+            intTezina = 13500 + i
+            Cekaj(Function() Glavna.TezinaVaga1 = intTezina)
+            Assert.Equal(intTezina, Glavna.TezinaVaga1)
+        Next
+        Assert.True(oIndikator.Komande.Where(Function(k) k = "O").Count >= 6)
+        Odgovori(Sub() frm.Close(), DialogResult.No)
+    End Sub
+
     <Fact>
     Public Sub WithoutTheStoredSerialTheLicenceFailsAndIsAskedAgain()
         Vaga()

@@ -167,6 +167,30 @@ Public Class MerenjeTests
         Assert.Equal("2500", Red("SELECT Tezina FROM tblVozila WHERE RegistarskaOznaka = 'NS-666-NN'"))
     End Sub
 
+    ' Second weighing and weighing with known tare: the packaging field is emptied to be retyped while the net preview
+    ' ticks; the preview then follows the typed value and the save stores the net the code computes.
+    <Fact>
+    Public Sub PackagingCanBeEmptiedAndRetypedWhileThePreviewRuns()
+        Upit("INSERT INTO tblVozila (ID, RegistarskaOznaka, Tezina) VALUES (1, 'NS-555-TT', 7000);" &
+             "INSERT INTO tblMerenje (Godina, ID, Komitent) VALUES (" & Today.Year & ", 1, 1);" &
+             "INSERT INTO tblDetaljiMerenja (GodinaFK, IDFk, RBrMerenja, DatumIVreme, VrstaMerenja, TipMerenja, RegistarskaOznaka, Izmereno, Vaga, Operater) VALUES (" &
+             Today.Year & ", 1, 1, '" & Today.ToString("yyyy-MM-dd") & " 08:00:00', 2, 1, 'NS-111-AA', 4000, 1, 1)")
+        ' 12340 - 4000 - 200 and 12340 - 7000 - 200
+        For Each k In {Tuple.Create(Glavna.btnDrugoMerenje, "Neto: 8140"), Tuple.Create(Glavna.btnMerenjeSaTarom, "Neto: 5140")}
+            Dim frm As frmMerenje = Otvori(k.Item1)
+            frm.leIzborVozila.EditValue = 1
+            frm.txtTezinaAmbalaze.Text = ""
+            Dim sw As Stopwatch = Stopwatch.StartNew
+            Cekaj(Function() sw.ElapsedMilliseconds > 1200)
+            frm.txtTezinaAmbalaze.Text = "200"
+            Cekaj(Function() frm.txtNazivIOpseg.Text = k.Item2)
+            Assert.Equal(k.Item2, frm.txtNazivIOpseg.Text)
+            Assert.Empty(Snimi(frm))
+            Zatvori(frm)
+        Next
+        Assert.Equal({"1|2|200|8140", "2|1|200|5140"}, Upit("SELECT IDFk, RBrMerenja, Ambalaza, Neto FROM tblDetaljiMerenja WHERE Neto > 0 ORDER BY IDFk").Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)))
+    End Sub
+
     <Fact>
     Public Sub ManualWeighingsOfEachKindStoreTheTypedWeight()
         Upit("INSERT INTO tblVozila (ID, RegistarskaOznaka, Tezina) VALUES (1, 'NS-555-TT', 7000)")

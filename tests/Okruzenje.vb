@@ -88,9 +88,9 @@ Public Module Okruzenje
         Return If(blnPrikazi, Odgovori(Sub() Glavna.Show(), DialogResult.OK), Nothing)
     End Function
 
-    ' Closed as the user closes it (its Closing handler switches the scale off), then released.
+    ' Closed as the user closes it (its Closing handler switches the scale off; a window left open is not saved), then released.
     Public Sub ZatvoriGlavnu()
-        If Glavna.Visible Then Glavna.Close()
+        If Glavna.Visible Then Odgovori(Sub() Glavna.Close(), DialogResult.No)
         Glavna = Nothing
     End Sub
 
@@ -118,7 +118,8 @@ Public Module Okruzenje
 End Module
 
 ' A scale indicator on a socat pseudo-terminal pair in the given folder: the program's side is Port; each non-empty
-' command line is noted and answered with what odgovor returns for it (Nothing: no answer).
+' command line is noted and answered with what odgovor returns for it (Nothing: no answer). With blnBajtovi it plays
+' model 3, whose commands are two bytes, the address + 128 and a letter: the letter is the command.
 Public Class Indikator
     Implements IDisposable
 
@@ -126,30 +127,42 @@ Public Class Indikator
     Private ReadOnly lstKomande As New List(Of String)
     Private ReadOnly socat As Process
 
-    Public Sub New(ByVal strFolder As String, ByVal odgovor As Func(Of String, String))
+    Public Sub New(ByVal strFolder As String, ByVal odgovor As Func(Of String, String), Optional ByVal blnBajtovi As Boolean = False)
         Port = Path.Combine(strFolder, "a")
         Dim b As String = Path.Combine(strFolder, "b")
         socat = Process.Start(New ProcessStartInfo("socat", "pty,raw,echo=0,link=" & Port & " pty,raw,echo=0,link=" & b) With {.UseShellExecute = False})
         Cekaj(Function() File.Exists(Port) AndAlso File.Exists(b))
         Dim izlaz As New FileStream(b, FileMode.Open, FileAccess.Write, FileShare.ReadWrite, 8)
-        Dim citac As New StreamReader(New FileStream(b, FileMode.Open, FileAccess.Read, FileShare.ReadWrite, 8), Encoding.ASCII)
+        Dim citac As New StreamReader(New FileStream(b, FileMode.Open, FileAccess.Read, FileShare.ReadWrite, 8), Encoding.GetEncoding(28591))
         Call New Threading.Thread(Sub()
                                       Try
-                                          Dim red As String = citac.ReadLine()
+                                          Dim red As String = Citaj(citac, blnBajtovi)
                                           While red IsNot Nothing
                                               If red.Trim <> "" Then
                                                   SyncLock lstKomande
                                                       lstKomande.Add(red.Trim)
                                                   End SyncLock
                                                   Dim strOdgovor As String = odgovor(red.Trim)
+                                                  ' Model 3's 20-byte reply takes about this long on the line, so it comes after the program's read.
+                                                  If blnBajtovi Then Threading.Thread.Sleep(30)
                                                   If strOdgovor IsNot Nothing Then izlaz.Write(Encoding.ASCII.GetBytes(strOdgovor & vbCrLf), 0, strOdgovor.Length + 2) : izlaz.Flush()
                                               End If
-                                              red = citac.ReadLine()
+                                              red = Citaj(citac, blnBajtovi)
                                           End While
                                       Catch ex As Exception
                                       End Try
                                   End Sub) With {.IsBackground = True}.Start()
     End Sub
+
+    Private Shared Function Citaj(ByVal citac As StreamReader, ByVal blnBajtovi As Boolean) As String
+        If Not blnBajtovi Then Return citac.ReadLine()
+        Dim c As Integer
+        Do
+            c = citac.Read()
+        Loop Until c < 0 OrElse c >= 128
+        c = If(c < 0, c, citac.Read())
+        Return If(c < 0, Nothing, ChrW(c).ToString)
+    End Function
 
     ' The commands received so far; Obrisi forgets them.
     Public Function Komande() As String()
