@@ -96,7 +96,7 @@ Public Class SifarniciTests
         Assert.True(Glavna.rcRibon.Enabled)
         frm = CType(Otvori(Glavna.bbiKomitenti), frmKomitenti)
         Assert.Equal(2, frm.GridView1.DataRowCount)
-        Zatvori(frm, DialogResult.No)
+        Assert.Empty(Zatvori(frm, DialogResult.No))
     End Sub
 
     <Fact>
@@ -145,7 +145,7 @@ Public Class SifarniciTests
         frmR = CType(Otvori(Glavna.bbiRoba), frmRobe)
         Assert.Equal("Pšenica", frmR.txtNaziv.Text)
         Assert.Equal("t", frmR.cboJm.Text)
-        Zatvori(frmR, DialogResult.No)
+        Assert.Empty(Zatvori(frmR, DialogResult.No))
 
         Dim frmV As frmVozaci = CType(Otvori(Glavna.bbiVozaci), frmVozaci)
         Upisi(frmV.txtImeIPrezime, "Petrović Pera")
@@ -286,7 +286,7 @@ Public Class SifarniciTests
         Upisi(frm.chkPretovar, True)
         Klik(frm, "btnSnimi")
         Assert.Equal("1", frm.txtID.Text)
-        Zatvori(frm, DialogResult.Yes)
+        Assert.Empty(Zatvori(frm, DialogResult.Yes))
         Assert.Equal("1|Kolska|2|/dev/ttyS0|19200|1|7|1|3|250||20|60000|1|1|True|True|True", Red("SELECT * FROM tblVage"))
         frm = CType(Otvori(Glavna.bbiPodesavanjeVaga), frmPodesavanjeVaga)
         Assert.Equal("Kolska", frm.txtNaziv.Text)
@@ -298,6 +298,7 @@ Public Class SifarniciTests
     <Fact>
     Public Sub UserSettingsAreSavedAndReadBack()
         Upit("INSERT INTO tblVage (Sifra, Naziv, Aktivna) VALUES (1, 'Vaga A', 1)")
+        PristupBazi.Podesavanje("PodrazumevanaVaga") = ""
         Dim frm As frmPodesavanjaKorisnika = CType(Otvori(Glavna.bbiKorisnickoPodesavanje), frmPodesavanjaKorisnika)
         Upisi(frm.chkTezinaUTonama, True)
         Upisi(frm.chkRadSaAmbalazom, False)
@@ -305,7 +306,12 @@ Public Class SifarniciTests
         Upisi(frm.chkPrikazStampe, True)
         Upisi(frm.leOpcijeStampe, 3)
         Upisi(frm.bePutanjaZaKopiju, "/tmp/kopija")
-        Upisi(frm.leDefaultVaga, 1)
+        ' Clicked after the text of the scale lookup, which shows no scale chosen, and typed into.
+        frm.leDefaultVaga.SelectionStart = frm.leDefaultVaga.Text.Length
+        For Each c As Char In "vag"
+            GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm.leDefaultVaga, {New KeyPressEventArgs(c)})
+        Next
+        Assert.Equal("Vaga A", frm.leDefaultVaga.Text)
         Assert.Contains(Zatvori(frm, DialogResult.Yes), Function(s) s.Contains("Želite li da snimite promene?"))
         Assert.Equal("1|1|1|3|/tmp/kopija|1|0", String.Join("|", {"TezinaUTonama", "AutoPanel", "PrikazStampe", "OpcijaStampe", "PutanjaZaKopiju", "PodrazumevanaVaga", "RadSaAmbalazom"}.Select(Function(n) PristupBazi.Podesavanje(n, False))))
         frm = CType(Otvori(Glavna.bbiKorisnickoPodesavanje), frmPodesavanjaKorisnika)

@@ -14,11 +14,20 @@ Namespace DevExpress.XtraEditors
             Try
                 Dim pd = b.BindingManagerBase.GetItemProperties().Find(b.BindingMemberInfo.BindingField, True)
                 Dim v = If(value, DBNull.Value)
-                If pd Is Nothing OrElse Object.Equals(pd.GetValue(b.BindingManagerBase.Current), v) Then Return
+                If pd Is Nothing Then Return
+                ' A lookup's list value may be of another numeric type than the column: the same number is no change.
+                Dim cur = pd.GetValue(b.BindingManagerBase.Current)
+                If Object.Equals(cur, v) OrElse (TypeOf v IsNot String AndAlso RepositoryItemLookUpEditBase.SameValue(cur, v)) Then Return
                 If TypeOf v Is String AndAlso pd.PropertyType IsNot GetType(String) Then Return
                 b.WriteValue()
             Catch ex As Exception
             End Try
+        End Sub
+        ' Mono's pull on validation writes even an unchanged value and marks the row Modified; PushEditValue already
+        ' writes each change, so that pull is switched off.
+        Friend Sub NoPullOnValidation(c As Control)
+            Dim b = c.DataBindings("EditValue")
+            If b IsNot Nothing Then b.DataSourceUpdateMode = DataSourceUpdateMode.Never
         End Sub
         ' Enter moves on to the next control, as EnterMoveNextControl asks.
         Friend Sub MoveToNextControl(c As Control, e As KeyEventArgs)
@@ -43,16 +52,15 @@ Namespace DevExpress.XtraEditors
             AddHandler DataBindings.CollectionChanged, Sub() PratiListu()
         End Sub
         ' Mono's CurrencyManager passes no ItemChanged on once its list started empty, so a value that code sets in the
-        ' bound row would not show: the editor re-reads it. Mono's pull on validation writes even an unchanged value and
-        ' marks the row Modified; PushEditValue already writes each change, so that pull is switched off.
+        ' bound row would not show: the editor re-reads it.
         Private _lista As IBindingList
         Protected Overrides Sub OnBindingContextChanged(e As EventArgs)
             MyBase.OnBindingContextChanged(e)
             PratiListu()
         End Sub
         Private Sub PratiListu()
+            NoPullOnValidation(Me)
             Dim b = DataBindings("EditValue")
-            If b IsNot Nothing Then b.DataSourceUpdateMode = DataSourceUpdateMode.Never
             Dim l = TryCast(TryCast(b?.BindingManagerBase, CurrencyManager)?.List, IBindingList)
             If l Is Nothing OrElse l Is _lista Then Return
             If _lista IsNot Nothing Then RemoveHandler _lista.ListChanged, AddressOf ListaPromenjena
@@ -234,6 +242,7 @@ Namespace DevExpress.XtraEditors
         Public Sub New()
             _props = CreateProperties()
             AddHandler _props.Changed, Sub() ApplyProperties()
+            AddHandler DataBindings.CollectionChanged, Sub() NoPullOnValidation(Me)
         End Sub
         Protected Overridable Function CreateProperties() As RepositoryItemCheckEdit
             Return New RepositoryItemCheckEdit
@@ -388,6 +397,7 @@ Namespace DevExpress.XtraEditors
         Public Property StyleController As Object
         Public Sub New()
             AddHandler _props.Changed, Sub() ApplyProperties()
+            AddHandler DataBindings.CollectionChanged, Sub() NoPullOnValidation(Me)
         End Sub
         Public ReadOnly Property Properties As RepositoryItemComboBox
             Get

@@ -99,14 +99,16 @@ Namespace DevExpress.XtraEditors
                 e.Handled = True
             End If
         End Sub
-        ' Typing completes to the first row whose display text starts with what was typed.
+        ' Typing completes to the first row whose display text starts with what was typed; with no row chosen the field
+        ' counts as empty (its NullText is no typed text).
         Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
             MyBase.OnKeyPress(e)
             If e.Handled OrElse Properties.ReadOnly Then Return
             If Char.IsControl(e.KeyChar) AndAlso e.KeyChar <> ChrW(8) Then Return
             e.Handled = True
-            Dim start = Math.Min(SelectionStart, Text.Length)
-            Dim prefix = If(e.KeyChar = ChrW(8), Text.Substring(0, Math.Max(0, start - 1)), Text.Substring(0, start) & e.KeyChar)
+            Dim typed = If(GetSelectedDataRow() Is Nothing, "", Text)
+            Dim start = Math.Min(SelectionStart, typed.Length)
+            Dim prefix = If(e.KeyChar = ChrW(8), typed.Substring(0, Math.Max(0, start - 1)), typed.Substring(0, start) & e.KeyChar)
             If prefix = "" Then
                 EditValue = Nothing
                 Return
