@@ -89,6 +89,12 @@ Public Class PregledTests
         Return Enumerable.Range(0, frm.GridView1.RowCount).Select(Function(i) CInt(frm.GridView1.GetRowCellValue(i, "ID"))).ToList
     End Function
 
+    ' The column headers as the grid shows them, left to right.
+    Private Shared Function Kolone(ByVal frm As frmMerenjePregled) As String
+        Dim dgv As DataGridView = frm.grdPodaci.Controls.OfType(Of DataGridView).Single
+        Return String.Join("|", dgv.Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).Select(Function(c) c.HeaderText))
+    End Function
+
     Private Function Ocekivani(ByVal uslov As Func(Of Merenje, Boolean), Optional ByVal blnArhiva As Boolean = False) As List(Of Integer)
         Return lstMerenja.Where(Function(m) m.Arhiva = blnArhiva AndAlso uslov(m)).OrderByDescending(Function(m) m.Datum.Year).ThenByDescending(Function(m) m.ID).Select(Function(m) m.ID).ToList
     End Function
@@ -290,12 +296,19 @@ Public Class PregledTests
         PristupBazi.Podesavanje("Parametar1") = "0" : PristupBazi.Podesavanje("Parametar2") = "1" : PristupBazi.Podesavanje("NazivParametar2") = "Vlaga"
         PristupBazi.Podesavanje("Parametar3") = "0" : PristupBazi.Podesavanje("Parametar4") = "0"
         Dim frm = Otvori(1)
+        ' The columns in the designer's order; a column switched on comes after them, each time.
+        Const strKolone As String = "Br.|Vrsta|Tip|Datum i vreme|Komitent|Prevoznik|Vozac|Broj vozila|Roba|Izmereno|Neto|Ručno|Zaklj."
+        Assert.Equal(strKolone, Kolone(frm))
         frm.CheckEdit1.Checked = True
         Assert.False(frm.GridView1.Columns("Parametar1").Visible)
         Assert.True(frm.GridView1.Columns("Parametar2").Visible)
         Assert.Equal("Vlaga", frm.GridView1.Columns("Parametar2").Caption)
+        Assert.Equal(strKolone & "|Vlaga", Kolone(frm))
         frm.CheckEdit1.Checked = False
         Assert.False(frm.GridView1.Columns("Parametar2").Visible)
+        Assert.Equal(strKolone, Kolone(frm))
+        frm.CheckEdit1.Checked = True
+        Assert.Equal(strKolone & "|Vlaga", Kolone(frm))
         frm.Close()
     End Sub
 

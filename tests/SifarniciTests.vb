@@ -82,6 +82,9 @@ Public Class SifarniciTests
         Dim frm As frmKomitenti = CType(Otvori(Glavna.bbiKomitenti), frmKomitenti)
         Upisi(frm.txtNaziv, "Agro d.o.o.")
         Upisi(frm.txtGrad, "Novi Sad")
+        ' Tab goes down the column of fields (the layout's DownThenAcross order), not into the list beside them.
+        frm.SelectNextControl(frm.txtGrad, True, True, True, True)
+        Assert.Same(frm.txtAdresa, frm.ActiveControl)
         Upisi(frm.txtAdresa, "Put 1")
         Upisi(frm.txtTelefon, "021")
         Upisi(frm.txtPIB, "100200300")

@@ -596,8 +596,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 End Select
                 If c.AppearanceCell.Options.UseBackColor Then dc.DefaultCellStyle.BackColor = c.AppearanceCell.BackColor
             Next
+            ' Mono's DataGridView re-sorts its columns by DisplayIndex after each change, in no set order on a tie: so each shown
+            ' column in turn, by VisibleIndex, is sent past the last one.
             For i = 0 To order.Count - 1
-                order(i).GridColumn.DisplayIndex = i
+                order(i).GridColumn.DisplayIndex = g.Columns.Count + i
             Next
             g.ReadOnly = Not OptionsBehavior.Editable
             g.SelectionMode = If(OptionsBehavior.Editable, DataGridViewSelectionMode.CellSelect, DataGridViewSelectionMode.FullRowSelect)

@@ -1,6 +1,7 @@
 ' Stand-in for DevExpress.XtraLayout: a LayoutControl that keeps its controls where the designer placed them, draws the items'
 ' captions and the groups' frames from the items' designer geometry, hides an item's control when the item is hidden
-' (closing up rows left empty), and raises group Click / item DoubleClick.
+' (closing up rows left empty), gives the items' controls their tab order from the layout (auto tab order), and raises group
+' Click / item DoubleClick.
 Imports System.ComponentModel
 Imports System.Collections.ObjectModel
 Imports DevExpress.Utils
@@ -249,7 +250,26 @@ Namespace DevExpress.XtraLayout
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
+            If Not OptionsFocus.EnableAutoTabOrder OrElse _root Is Nothing Then Return
+            Dim n = 0
+            For Each c In TabOrder(_root)
+                c.TabIndex = n : n += 1
+            Next
         End Sub
+        ' The auto tab order of the items' controls: DownThenAcross walks the columns top to bottom, then the next column to the
+        ' right; AcrossThenDown walks the rows left to right, then down. A group is walked as one unit at its place.
+        Private Iterator Function TabOrder(g As LayoutControlGroup) As IEnumerable(Of Control)
+            Dim down = OptionsFocus.MoveFocusDirection = MoveFocusDirection.DownThenAcross
+            For Each i In g.Items.OrderBy(Function(x) If(down, x.Location.X, x.Location.Y)).ThenBy(Function(x) If(down, x.Location.Y, x.Location.X))
+                If TypeOf i Is LayoutControlGroup Then
+                    For Each c In TabOrder(CType(i, LayoutControlGroup))
+                        Yield c
+                    Next
+                ElseIf TypeOf i Is LayoutControlItem AndAlso CType(i, LayoutControlItem).Control IsNot Nothing Then
+                    Yield CType(i, LayoutControlItem).Control
+                End If
+            Next
+        End Function
         Protected Overrides Sub ScaleControl(factor As SizeF, specified As BoundsSpecified)
             _sx *= factor.Width : _sy *= factor.Height
             MyBase.ScaleControl(factor, specified)
