@@ -27,7 +27,7 @@ Public Class PregledTests
         PristupBazi.OtvoriVezu()
         E = Sacuvaj(New Date(intGodina - 1, 6, 1, 9, 0, 0), 1, 1, 2, 1, 1, 1100)
         F = Sacuvaj(New Date(intGodina - 1, 6, 2, 9, 0, 0), 2, 2, 1, 1, 3, 1300)
-        A = Sacuvaj(Today.AddHours(8), 1, 1, 1, 1, 1, 500)
+        A = Sacuvaj(Today.AddMinutes(5), 1, 1, 1, 1, 1, 500)
         B = Sacuvaj(New Date(intGodina, Today.Month, 1, 7, 0, 0), 2, 2, 2, 2, 3, 700)
         C = Sacuvaj(New Date(intGodina, 1, 1, 9, 0, 0), 1, 2, 2, 4, 2, 300)
         D = Sacuvaj(New Date(intGodina, 1, 1, 10, 0, 0), 2, 1, 1, 1, 3, 900)
@@ -138,9 +138,17 @@ Public Class PregledTests
         Assert.Equal(Ocekivani(Function(m) True, True), Redovi(frmArhiva))
         frmArhiva.Close()
 
-        ' The date editors reload the list, and the footer counts the rows and sums the net.
+        ' The date editors reload the list, and the footer counts the rows and sums the net. "Period od" is chosen
+        ' in its calendar (F4, arrow keys, a click outside closes it): yesterday, then today, which keeps A of 00:05.
         Dim frmSve = Otvori(1)
-        frmSve.deOd.DateTime = Today
+        Dim bf = BindingFlags.Instance Or BindingFlags.NonPublic
+        Dim tipka = Sub(c As Object, k As Keys) GetType(Control).GetMethod("OnKeyDown", bf).Invoke(c, {New KeyEventArgs(k)})
+        tipka(frmSve.deOd, Keys.F4)
+        Dim kalendar = GetType(DateTimePicker).GetField("month_calendar", bf).GetValue(frmSve.deOd)
+        tipka(kalendar, Keys.Left)
+        Assert.Contains(A.ID, Redovi(frmSve))
+        tipka(kalendar, Keys.Right)
+        GetType(Control).GetMethod("OnMouseDown", bf).Invoke(kalendar, {New MouseEventArgs(MouseButtons.Left, 1, -1, -1, 0)})
         Assert.Equal({A.ID}.ToList, Redovi(frmSve))
         frmSve.deOd.DateTime = New Date(intGodina, 1, 1)
         frmSve.deDo.DateTime = Today.AddDays(-1)

@@ -312,19 +312,26 @@ Namespace DevExpress.XtraEditors
         End Sub
     End Class
 
-    ' A DateTimePicker whose EditValue may be empty (Nothing), shown as a blank field.
+    ' A DateTimePicker whose EditValue may be empty (Nothing), shown as a blank field. Its value is the chosen day
+    ' at midnight, as with a date-only mask.
     Partial Public Class DateEdit
         Inherits DateTimePicker
+        Implements IMessageFilter
         Private ReadOnly _props As New RepositoryItemDateEdit
         Private _null As Boolean
+        ' Mono's drop-down calendar: a window of its own, outside the form.
+        Private ReadOnly _calendar As MonthCalendar = TryCast(GetType(DateTimePicker).GetField("month_calendar", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)?.GetValue(Me), MonthCalendar)
         Public Event EditValueChanged As EventHandler
         Public Property EnterMoveNextControl As Boolean
         Public Property StyleController As Object
         Public Sub New()
             Format = DateTimePickerFormat.Short
+            Value = Date.Today
             AddHandler _props.Changed, Sub()
                                            If _props.Appearance.HasFont Then Font = _props.Appearance.Font
                                        End Sub
+            ' A day chosen in an empty field is set even when it is the day the picker holds (no ValueChanged then).
+            If _calendar IsNot Nothing Then AddHandler _calendar.DateSelected, Sub(s, e) If _null Then DateTime = e.Start
         End Sub
         Public ReadOnly Property Properties As RepositoryItemDateEdit
             Get
@@ -363,6 +370,8 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
         Protected Overrides Sub OnValueChanged(e As EventArgs)
+            ' The picker keeps the time of day when a day is chosen; the day alone is the value.
+            If Value.TimeOfDay <> TimeSpan.Zero Then Value = Value.Date : Return
             If _null Then _null = False : Format = DateTimePickerFormat.Short
             MyBase.OnValueChanged(e)
             OnEditValueChanged()
@@ -377,6 +386,24 @@ Namespace DevExpress.XtraEditors
                 MoveToNextControl(Me, e)
             End If
         End Sub
+        ' An Alt key in the open calendar reaches Mono's ToolStripManager.ProcessMenuKey, which casts the calendar's
+        ' window to a Form and ends the program. Here it closes the calendar and goes to this editor's form instead.
+        Protected Overrides Sub OnHandleCreated(e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            Application.AddMessageFilter(Me)
+        End Sub
+        Protected Overrides Sub OnHandleDestroyed(e As EventArgs)
+            Application.RemoveMessageFilter(Me)
+            MyBase.OnHandleDestroyed(e)
+        End Sub
+        Private Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
+            Const WM_SYSKEYDOWN = &H104, WM_SYSCHAR = &H106
+            If m.Msg < WM_SYSKEYDOWN OrElse m.Msg > WM_SYSCHAR OrElse _calendar Is Nothing OrElse Control.FromHandle(m.HWnd) IsNot _calendar Then Return False
+            If _calendar.Visible Then GetType(DateTimePicker).GetMethod("HideMonthCalendar", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Me, Nothing)
+            If m.Msg = WM_SYSCHAR Then ProcessDialogChar(ChrW(m.WParam.ToInt32()))
+            ' The key-down goes on: Mono turns it into the WM_SYSCHAR for the mnemonic.
+            Return m.Msg <> WM_SYSKEYDOWN
+        End Function
     End Class
 
     ' A ComboBox filled from Properties.Items; a list only when the text editor is disabled.
