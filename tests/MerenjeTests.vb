@@ -14,7 +14,7 @@ Public Class MerenjeTests
     Private strStanje As String = "ST"
 
     Public Sub New()
-        dicPodesavanja = ZapamtiPodesavanja("Lokacija", "AutoPanel", "OpcijaStampe", "PrikazStampe", "RadSaAmbalazom", "Parametar1", "NazivParametar1")
+        dicPodesavanja = ZapamtiPodesavanja("Lokacija", "AutoPanel", "OpcijaStampe", "PrikazStampe", "RadSaAmbalazom", "Parametar1", "NazivParametar1", "TezinaUTonama")
         Environment.CurrentDirectory = strFolder
         Glavna = Nothing
         Vaga()
@@ -236,6 +236,7 @@ Public Class MerenjeTests
     <Fact>
     Public Sub PrintGoesThroughTheLayoutOpcijaStampeChooses()
         PristupBazi.Podesavanje("PrikazStampe") = "0"
+        PristupBazi.Podesavanje("TezinaUTonama") = "0"
         Dim frm As frmMerenje = Otvori(Glavna.btnOsnovnoMerenje)
         frm.txtBrojVozila.Text = "NS-111-AA"
         frm.leKomitent.EditValue = 1

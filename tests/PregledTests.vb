@@ -15,7 +15,8 @@ Public Class PregledTests
     Private ReadOnly intGodina As Integer = Today.Year
     Private A, B, C, D, E, F As Merenje
     ' Settings a test changes go back to their earlier values afterwards (they live in the registry).
-    Private ReadOnly dicPodesavanja As Dictionary(Of String, Object) = ZapamtiPodesavanja("PrikazStampe", "OpcijaStampe", "Parametar1", "Parametar2", "Parametar3", "Parametar4", "NazivParametar2")
+    Private ReadOnly dicPodesavanja As Dictionary(Of String, Object) = ZapamtiPodesavanja("PrikazStampe", "OpcijaStampe", "Parametar1", "Parametar2", "Parametar3", "Parametar4", "NazivParametar2",
+        "PonistavanjeBrojaMerenjaZaNovuGodinu")
 
     Public Sub New()
         NovaBaza()
@@ -25,6 +26,8 @@ Public Class PregledTests
              "INSERT INTO tblVage (Sifra, Naziv, Model, Aktivna) VALUES (1, 'Vaga A', 1, 1);")
         Prijavi("servis", False)
         PristupBazi.OtvoriVezu()
+        ' One count of weighing numbers across the years, as the rows below are numbered.
+        PristupBazi.Podesavanje("PonistavanjeBrojaMerenjaZaNovuGodinu") = "0"
         E = Sacuvaj(New Date(intGodina - 1, 6, 1, 9, 0, 0), 1, 1, 2, 1, 1, 1100)
         F = Sacuvaj(New Date(intGodina - 1, 6, 2, 9, 0, 0), 2, 2, 1, 1, 3, 1300)
         A = Sacuvaj(Today.AddMinutes(5), 1, 1, 1, 1, 1, 500)

@@ -15,12 +15,13 @@ Public Class StampaTests
              "INSERT INTO tblMerenje (Godina, ID, Komitent, Prevoznik, Roba, Zakljuceno, UpisanoRucno) VALUES (" & g & ", 7, 1, 1, 1, 1, 1);" &
              "INSERT INTO tblDetaljiMerenja (GodinaFK, IDFk, RBrMerenja, DatumIVreme, VrstaMerenja, TipMerenja, RegistarskaOznaka, Izmereno, Ambalaza, Vaga, Operater, Neto) VALUES " &
              "(" & g & ", 7, 1, '" & g & "-03-02 08:00:00', 2, 1, 'NS-111-AA', 15000, 0, 1, 1, 0), (" & g & ", 7, 2, '" & g & "-03-02 09:00:00', 3, 2, 'NS-111-AA', 40000, 200, 1, 1, 0)")
-        Dim dicPodesavanja = ZapamtiPodesavanja("PrikazStampe", "OpcijaStampe", "TezinaUTonama")
+        Dim dicPodesavanja = ZapamtiPodesavanja("PrikazStampe", "OpcijaStampe", "TezinaUTonama", "PraznoZaglavlje")
         Dim strRadniFolder As String = Environment.CurrentDirectory
         Environment.CurrentDirectory = strFolder
         Try
             PristupBazi.Podesavanje("PrikazStampe") = "0"
             PristupBazi.Podesavanje("TezinaUTonama") = "0"
+            PristupBazi.Podesavanje("PraznoZaglavlje") = "0"
             For i As Integer = 0 To 3
                 PristupBazi.Podesavanje("OpcijaStampe") = i.ToString
                 File.Delete("Stampa.txt")
