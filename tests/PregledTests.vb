@@ -62,6 +62,15 @@ Public Class PregledTests
         CType(kb.GetType.GetField("key_state_table", f).GetValue(kb), Byte())(Keys.ShiftKey) = If(blnDole, CByte(&H80), CByte(0))
     End Sub
 
+    ' Keys typed into the window that has the keyboard focus, which a window manager gives it: Mono's SendKeys types
+    ' into the window the X server has focused, and its X11 driver hands the keys to the control it holds focused.
+    Private Declare Function XSetInputFocus Lib "libX11.so.6" (ByVal display As IntPtr, ByVal w As IntPtr, ByVal revert_to As Integer, ByVal time As IntPtr) As Integer
+    Private Shared Sub Tipkaj(ByVal frm As Form, ByVal strTasteri As String)
+        Dim x11 = GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUIX11")
+        XSetInputFocus(x11.GetField("DisplayHandle", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing), frm.Handle, 1, IntPtr.Zero)
+        SendKeys.SendWait(strTasteri)
+    End Sub
+
     ' A one-step weighing saved as the weighing window saves it.
     Private Function Sacuvaj(ByVal datVreme As Date, ByVal intKomitent As Integer, ByVal intRoba As Integer, ByVal intPrevoznik As Integer,
                              ByVal intVrsta As Integer, ByVal intOperater As Integer, ByVal sngNeto As Single) As Merenje
@@ -148,17 +157,22 @@ Public Class PregledTests
         frmArhiva.Close()
 
         ' The date editors reload the list, and the footer counts the rows and sums the net. "Period od" is chosen
-        ' in its calendar (F4, arrow keys, a click outside closes it): yesterday, then today, which keeps A of 00:05.
+        ' with the mouse: F4 opens its calendar, a click on today sets the empty field (which already holds today) and
+        ' closes the calendar, and A of 00:05 is kept.
         Dim frmSve = Otvori(1)
         Dim bf = BindingFlags.Instance Or BindingFlags.NonPublic
-        Dim tipka = Sub(c As Object, k As Keys) GetType(Control).GetMethod("OnKeyDown", bf).Invoke(c, {New KeyEventArgs(k)})
-        tipka(frmSve.deOd, Keys.F4)
-        Dim kalendar = GetType(DateTimePicker).GetField("month_calendar", bf).GetValue(frmSve.deOd)
-        tipka(kalendar, Keys.Left)
-        Assert.Contains(A.ID, Redovi(frmSve))
-        tipka(kalendar, Keys.Right)
-        GetType(Control).GetMethod("OnMouseDown", bf).Invoke(kalendar, {New MouseEventArgs(MouseButtons.Left, 1, -1, -1, 0)})
+        GetType(Control).GetMethod("OnKeyDown", bf).Invoke(frmSve.deOd, {New KeyEventArgs(Keys.F4)})
+        Dim kalendar As MonthCalendar = GetType(DateTimePicker).GetField("month_calendar", bf).GetValue(frmSve.deOd)
+        Dim danas = (From x In Enumerable.Range(0, kalendar.Width) From y In Enumerable.Range(0, kalendar.Height)
+                     Let h = kalendar.HitTest(x, y) Where h.HitArea = MonthCalendar.HitArea.Date AndAlso h.Time.Date = Today).First
+        For Each strDogadjaj In {"OnMouseDown", "OnMouseUp"}
+            GetType(Control).GetMethod(strDogadjaj, bf).Invoke(kalendar, {New MouseEventArgs(MouseButtons.Left, 1, danas.x, danas.y, 0)})
+        Next
+        Assert.False(kalendar.Visible)
         Assert.Equal({A.ID}.ToList, Redovi(frmSve))
+        ' The keyboard still reaches the window: Enter goes on to "do".
+        Tipkaj(frmSve, "{ENTER}")
+        Assert.Same(frmSve.deDo, frmSve.ActiveControl)
         frmSve.deOd.DateTime = New Date(intGodina, 1, 1)
         frmSve.deDo.DateTime = Today.AddDays(-1)
         Assert.Equal(Ocekivani(Function(m) Not m.Storno AndAlso m.Datum < Today), Redovi(frmSve))

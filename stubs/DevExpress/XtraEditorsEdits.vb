@@ -333,8 +333,11 @@ Namespace DevExpress.XtraEditors
         Public Event EditValueChanged As EventHandler
         Public Property EnterMoveNextControl As Boolean
         Public Property StyleController As Object
+        ' An empty field is shown with a blank format. Mono's Format setter recreates the handle, which drops the
+        ' keyboard focus; CustomFormat only changes the text.
+        Private ReadOnly _kratko As String = Globalization.CultureInfo.CurrentCulture.DateTimeFormat.ShortDatePattern
         Public Sub New()
-            Format = DateTimePickerFormat.Short
+            Format = DateTimePickerFormat.Custom : CustomFormat = _kratko
             Value = Date.Today
             AddHandler _props.Changed, Sub()
                                            If _props.Appearance.HasFont Then Font = _props.Appearance.Font
@@ -355,7 +358,7 @@ Namespace DevExpress.XtraEditors
                 If v Is Nothing OrElse IsDBNull(v) OrElse (TypeOf v Is String AndAlso CStr(v) = "") Then
                     If _null Then Return
                     _null = True
-                    Format = DateTimePickerFormat.Custom : CustomFormat = " "
+                    CustomFormat = " " : Invalidate()
                     OnEditValueChanged()
                 Else
                     DateTime = CDate(v)
@@ -369,7 +372,7 @@ Namespace DevExpress.XtraEditors
             Set(v As Date)
                 Dim wasNull = _null
                 _null = False
-                Format = DateTimePickerFormat.Short
+                CustomFormat = _kratko : Invalidate()
                 If v < MinDate Then v = MinDate
                 If Value = v Then
                     If wasNull Then OnEditValueChanged()
@@ -381,7 +384,7 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnValueChanged(e As EventArgs)
             ' The picker keeps the time of day when a day is chosen; the day alone is the value.
             If Value.TimeOfDay <> TimeSpan.Zero Then Value = Value.Date : Return
-            If _null Then _null = False : Format = DateTimePickerFormat.Short
+            If _null Then _null = False : CustomFormat = _kratko : Invalidate()
             MyBase.OnValueChanged(e)
             OnEditValueChanged()
         End Sub
