@@ -333,11 +333,10 @@ Namespace DevExpress.XtraEditors
         Public Event EditValueChanged As EventHandler
         Public Property EnterMoveNextControl As Boolean
         Public Property StyleController As Object
-        ' An empty field is shown with a blank format. Mono's Format setter recreates the handle, which drops the
-        ' keyboard focus; CustomFormat only changes the text.
         Private ReadOnly _kratko As String = Globalization.CultureInfo.CurrentCulture.DateTimeFormat.ShortDatePattern
         Public Sub New()
-            Format = DateTimePickerFormat.Custom : CustomFormat = _kratko
+            Format = DateTimePickerFormat.Custom
+            Prazno(False)
             Value = Date.Today
             AddHandler _props.Changed, Sub()
                                            If _props.Appearance.HasFont Then Font = _props.Appearance.Font
@@ -357,8 +356,7 @@ Namespace DevExpress.XtraEditors
             Set(v As Object)
                 If v Is Nothing OrElse IsDBNull(v) OrElse (TypeOf v Is String AndAlso CStr(v) = "") Then
                     If _null Then Return
-                    _null = True
-                    CustomFormat = " " : Invalidate()
+                    Prazno(True)
                     OnEditValueChanged()
                 Else
                     DateTime = CDate(v)
@@ -371,8 +369,7 @@ Namespace DevExpress.XtraEditors
             End Get
             Set(v As Date)
                 Dim wasNull = _null
-                _null = False
-                CustomFormat = _kratko : Invalidate()
+                Prazno(False)
                 If v < MinDate Then v = MinDate
                 If Value = v Then
                     If wasNull Then OnEditValueChanged()
@@ -384,9 +381,16 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnValueChanged(e As EventArgs)
             ' The picker keeps the time of day when a day is chosen; the day alone is the value.
             If Value.TimeOfDay <> TimeSpan.Zero Then Value = Value.Date : Return
-            If _null Then _null = False : CustomFormat = _kratko : Invalidate()
+            If _null Then Prazno(False)
             MyBase.OnValueChanged(e)
             OnEditValueChanged()
+        End Sub
+        ' An empty field is shown with a blank format. Mono's Format setter recreates the handle, which drops the
+        ' keyboard focus; CustomFormat only changes the text.
+        Private Sub Prazno(b As Boolean)
+            _null = b
+            CustomFormat = If(b, " ", _kratko)
+            Invalidate()
         End Sub
         Private Sub OnEditValueChanged()
             RaiseEvent EditValueChanged(Me, EventArgs.Empty)
