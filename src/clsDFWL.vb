@@ -159,13 +159,11 @@ Public NotInheritable Class clsDFWL
     Public Sub IskljuciVagu(blnZatvoritiPort As Boolean)
         If blnStalanPrenos Then
             Try
-                ' While the worker runs, this only asks it to stop and waits 500 ms, then returns
-                ' without closing the port. The port is closed only on a call made after the
-                ' worker has finished.
+                ' While the worker runs, this asks it to stop and waits 500 ms before the port is
+                ' closed.
                 If PozadinacPort.IsBusy Then
                     PozadinacPort.CancelAsync()
                     Thread.Sleep(500)
-                    Exit Sub
                 End If
                 objSerijskiPort.ZatvoriPort()
             Catch ex As Exception
@@ -687,9 +685,8 @@ Public NotInheritable Class clsDFWL
                 ' Cancellation is checked only here, so a read that is already blocking finishes
                 ' before the worker stops.
                 If PozadinacPort.CancellationPending Then
-                    ' This is a plain Return without e.Cancel, so the completion handler gets an
-                    ' empty string and reports it as a reading.
-                    e.Result = ""
+                    ' The worker is marked as cancelled, so the completion handler raises no event.
+                    e.Cancel = True
                     Return
                 End If
 
@@ -769,7 +766,7 @@ Public NotInheritable Class clsDFWL
 
     Private Sub PozadinacPortJedan_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles PozadinacPort.RunWorkerCompleted
         Dim clsDogadjaj As clsVagaDogadjajiPodatak
-        If IsNothing(e.Result) = False Then
+        If e.Cancelled = False AndAlso IsNothing(e.Result) = False Then
             clsDogadjaj = New clsVagaDogadjajiPodatak
             With clsDogadjaj
                 .PodatakSaVageString = e.Result.ToString
