@@ -33,11 +33,14 @@ Public NotInheritable Class clsEV909
     End Sub
 
     ''' <summary>
-    ''' Only the stability text is cleared, and disposed is set on every call.
+    ''' The timer is stopped and released, the port is closed and the stability text is cleared; disposed is set on every call.
     ''' </summary>
     Private Sub Dispose(ByVal disposing As Boolean)
         If Not Me.disposed Then
             If disposing Then
+                Me.Stoperica.Stop()
+                Me.Stoperica.Dispose()
+                Me.objSerijskiPort.ZatvoriPort()
                 Me.strStabilnost = Nothing
             End If
         End If
@@ -100,22 +103,24 @@ Public NotInheritable Class clsEV909
     End Sub
 
     Private Sub UpisiKomanduNaCekanju()
-        If Me.NizKomandi.Count = 0 Then Exit Sub
-        Select Case Me.NizKomandi(0)
-            Case 0
-                Me.Tara()
-            Case 1
-                Me.Nula()
-            Case 3
-                Me.ResetMedjuspoja()
-            Case 4
-                Me.TrenutniRezultat()
-            Case Else
-                Me.TrenutniRezultat()
-        End Select
-        ' The entry is removed only after the call. A command still pending re-adds its code, so
-        ' the head moves to the tail.
-        Me.NizKomandi.RemoveAt(0)
+        SyncLock Me.NizKomandi
+            If Me.NizKomandi.Count = 0 Then Exit Sub
+            Select Case Me.NizKomandi(0)
+                Case 0
+                    Me.Tara()
+                Case 1
+                    Me.Nula()
+                Case 3
+                    Me.ResetMedjuspoja()
+                Case 4
+                    Me.TrenutniRezultat()
+                Case Else
+                    Me.TrenutniRezultat()
+            End Select
+            ' The entry is removed only after the call. A command still pending re-adds its code, so
+            ' the head moves to the tail.
+            Me.NizKomandi.RemoveAt(0)
+        End SyncLock
     End Sub
 
     Private Function fncProtumaciOdgovor(ByVal strDonetPodatak As String) As String
@@ -166,12 +171,14 @@ Public NotInheritable Class clsEV909
         '*** Read measurement result command
         'Command string to the balance: READ
 
-        If Me.blnZapocetaKomanda Then
-            Me.NizKomandi.Add(4)
-        Else
-            Me.objSerijskiPort.UpisiNaPort("READ" & vbCrLf)
-            Me.blnZapocetaKomanda = True
-        End If
+        SyncLock Me.NizKomandi
+            If Me.blnZapocetaKomanda Then
+                Me.NizKomandi.Add(4)
+            Else
+                Me.objSerijskiPort.UpisiNaPort("READ" & vbCrLf)
+                Me.blnZapocetaKomanda = True
+            End If
+        End SyncLock
 
     End Sub
 
@@ -183,12 +190,14 @@ Public NotInheritable Class clsEV909
         '*** Tare command
         'Command string to the balance: TARE
 
-        If Me.blnZapocetaKomanda Then
-            Me.NizKomandi.Add(0)
-        Else
-            Me.objSerijskiPort.UpisiNaPort("TARE" & vbCrLf)
-            Me.blnZapocetaKomanda = True
-        End If
+        SyncLock Me.NizKomandi
+            If Me.blnZapocetaKomanda Then
+                Me.NizKomandi.Add(0)
+            Else
+                Me.objSerijskiPort.UpisiNaPort("TARE" & vbCrLf)
+                Me.blnZapocetaKomanda = True
+            End If
+        End SyncLock
     End Sub
 
     Public Sub Nula()
