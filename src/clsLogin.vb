@@ -43,10 +43,6 @@ Public Class clsLogin
         Try
             OtvoriVezu()
             dtTabela.Load(cmdLOOperate.ExecuteReader)
-        Catch ex As OleDbException
-            'Konekcija vec postoji
-        Catch ex As Exception
-            'Konekcija vec postoji
         Finally
             cmdLOOperate.Dispose()
             ZatvoriVezu()

@@ -22,7 +22,12 @@ Public Class frmLogin
         End If
 
         strLozinka = txtSifra.Text
-        dtrPodaciOOperateru = objLogin(strLozinka)
+        Try
+            dtrPodaciOOperateru = objLogin(strLozinka)
+        Catch ex As Exception
+            PristupBazi.PrikaziPoruku(137, 138, "Veza sa bazom ne može biti uspostavljena." & vbCrLf & "Program nije funkcionalan.", "Fatalna greška", PristupBazi.VrstaPoruke.Informacija)
+            Exit Sub
+        End Try
 
         If dtrPodaciOOperateru Is Nothing Then
             PristupBazi.PrikaziPoruku(139, 140, "Pogrešna lozinka.", "Netačan podatak", PristupBazi.VrstaPoruke.Informacija)
