@@ -870,7 +870,7 @@ Public Class clsMerenje
         ' For kind 2 the step query is narrowed to step intRbMerenja. Otherwise every step of the
         ' weighing is printed.
         If intVrtsa = 2 Then
-            strUslov = "AND tblDetaljiMerenja.RBrMerenja = " & intRbMerenja
+            strUslov = " AND " & If(blnArhiva, "tblDetaljiMerenjaArhiva", "tblDetaljiMerenja") & ".RBrMerenja = " & intRbMerenja
         End If
 
         Dim cmdNaziviAdreseKomitPrevPomocni As New OleDb.OleDbCommand
