@@ -73,9 +73,11 @@ Public NotInheritable Class clsSerijskiPortString
                 SPortVaga.Open()
             End If
         Catch UnA As UnauthorizedAccessException
+            UpisiDoneto(PorukaOGresci(UnA))
         Catch AzN As ArgumentNullException
             UpisiDoneto(PorukaOGresci(AzN))
         Catch IoE As IOException
+            UpisiDoneto(PorukaOGresci(IoE))
         Catch ex As Exception
             UpisiDoneto(PorukaOGresci(ex))
         End Try
@@ -138,8 +140,12 @@ Public NotInheritable Class clsSerijskiPortString
         DelegatZaCitanjeSaPorta.BeginInvoke(AddressOf GotovoCitanje, Nothing)
     End Sub
     Private Sub GotovoPisanje(ByVal PisanjeRezultat As IAsyncResult)
-        Dim strVraceno As String
-        strVraceno = DelegatZaUpisNaPort.EndInvoke(PisanjeRezultat)
+        Dim strVraceno As String = String.Empty
+        Try
+            strVraceno = DelegatZaUpisNaPort.EndInvoke(PisanjeRezultat)
+        Catch ex As Exception
+            UpisiDoneto(PorukaOGresci(ex))
+        End Try
         VrednostIzDrugeNiti(strVraceno)
     End Sub
     Private Sub GotovoCitanje(ByVal CekanjeRezultat As IAsyncResult)
