@@ -320,7 +320,9 @@ Public NotInheritable Class clsSifarnici : Implements IDisposable
             dtVagice.Clear()
             dtVagice.Load(cmdComand.ExecuteReader)
         Catch ex As OleDbException
+            PristupBazi.UpisiLog(ex.GetType.ToString, ex.Message, ex.StackTrace, "clsSifarnici - fncUcitajVage")
         Catch ex As Exception
+            PristupBazi.UpisiLog(ex.GetType.ToString, ex.Message, ex.StackTrace, "clsSifarnici - fncUcitajVage")
         Finally
             cmdComand.Dispose()
         End Try
@@ -346,7 +348,9 @@ Public NotInheritable Class clsSifarnici : Implements IDisposable
         Try
             dtDisplej.Load(cmdDisplej.ExecuteReader)
         Catch ex As OleDbException
+            PristupBazi.UpisiLog(ex.GetType.ToString, ex.Message, ex.StackTrace, "clsSifarnici - fncPodesavanjeDispleja")
         Catch ex As Exception
+            PristupBazi.UpisiLog(ex.GetType.ToString, ex.Message, ex.StackTrace, "clsSifarnici - fncPodesavanjeDispleja")
         Finally
             cmdDisplej.Dispose()
         End Try
@@ -996,6 +1000,10 @@ Public NotInheritable Class clsSifarnici : Implements IDisposable
 
         If IsNothing(daOperateri) Then
             KreirajAdaptereZaOperatere(blnServiserIliNe)
+        ElseIf blnServiserIliNe Then
+            daOperateri.SelectCommand.CommandText = "SELECT ID, ImeIPrezime, NivoPristupa, BrojLK, Lozinka, Aktivan FROM tblOperateri WHERE NivoPristupa = 1"
+        Else
+            daOperateri.SelectCommand.CommandText = "SELECT ID, ImeIPrezime, NivoPristupa, BrojLK, Lozinka, Aktivan FROM tblOperateri WHERE NOT NivoPristupa = 1"
         End If
 
         Try
@@ -1310,14 +1318,14 @@ FROM tblDetaljiMerenja WHERE ((Not (tblDetaljiMerenja.GodinaFK)=@Godina));
             trans.Commit()
             blnOK = True
         Catch ex As Exception
-            trans.Rollback()
+            If trans IsNot Nothing Then trans.Rollback()
         Finally
             PristupBazi.ZatvoriVezu()
             cmdPrebaciAGlava.Dispose()
             cmdPrebaciADetalji.Dispose()
             cmdObrisiMerenja.Dispose()
             cmdObrisiLogove.Dispose()
-            trans.Dispose()
+            If trans IsNot Nothing Then trans.Dispose()
         End Try
 
         Return blnOK
@@ -1352,6 +1360,14 @@ FROM tblDetaljiMerenja WHERE ((Not (tblDetaljiMerenja.GodinaFK)=@Godina));
                     daPrevoznici.UpdateCommand.Dispose()
                     daPrevoznici.DeleteCommand.Dispose()
                     daPrevoznici.Dispose()
+                End If
+
+                If Not IsNothing(daVozaci) Then
+                    daVozaci.SelectCommand.Dispose()
+                    daVozaci.InsertCommand.Dispose()
+                    daVozaci.UpdateCommand.Dispose()
+                    daVozaci.DeleteCommand.Dispose()
+                    daVozaci.Dispose()
                 End If
 
                 If Not IsNothing(daOperateri) Then
