@@ -164,6 +164,7 @@ Public Class clsStampa
             PristupBazi.UpisiLog(ex.GetType.ToString, ex.Message, ex.StackTrace, "clsStampa - fncStampanje")
             Return False
         Finally
+            printTool.Dispose()
             Report.Dispose()
             dsIzvorPodataka.Dispose()
         End Try

@@ -7,6 +7,7 @@ Imports System.IO
 
 Namespace DevExpress.XtraReports.UI
     Partial Public Class ReportPrintTool
+        Implements IDisposable
         Public Const PrintFile As String = "Stampa.txt"
         Private ReadOnly report As XtraReport
         Public Sub New(report As XtraReport)
@@ -24,6 +25,9 @@ Namespace DevExpress.XtraReports.UI
         End Sub
         Public Sub Print()
             File.WriteAllLines(PrintFile, ReportRenderer.Render(report))
+        End Sub
+        ' The preview window is disposed when it closes; nothing else is held.
+        Public Sub Dispose() Implements IDisposable.Dispose
         End Sub
     End Class
 
