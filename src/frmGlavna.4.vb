@@ -198,7 +198,7 @@ Partial Public Class frmGlavna
 
     ''' <summary>
     ''' Two scales exist only when some row uses a different port (column 3) than the first row.
-    ''' Scale 2 always takes row 1, not necessarily the row that differed.
+    ''' Scale 2 takes the first row whose port differs.
     ''' </summary>
     Private Sub DaLiJeJednaVaga()
         If dtVage.Rows.Count = 1 Then
@@ -208,7 +208,7 @@ Partial Public Class frmGlavna
         Dim strPrvaAdresa As String = dtVage.Rows(0)(3).ToString
         For Each drwRed As DataRow In dtVage.Rows
             If strPrvaAdresa <> CStr(drwRed(3)) Then
-                dtrAktivnaVaga2Podaci = dtVage.Rows(1)
+                dtrAktivnaVaga2Podaci = drwRed
 
                 blnJednaVaga = False
                 Exit Sub
