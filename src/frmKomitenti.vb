@@ -48,8 +48,11 @@ Public Class frmKomitenti
     End Sub
 
     Private Sub frmKomitenti_Closing(ByVal sender As Object, ByVal e As CancelEventArgs) Handles MyBase.Closing
-        ' An empty name skips saving entirely and leaves the cancel flag as it was.
-        If Len(txtNaziv.Text) = 0 Then Exit Sub
+        ' An empty name skips saving entirely and counts as cancelled.
+        If Len(txtNaziv.Text) = 0 Then
+            blnOtkazanoSnimanjeUnosa = True
+            Exit Sub
+        End If
 
         ' Pushes the value still held in the focused editor into the row, so the save below
         ' includes it.
@@ -164,6 +167,11 @@ Public Class frmKomitenti
 
     Private Sub grdPodaci_PreviewKeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles grdPodaci.PreviewKeyDown
         If e.KeyCode = Keys.Delete Then
+            If CInt(frmGlavna.PrijavaNaProgram(0)) <> 1 Then Exit Sub
+            If oSifarnik.fncPrebrojMerenja() <> 0 Then
+                PristupBazi.PrikaziPoruku(232, 44, "Pre brisanja zapisa, prvo obrišite povezana merenja.", "Brisanje")
+                Exit Sub
+            End If
             If PristupBazi.PrikaziPoruku(43, 44, "Jeste li sigurni da želite da obrišete zapis?", "Brisanje", PristupBazi.VrstaPoruke.Pitanje) = vbYes Then
                 GridView1.DeleteRow(GridView1.FocusedRowHandle)
 
