@@ -92,7 +92,7 @@ Public Class frmMaticniPodaci
         Else
             If Not oMaticniPodaci.SacuvajLokacije(dtVageLokacja) Then
                 If PristupBazi.PrikaziPoruku(37, 38, "Snimanje promena nije uspelo, želite li da prekinete unos?", "Snimanje", PristupBazi.VrstaPoruke.Pitanje) = MsgBoxResult.Yes Then
-                    dtMaticniPodaci.RejectChanges()
+                    dtVageLokacja.RejectChanges()
                 End If
             End If
         End If
@@ -106,8 +106,13 @@ Public Class frmMaticniPodaci
     End Sub
 
     Private Sub GridView1_InitNewRow(sender As Object, e As DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs) Handles GridView1.InitNewRow
-        ' The new row's ID comes from the current row count, not from the highest existing ID.
-        GridView1.SetRowCellValue(e.RowHandle, "ID", GridView1.RowCount)
+        ' The new row's ID comes from the highest existing ID, including deleted rows not yet saved.
+        Dim noviID As Integer = 0
+        For Each red As DataRow In dtVageLokacja.Rows
+            Dim verzija As DataRowVersion = If(red.RowState = DataRowState.Deleted, DataRowVersion.Original, DataRowVersion.Current)
+            If Not IsDBNull(red("ID", verzija)) Then noviID = Math.Max(noviID, CInt(red("ID", verzija)))
+        Next
+        GridView1.SetRowCellValue(e.RowHandle, "ID", noviID + 1)
     End Sub
 
 #End Region
