@@ -139,6 +139,12 @@ Partial Public Class frmMerenje
         If Not SnimatiPromene(dsMerenje) Then Exit Sub
         btnSnimi.Enabled = True
         btnSnimi.PerformClick()
+        If dsMerenje.HasChanges Then
+            e.Cancel = True
+            blnZatvaraLiSeForma = False
+            UkljuciVagu()
+            Exit Sub
+        End If
         ' The handler is removed before Close so the second close does not run this save again.
         RemoveHandler Me.Closing, AddressOf Me.frmMerenje_Closing
         Me.Close()
@@ -313,7 +319,7 @@ Partial Public Class frmMerenje
         Dim strRegistarskaOznaka As String = txtBrojVozila.Text
         If Len(strRegistarskaOznaka) = 0 Then Exit Sub
         Dim singTara As Single
-        If Len(txtPoznataTara.Text) <> 0 Then
+        If IsNumeric(txtPoznataTara.Text) Then
             singTara = txtPoznataTara.Text
         Else
             Exit Sub
@@ -440,7 +446,7 @@ Partial Public Class frmMerenje
             Else
                 PopuniPodatkeSaPrvogMerenja(dsPrvoMerenje)
             End If
-            dsMerenje.Dispose()
+            dsPrvoMerenje.Dispose()
         ElseIf intVrstaMerenje = 4 Then
             If Len(leIzborVozila.Text) <> 0 Then
                 txtBrojVozila.Text = leIzborVozila.Text
