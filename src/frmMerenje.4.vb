@@ -11,8 +11,8 @@ Partial Public Class frmMerenje
 
     ''' <summary>
     ''' With one scale on a single address there is nothing to switch, so a click does nothing. With
-    ''' two addresses only the caption and the active address change. Otherwise the other scale's
-    ''' data is loaded through PostaviAktivnuVagu.
+    ''' two addresses the caption, the active address and the active scale's row change. Otherwise
+    ''' the other scale's data is loaded through PostaviAktivnuVagu.
     ''' </summary>
     Private Sub lcgKontroleVage_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lcgKontroleVage.Click
         If frmGlavna.JednaVaga AndAlso Not frmGlavna.DveAdrese Then Exit Sub
@@ -35,8 +35,9 @@ Partial Public Class frmMerenje
                 End If
                 frmGlavna.AktivnaAdresa = CType(frmGlavna.PodaciOVagiDva("AdresaVage"), Byte)
             End If
-            ' The range flag is False only when both columns 11 and 12 are zero. A non-zero value
-            ' in either one sets it.
+            ' The range flag is False only when both columns 11 and 12 of the scale switched to are
+            ' zero. A non-zero value in either one sets it.
+            dtrAktivnaVagaPodaci = If(blnAktivnaVagajedan, frmGlavna.PodaciOVagiDva, frmGlavna.PodaciOVagiJedan)
             If CInt(dtrAktivnaVagaPodaci(11)) = 0 AndAlso CInt(dtrAktivnaVagaPodaci(12)) = 0 Then
                 blnKoristiLiSeOpseg = False
             Else
