@@ -49,6 +49,7 @@ Public Class frmOperateri
             ' Yes rolls back every unsaved change in dtPodaci, not only the current row.
             If PristupBazi.PrikaziPoruku(37, 38, "Snimanje promena nije uspelo, želite li da prekinete unos?", "Snimanje", PristupBazi.VrstaPoruke.Pitanje) = DialogResult.Yes Then
                 dtPodaci.RejectChanges()
+                btnNovi.Enabled = True
             Else
                 Exit Sub
             End If
@@ -92,15 +93,14 @@ Public Class frmOperateri
         grdPodaci.DataSource = dtPodaci
         oSifarnik.UcitajPravaPristupa(dtNivoiPristupa, blnServiser)
         oSifarnik.fncUcitajOperatere(dtPodaci, blnServiser)
-        ' An empty list starts with one blank row ready for input.
-        If dtPodaci.Rows.Count = 0 Then NoviUnos()
-
         If blnServiser Then
             lblNivoPristupa.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Never
 
             GridView1.Columns("NivoPristupa").Visible = False
             dtPodaci.Columns("NivoPristupa").DefaultValue = 1
         End If
+        ' An empty list starts with one blank row ready for input.
+        If dtPodaci.Rows.Count = 0 Then NoviUnos()
     End Sub
 
     Private Sub NoviUnos()
