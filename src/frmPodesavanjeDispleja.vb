@@ -49,6 +49,7 @@ Public Class frmPodesavanjeDispleja
                 ' Answering Yes rolls back every unsaved change in the table, including a row
                 ' added by NoviUnos.
                 dtDisplejovi.RejectChanges()
+                btnNovi.Enabled = True
             Else
             End If
         End If
