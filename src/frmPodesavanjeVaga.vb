@@ -56,6 +56,7 @@ Public Class frmPodesavanjeVaga
                 ' Yes discards every unsaved change in dtVage. No keeps them so the user can
                 ' retry.
                 dtVage.RejectChanges()
+                Me.btnNovi.Enabled = True
                 Exit Sub
             Else
                 Exit Sub
@@ -326,7 +327,7 @@ Public Class frmPodesavanjeVaga
             ' two characters are dropped. For example, sending "07SN" and reading "07123456"
             ' leaves "123456".
             If Len(strAdresaVage) <> 0 Then
-                If Len(strPom) <> 0 Then strPom = Mid(strPom, 3, Len(strPom) - 2)
+                If Len(strPom) <> 0 Then strPom = Mid(strPom, 3)
             End If
 
             txtSN.Text = strPom
