@@ -51,7 +51,10 @@ Partial Public Class frmPrevoznici
     Private Sub frmPrevoznici_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         With txtNaziv
             ' An empty name skips saving on close, so a blank new row is never written.
-            If Len(.Text) = 0 Then Exit Sub
+            If Len(.Text) = 0 Then
+                If blnSamoUnos Then blnOtkazanoSnimanjeUnosa = True
+                Exit Sub
+            End If
             ' Pushes any pending text from the bound editors into the current row before changes
             ' are checked.
             Me.BindingContext(dtPodaci).EndCurrentEdit()
