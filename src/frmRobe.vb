@@ -49,15 +49,19 @@ Public Class frmRobe
   End Sub
 
   Private Sub frmRobe_Closing(sender As Object, e As CancelEventArgs) Handles MyBase.Closing
-    ' With an empty name, the form closes without saving and blnOtkazanoSnimanjeUnosa keeps its
-    ' previous value.
-    If Len(txtNaziv.Text) = 0 Then Return
+    ' With an empty name, the form closes without saving and blnOtkazanoSnimanjeUnosa is set to
+    ' True.
+    If Len(txtNaziv.Text) = 0 Then
+      blnOtkazanoSnimanjeUnosa = True
+      Return
+    End If
     ' Pushes the value still in the focused editor into the bound row. Without it, the last edit
     ' is missing from the change check and the save.
     Me.BindingContext(dtPodaci).EndCurrentEdit()
     If PristupBazi.SnimatiPromene(dtPodaci) Then
       If Not oSifarnik.SacuvajRobe(dtPodaci) Then
         If PristupBazi.PrikaziPoruku(37, 38, "Snimanje promena nije uspelo, želite li da prekinete unos?", "Snimanje", PristupBazi.VrstaPoruke.Pitanje) = MsgBoxResult.Yes Then
+          blnOtkazanoSnimanjeUnosa = True
         Else
           ' Keeps the form open so the user can correct the data and save again.
           e.Cancel = True
