@@ -46,22 +46,9 @@ Public Class frmLogin
     End Sub
 
     Private Sub frmLogin_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
-        Dim tblTemp As DataTable
-
         If e.KeyCode = Keys.L Then
             If e.Shift AndAlso e.Control AndAlso e.Alt Then
-                tblTemp = objLogin.fncTabelaOperater
-                dtrPodaciOOperateru = tblTemp.NewRow
-
-                dtrPodaciOOperateru(0) = 0
-                dtrPodaciOOperateru(1) = "Administrator"
-                dtrPodaciOOperateru(2) = 1
-                dtrPodaciOOperateru(3) = True
-
-                tblTemp.Dispose()
-
-                Close()
-                DialogResult = DialogResult.OK
+                btnPrijava.PerformClick()
             End If
         End If
     End Sub
