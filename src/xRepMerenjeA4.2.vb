@@ -87,6 +87,23 @@ Partial Public Class xRepMerenjeA4
 
     End Sub
     Private Sub IskljuciNepopunejnaPolja()
+        xLblRoba.Visible = True
+        xCellRoba.Visible = True
+        xLblKomitent1.Visible = True
+        xCellKomitent1.Visible = True
+        xLblKomitent2.Visible = True
+        xCellKomitent2.Visible = True
+        xLblKomitent3.Visible = True
+        xCellKomitent3.Visible = True
+        xLblPrevoznik1.Visible = True
+        xCellPrevoznik1.Visible = True
+        xLblPrevoznik2.Visible = True
+        xCellPrevoznik2.Visible = True
+        xLblPrevoznik3.Visible = True
+        xCellPrevoznik3.Visible = True
+        xLblUpisanaTara.Visible = True
+        xLblUpisanaTaraKG.Visible = True
+        xCellUpisanaTara.Visible = True
 
         If Len(GetCurrentColumnValue("RobaNaziv").ToString()) = 0 Then
             xLblRoba.Visible = False
@@ -142,6 +159,10 @@ Partial Public Class xRepMerenjeA4
     Private Sub Detail1_BeforePrint(ByVal sender As Object, ByVal e As CancelEventArgs) Handles Detail1.BeforePrint
         ' Reads the current weighing row, not the master record. A DBNull value has empty text, so
         ' it hides the packaging cells just like a zero.
+        xLblAmbalaza.Visible = True
+        xLblAmbalaza1.Visible = True
+        xLblAmbalazaKG.Visible = True
+        xCellAmbalaza.Visible = True
         If Len(DetailReport.GetCurrentColumnValue("Ambalaza").ToString()) = 0 Then
             xLblAmbalaza.Visible = False
             xLblAmbalaza1.Visible = False
