@@ -98,40 +98,61 @@ Partial Public Class xRepMerenje_170x127_
         If Len(GetCurrentColumnValue("RobaNaziv").ToString) = 0 Then
             xLblRoba.Visible = False
             xCellRoba.Visible = False
+        Else
+            xLblRoba.Visible = True
+            xCellRoba.Visible = True
         End If
 
         If Len(GetCurrentColumnValue("KomitentNaziv").ToString) = 0 Then
             xLblKomitent1.Visible = False
             xCellKomitent1.Visible = False
+        Else
+            xLblKomitent1.Visible = True
+            xCellKomitent1.Visible = True
         End If
 
         If Len(GetCurrentColumnValue("KomitentAdresa").ToString) = 0 Then
             xLblKomitent2.Visible = False
             xCellKomitent2.Visible = False
+        Else
+            xLblKomitent2.Visible = True
+            xCellKomitent2.Visible = True
         End If
 
         If Len(GetCurrentColumnValue("KomitentTelefon").ToString) = 0 Then
             xLblKomitent3.Visible = False
             xCellKomitent3.Visible = False
+        Else
+            xLblKomitent3.Visible = True
+            xCellKomitent3.Visible = True
         End If
 
         If Len(GetCurrentColumnValue("PrevoznikNaziv").ToString) = 0 Then
             xLblPrevoznik1.Visible = False
             xCellPrevoznik1.Visible = False
+        Else
+            xLblPrevoznik1.Visible = True
+            xCellPrevoznik1.Visible = True
         End If
 
         If Len(GetCurrentColumnValue("PrevoznikAdresa").ToString) = 0 Then
             xLblPrevoznik2.Visible = False
             xCellPrevoznik2.Visible = False
+        Else
+            xLblPrevoznik2.Visible = True
+            xCellPrevoznik2.Visible = True
         End If
 
         If Len(GetCurrentColumnValue("PrevoznikTelefon").ToString) = 0 Then
             xLblPrevoznik3.Visible = False
             xCellPrevoznik3.Visible = False
+        Else
+            xLblPrevoznik3.Visible = True
+            xCellPrevoznik3.Visible = True
         End If
 
         ' A missing tara hides the tara label, unit and cell, and a zero tara hides them too. A
-        ' non-zero tara leaves them as they were.
+        ' non-zero tara shows them.
         If Len(GetCurrentColumnValue("PoznataTara").ToString) = 0 Then 'ne postoji podatak o TARI
             xLblUpisanaTara.Visible = False
             xLblUpisanaTaraKG.Visible = False
@@ -141,6 +162,10 @@ Partial Public Class xRepMerenje_170x127_
                 xLblUpisanaTara.Visible = False
                 xLblUpisanaTaraKG.Visible = False
                 xCellUpisanaTara.Visible = False
+            Else
+                xLblUpisanaTara.Visible = True
+                xLblUpisanaTaraKG.Visible = True
+                xCellUpisanaTara.Visible = True
             End If
 
         End If
@@ -170,6 +195,11 @@ Partial Public Class xRepMerenje_170x127_
                 xLblAmbalazaKG.Visible = False
                 xLblAmbalaza1.Visible = False
                 xCellAmbalaza.Visible = False
+            Else
+                xLblAmbalaza.Visible = True
+                xLblAmbalazaKG.Visible = True
+                xLblAmbalaza1.Visible = True
+                xCellAmbalaza.Visible = True
             End If
         End If
 
