@@ -178,6 +178,11 @@ Public Class xRepMerenje_95x150_
                 Me.xLblAmbalaza1.Visible = False
                 Me.xLblAmbalazaKG.Visible = False
                 Me.xCellAmbalaza.Visible = False
+            Else
+                Me.xLblAmbalaza.Visible = True
+                Me.xLblAmbalaza1.Visible = True
+                Me.xLblAmbalazaKG.Visible = True
+                Me.xCellAmbalaza.Visible = True
             End If
         End If
 
