@@ -249,52 +249,58 @@ Public NotInheritable Class clsDFWL
     ''' away instead of queueing again. RemoveAt(0) then removes the entry just sent.
     ''' </summary>
     Private Sub UpisiKomanduNaCekanju()
-        If NizKomandi.Count = 0 Then
-            Exit Sub
-        End If
+        SyncLock NizKomandi
+            If NizKomandi.Count = 0 Then
+                Exit Sub
+            End If
 
-        ' Codes: 0 TARE, 1 ZERO, 3 CLEAR, 4 READ, 5 SN. Any other code is sent as READ.
-        Select Case NizKomandi(0)
-            Case 0I
-                Tara()
+            ' Codes: 0 TARE, 1 ZERO, 3 CLEAR, 4 READ, 5 SN. Any other code is sent as READ.
+            Select Case NizKomandi(0)
+                Case 0I
+                    Tara()
 
-            Case 1I
-                Nula()
+                Case 1I
+                    Nula()
 
-            Case 3I
-                ResetMedjuspoja()
+                Case 3I
+                    ResetMedjuspoja()
 
-            Case 4I
-                TrenutniRezultat()
+                Case 4I
+                    TrenutniRezultat()
 
-            Case 5I
-                SerijskiBroj()
+                Case 5I
+                    SerijskiBroj()
 
-            Case Else
-                TrenutniRezultat()
-        End Select
-        NizKomandi.RemoveAt(0)
+                Case Else
+                    TrenutniRezultat()
+            End Select
+            NizKomandi.RemoveAt(0)
+        End SyncLock
     End Sub
     Private Sub TrenutniRezultat()
-        ' While a reply is pending, the request is queued. Queued duplicates are kept, and each
-        ' one is sent in turn.
-        If blnZapocetaKomanda Then
-            NizKomandi.Add(4I)
-            Exit Sub
-        End If
+        SyncLock NizKomandi
+            ' While a reply is pending, the request is queued. Queued duplicates are kept, and each
+            ' one is sent in turn.
+            If blnZapocetaKomanda Then
+                NizKomandi.Add(4I)
+                Exit Sub
+            End If
 
-        objSerijskiPort.UpisiNaPort(String.Concat(strAdresa, "READ", vbCrLf))
-        blnZapocetaKomanda = True
+            objSerijskiPort.UpisiNaPort(String.Concat(strAdresa, "READ", vbCrLf))
+            blnZapocetaKomanda = True
+        End SyncLock
     End Sub
     Public Sub Tara()
+        SyncLock NizKomandi
 
-        If blnZapocetaKomanda Then
-            NizKomandi.Add(0I)
-            Exit Sub
-        End If
-        objSerijskiPort.UpisiNaPort(String.Concat(strAdresa, "TARE", vbCrLf))
-        blnZapocetaKomanda = True
+            If blnZapocetaKomanda Then
+                NizKomandi.Add(0I)
+                Exit Sub
+            End If
+            objSerijskiPort.UpisiNaPort(String.Concat(strAdresa, "TARE", vbCrLf))
+            blnZapocetaKomanda = True
 
+        End SyncLock
     End Sub
 
     Public Sub Nula()

@@ -36,6 +36,7 @@ Public NotInheritable Class clsEV908L
         If Not Me.disposed Then
             If disposing Then
                 Me.NizKomandi.Clear()
+                Me.Stoperica.Dispose()
                 Me.objSerijskiPort.Dispose()
             End If
         End If
@@ -100,54 +101,60 @@ Public NotInheritable Class clsEV908L
     End Sub
 
     Private Sub UpisiKomanduNaCekanju()
-        If Me.NizKomandi.Count = 0 Then Exit Sub
-        Select Case Me.NizKomandi(0)
-            Case 0
-                Me.Tara()
-            Case 1
-                Me.Nula()
-            Case 3
-                Me.ResetMedjuspoja()
-            Case 4
-                Me.TrenutniRezultat()
-            Case Else
-                Me.TrenutniRezultat()
-        End Select
-        ' The entry is removed only after the call. If a command is still pending, the call
-        ' appends its code again, so the head moves to the tail rather than being lost.
-        Me.NizKomandi.RemoveAt(0)
+        SyncLock Me.NizKomandi
+            If Me.NizKomandi.Count = 0 Then Exit Sub
+            Select Case Me.NizKomandi(0)
+                Case 0
+                    Me.Tara()
+                Case 1
+                    Me.Nula()
+                Case 3
+                    Me.ResetMedjuspoja()
+                Case 4
+                    Me.TrenutniRezultat()
+                Case Else
+                    Me.TrenutniRezultat()
+            End Select
+            ' The entry is removed only after the call. If a command is still pending, the call
+            ' appends its code again, so the head moves to the tail rather than being lost.
+            Me.NizKomandi.RemoveAt(0)
+        End SyncLock
     End Sub
 
     Public Sub TrenutniRezultat()
+        SyncLock Me.NizKomandi
 
-        '*** Read measurement result command
-        'Command string to the balance: M
-        If Me.blnZapocetaKomanda Then
-            Me.NizKomandi.Add(4)
-            Exit Sub
-        End If
-        Dim bytKomanda(1) As Byte
-        ' The address goes out with bit 7 set. Addresses above 127 make CByte throw
-        ' OverflowException. 77 is ASCII "M".
-        bytKomanda(0) = CByte(Me.bytAdresaVage + 128)
-        bytKomanda(1) = 77
-        Me.blnZapocetaKomanda = True
-        Me.objSerijskiPort.UpisiNaPort(bytKomanda)
+            '*** Read measurement result command
+            'Command string to the balance: M
+            If Me.blnZapocetaKomanda Then
+                Me.NizKomandi.Add(4)
+                Exit Sub
+            End If
+            Dim bytKomanda(1) As Byte
+            ' The address goes out with bit 7 set. Addresses above 127 make CByte throw
+            ' OverflowException. 77 is ASCII "M".
+            bytKomanda(0) = CByte(Me.bytAdresaVage + 128)
+            bytKomanda(1) = 77
+            Me.blnZapocetaKomanda = True
+            Me.objSerijskiPort.UpisiNaPort(bytKomanda)
+        End SyncLock
     End Sub
 
     Public Sub Tara()
-        '*** Tare command
-        'Command string to the balance: T
-        If Me.blnZapocetaKomanda Then
-            Me.NizKomandi.Add(0)
-            Exit Sub
-        End If
-        Dim bytKomanda(1) As Byte
-        bytKomanda(0) = CByte(Me.bytAdresaVage + 128)
-        ' 84 is ASCII "T".
-        bytKomanda(1) = 84
-        Me.blnZapocetaKomanda = True
-        Me.objSerijskiPort.UpisiNaPort(bytKomanda)
+        SyncLock Me.NizKomandi
+            '*** Tare command
+            'Command string to the balance: T
+            If Me.blnZapocetaKomanda Then
+                Me.NizKomandi.Add(0)
+                Exit Sub
+            End If
+            Dim bytKomanda(1) As Byte
+            bytKomanda(0) = CByte(Me.bytAdresaVage + 128)
+            ' 84 is ASCII "T".
+            bytKomanda(1) = 84
+            Me.blnZapocetaKomanda = True
+            Me.objSerijskiPort.UpisiNaPort(bytKomanda)
+        End SyncLock
     End Sub
 
     Public Sub Nula()
