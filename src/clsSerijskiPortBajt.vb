@@ -150,7 +150,13 @@ Public NotInheritable Class clsSerijskiPortBajt
     End Sub
     Private Sub GotovoPisanje(ByVal PisanjeRezultat As IAsyncResult)
         Dim bytVraceno() As Byte
-        bytVraceno = DelegatZaUpisNaPort.EndInvoke(PisanjeRezultat)
+        Try
+            bytVraceno = DelegatZaUpisNaPort.EndInvoke(PisanjeRezultat)
+        Catch ex As Exception
+            UpisiDoneto(ex.Message & vbNewLine & "18")
+            ReDim bytVraceno(0)
+            bytVraceno(0) = &H7
+        End Try
         If bytVraceno Is Nothing Then
             ReDim bytVraceno(0)
             bytVraceno(0) = &H6
