@@ -181,6 +181,11 @@ Partial Public Class frmPrevoznici
 
     Private Sub grdPodaci_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles grdPodaci.PreviewKeyDown
         If e.KeyCode = Keys.Delete Then
+            If CInt(frmGlavna.PrijavaNaProgram(0)) <> 1 Then Exit Sub
+            If oSifarnik.fncPrebrojMerenja() <> 0 Then
+                PristupBazi.PrikaziPoruku(232, 44, "Pre brisanja zapisa, prvo obrišite povezana merenja.", "Brisanje")
+                Exit Sub
+            End If
             If PristupBazi.PrikaziPoruku(43, 44, "Jeste li sigurni da želite da obrišete zapis?", "Brisanje", PristupBazi.VrstaPoruke.Pitanje) = MsgBoxResult.Yes Then
 
                 GridView1.DeleteRow(GridView1.FocusedRowHandle)

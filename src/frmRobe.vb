@@ -162,6 +162,11 @@ Public Class frmRobe
 
   Private Sub grdPodaci_PreviewKeyDown(sender As Object, e As PreviewKeyDownEventArgs) Handles grdPodaci.PreviewKeyDown
     If e.KeyCode = Keys.Delete Then
+      If CInt(frmGlavna.PrijavaNaProgram(0)) <> 1 Then Return
+      If oSifarnik.fncPrebrojMerenja() <> 0 Then
+        PristupBazi.PrikaziPoruku(232, 44, "Pre brisanja zapisa, prvo obrišite povezana merenja.", "Brisanje")
+        Return
+      End If
       If PristupBazi.PrikaziPoruku(43, 44, "Jeste li sigurni da želite da obrišete zapis?", "Brisanje", PristupBazi.VrstaPoruke.Pitanje) = MsgBoxResult.Yes Then
         Me.GridView1.DeleteRow(Me.GridView1.FocusedRowHandle)
         If Not oSifarnik.SacuvajRobe(dtPodaci) Then

@@ -94,6 +94,7 @@ Public Class frmVozaci
         Handles grdVozaci.PreviewKeyDown
         Dim iRes As Integer
         If e.KeyCode <> Keys.Delete Then Exit Sub
+        If CInt(frmGlavna.PrijavaNaProgram(0)) <> 1 Then Exit Sub
         iRes = PrikaziPoruku(43, 44, "Jeste li sigurni da želite da obrišete zapis?", "Brisanje", VrstaPoruke.Pitanje)
         If iRes <> vbYes Then Exit Sub
         ' The row is removed from the table and saved immediately; if saving fails and the user
