@@ -93,6 +93,7 @@ Public Class frmKomitenti
                 ' RejectChanges reverts every unsaved change in the table and also drops a row
                 ' added by NoviUnos.
                 dtPodaci.RejectChanges()
+                If Not Modal Then btnNovi.Enabled = True
                 Exit Sub
             Else
                 Exit Sub

@@ -100,6 +100,7 @@ Partial Public Class frmPrevoznici
                     ' Discards every unsaved change, including a pending new row; answering No
                     ' keeps the edits for another try.
                     dtPodaci.RejectChanges()
+                    If Not Me.Modal Then btnNovi.Enabled = True
                 End If
             Else
                 ' In modal entry mode the New button stays disabled, allowing only one carrier per

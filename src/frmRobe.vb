@@ -88,6 +88,7 @@ Public Class frmRobe
       If PristupBazi.PrikaziPoruku(37, 38, "Snimanje promena nije uspelo, želite li da prekinete unos?", "Snimanje", PristupBazi.VrstaPoruke.Pitanje) = MsgBoxResult.Yes Then
         ' RejectChanges undoes every unsaved change in the table, not only the row that failed.
         dtPodaci.RejectChanges()
+        If Not Me.Modal Then btnNovi.Enabled = True
       Else
 
       End If

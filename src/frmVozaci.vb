@@ -54,6 +54,7 @@ Public Class frmVozaci
                 ' RejectChanges discards every unsaved change in the table, not only the current
                 ' row.
                 dtPodaci.RejectChanges()
+                If Not Me.Modal Then btnNovi.Enabled = True
             Else
             End If
         End If
