@@ -228,7 +228,7 @@ Public NotInheritable Class clsDFWL
                 Else
                     ' Drops the two-character address prefix so the display gets the same text
                     ' with or without an address, e.g. "07XXXX" becomes "XXXX".
-                    strDispleyString = Mid(strOdgovorVage, 3, Len(strOdgovorVage) - 2)
+                    strDispleyString = Mid(strOdgovorVage, 3)
                 End If
 
                 objSerijskiPortDisplej.UpisiNaPort(strDispleyString & vbCrLf)
