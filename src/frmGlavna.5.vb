@@ -168,6 +168,9 @@ Partial Public Class frmGlavna
     End Sub
 
     Private Sub frmGlavna_Closing(sender As Object, e As CancelEventArgs) Handles Me.Closing
+        ' A window that kept itself open, such as a weighing whose save was refused, cancels this
+        ' close too, and the scales stay on.
+        If e.Cancel Then Exit Sub
         ' The flag is set before communication is stopped so that other code can tell the form is
         ' closing.
         blnZatvaranje = True
