@@ -269,6 +269,11 @@ Public Class MerenjeTests
         Assert.Equal("0", Red("SELECT COUNT(*) FROM tblMerenje"))
         frm = Otvori(Glavna.btnOsnovnoMerenje)
         frm.txtImeIPrezime.Text = "Drugi"
+        ' A save refused on closing keeps the window and its entry, and the live weight goes on.
+        Postavi(frm, 0)
+        Assert.Contains(Odgovori(Sub() frm.Close(), DialogResult.Yes), Function(s) s.Contains("Težina je nula (0)."))
+        Assert.Single(Glavna.MdiChildren)
+        Postavi(frm, 12340)
         Assert.Contains(Odgovori(Sub() frm.Close(), DialogResult.Yes), Function(s) s.Contains("Želite li da snimite promene?"))
         Assert.Empty(Glavna.MdiChildren)
         Assert.Equal("1|Drugi|12340", Red("SELECT IDFk, Vozac, Izmereno FROM tblDetaljiMerenja"))

@@ -111,6 +111,9 @@ Public Class SifarniciTests
         frm.GridView1.FocusedRowHandle = 1
         Assert.Contains(Odgovori(Sub() frm.btnObrisi.PerformClick(), DialogResult.Yes), Function(s) s.Contains("prvo obrišite povezana merenja"))
         Assert.Equal("3", Red("SELECT Count(*) FROM tblKomitenti"))
+        ' So does the Delete key on the list.
+        Assert.Contains(PritisniDelete(frm.grdPodaci), Function(s) s.Contains("prvo obrišite povezana merenja"))
+        Assert.Equal("3", Red("SELECT Count(*) FROM tblKomitenti"))
         Upit("DELETE FROM tblMerenje")
         Dim lstPoruke As List(Of String) = Odgovori(Sub() frm.btnObrisi.PerformClick(), DialogResult.Yes)
         Assert.Equal(2, lstPoruke.Count)
@@ -118,7 +121,7 @@ Public Class SifarniciTests
         Assert.Contains("Uspešno", lstPoruke(1))
         Assert.Equal("1|3", String.Join("|", Upit("SELECT ID FROM tblKomitenti ORDER BY ID").Rows.Cast(Of DataRow).Select(Function(r) r(0))))
         Assert.Equal(2, frm.GridView1.DataRowCount)
-        ' The Delete key on the list removes the focused row after the question (the code checks no weighings there).
+        ' The Delete key on the list removes the focused row after the question.
         frm.GridView1.FocusedRowHandle = 1
         Assert.Single(PritisniDelete(frm.grdPodaci))
         Assert.Equal("1", Red("SELECT ID FROM tblKomitenti"))

@@ -31,9 +31,22 @@ Public Class StampaTests
                 End Using
                 PristupBazi.ZatvoriVezu()
                 Dim strTekst As String = File.ReadAllText("Stampa.txt")
-                For Each strDeo As String In {"Korisnik vage", "7/" & g, "Agro", "Trans", "Kukuruz", "15000", "40000", "24800", "RUČNO UPISANO MERENJE"}
+                For Each strDeo As String In {"Korisnik vage", "7/" & g, "Agro", "Trans", "Kukuruz", "15000", "40000", "24800", "Ambalaža:", "RUČNO UPISANO MERENJE"}
                     Assert.True(strTekst.Contains(strDeo), "layout " & i & " lacks " & strDeo & ":" & vbLf & strTekst)
                 Next
+            Next
+            ' Kind 2 prints only the step asked for, from the weighings and from the archive.
+            Upit("INSERT INTO tblMerenjeArhiva SELECT * FROM tblMerenje; INSERT INTO tblDetaljiMerenjaArhiva SELECT * FROM tblDetaljiMerenja")
+            For Each blnArhiva As Boolean In {False, True}
+                File.Delete("Stampa.txt")
+                PristupBazi.OtvoriVezu()
+                Using oMerenje As New clsMerenje
+                    oMerenje.OdstampajMerenje(7, g, 1, 2, blnArhiva)
+                End Using
+                PristupBazi.ZatvoriVezu()
+                Dim strTekst As String = File.ReadAllText("Stampa.txt")
+                Assert.Contains("15000", strTekst)
+                Assert.DoesNotContain("40000", strTekst)
             Next
         Finally
             Environment.CurrentDirectory = strRadniFolder
