@@ -159,13 +159,11 @@ Public NotInheritable Class clsDFWL
     Public Sub IskljuciVagu(blnZatvoritiPort As Boolean)
         If blnStalanPrenos Then
             Try
-                ' While the worker runs, this only asks it to stop and waits 500 ms, then returns
-                ' without closing the port. The port is closed only on a call made after the
-                ' worker has finished.
+                ' While the worker runs, this asks it to stop and waits 500 ms before the port is
+                ' closed.
                 If PozadinacPort.IsBusy Then
                     PozadinacPort.CancelAsync()
                     Thread.Sleep(500)
-                    Exit Sub
                 End If
                 objSerijskiPort.ZatvoriPort()
             Catch ex As Exception
@@ -230,7 +228,7 @@ Public NotInheritable Class clsDFWL
                 Else
                     ' Drops the two-character address prefix so the display gets the same text
                     ' with or without an address, e.g. "07XXXX" becomes "XXXX".
-                    strDispleyString = Mid(strOdgovorVage, 3, Len(strOdgovorVage) - 2)
+                    strDispleyString = Mid(strOdgovorVage, 3)
                 End If
 
                 objSerijskiPortDisplej.UpisiNaPort(strDispleyString & vbCrLf)
@@ -251,52 +249,58 @@ Public NotInheritable Class clsDFWL
     ''' away instead of queueing again. RemoveAt(0) then removes the entry just sent.
     ''' </summary>
     Private Sub UpisiKomanduNaCekanju()
-        If NizKomandi.Count = 0 Then
-            Exit Sub
-        End If
+        SyncLock NizKomandi
+            If NizKomandi.Count = 0 Then
+                Exit Sub
+            End If
 
-        ' Codes: 0 TARE, 1 ZERO, 3 CLEAR, 4 READ, 5 SN. Any other code is sent as READ.
-        Select Case NizKomandi(0)
-            Case 0I
-                Tara()
+            ' Codes: 0 TARE, 1 ZERO, 3 CLEAR, 4 READ, 5 SN. Any other code is sent as READ.
+            Select Case NizKomandi(0)
+                Case 0I
+                    Tara()
 
-            Case 1I
-                Nula()
+                Case 1I
+                    Nula()
 
-            Case 3I
-                ResetMedjuspoja()
+                Case 3I
+                    ResetMedjuspoja()
 
-            Case 4I
-                TrenutniRezultat()
+                Case 4I
+                    TrenutniRezultat()
 
-            Case 5I
-                SerijskiBroj()
+                Case 5I
+                    SerijskiBroj()
 
-            Case Else
-                TrenutniRezultat()
-        End Select
-        NizKomandi.RemoveAt(0)
+                Case Else
+                    TrenutniRezultat()
+            End Select
+            NizKomandi.RemoveAt(0)
+        End SyncLock
     End Sub
     Private Sub TrenutniRezultat()
-        ' While a reply is pending, the request is queued. Queued duplicates are kept, and each
-        ' one is sent in turn.
-        If blnZapocetaKomanda Then
-            NizKomandi.Add(4I)
-            Exit Sub
-        End If
+        SyncLock NizKomandi
+            ' While a reply is pending, the request is queued. Queued duplicates are kept, and each
+            ' one is sent in turn.
+            If blnZapocetaKomanda Then
+                NizKomandi.Add(4I)
+                Exit Sub
+            End If
 
-        objSerijskiPort.UpisiNaPort(String.Concat(strAdresa, "READ", vbCrLf))
-        blnZapocetaKomanda = True
+            objSerijskiPort.UpisiNaPort(String.Concat(strAdresa, "READ", vbCrLf))
+            blnZapocetaKomanda = True
+        End SyncLock
     End Sub
     Public Sub Tara()
+        SyncLock NizKomandi
 
-        If blnZapocetaKomanda Then
-            NizKomandi.Add(0I)
-            Exit Sub
-        End If
-        objSerijskiPort.UpisiNaPort(String.Concat(strAdresa, "TARE", vbCrLf))
-        blnZapocetaKomanda = True
+            If blnZapocetaKomanda Then
+                NizKomandi.Add(0I)
+                Exit Sub
+            End If
+            objSerijskiPort.UpisiNaPort(String.Concat(strAdresa, "TARE", vbCrLf))
+            blnZapocetaKomanda = True
 
+        End SyncLock
     End Sub
 
     Public Sub Nula()
@@ -687,9 +691,8 @@ Public NotInheritable Class clsDFWL
                 ' Cancellation is checked only here, so a read that is already blocking finishes
                 ' before the worker stops.
                 If PozadinacPort.CancellationPending Then
-                    ' This is a plain Return without e.Cancel, so the completion handler gets an
-                    ' empty string and reports it as a reading.
-                    e.Result = ""
+                    ' The worker is marked as cancelled, so the completion handler raises no event.
+                    e.Cancel = True
                     Return
                 End If
 
@@ -769,7 +772,7 @@ Public NotInheritable Class clsDFWL
 
     Private Sub PozadinacPortJedan_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles PozadinacPort.RunWorkerCompleted
         Dim clsDogadjaj As clsVagaDogadjajiPodatak
-        If IsNothing(e.Result) = False Then
+        If e.Cancelled = False AndAlso IsNothing(e.Result) = False Then
             clsDogadjaj = New clsVagaDogadjajiPodatak
             With clsDogadjaj
                 .PodatakSaVageString = e.Result.ToString

@@ -51,7 +51,10 @@ Partial Public Class frmPrevoznici
     Private Sub frmPrevoznici_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         With txtNaziv
             ' An empty name skips saving on close, so a blank new row is never written.
-            If Len(.Text) = 0 Then Exit Sub
+            If Len(.Text) = 0 Then
+                If blnSamoUnos Then blnOtkazanoSnimanjeUnosa = True
+                Exit Sub
+            End If
             ' Pushes any pending text from the bound editors into the current row before changes
             ' are checked.
             Me.BindingContext(dtPodaci).EndCurrentEdit()
@@ -97,6 +100,7 @@ Partial Public Class frmPrevoznici
                     ' Discards every unsaved change, including a pending new row; answering No
                     ' keeps the edits for another try.
                     dtPodaci.RejectChanges()
+                    If Not Me.Modal Then btnNovi.Enabled = True
                 End If
             Else
                 ' In modal entry mode the New button stays disabled, allowing only one carrier per
@@ -178,6 +182,11 @@ Partial Public Class frmPrevoznici
 
     Private Sub grdPodaci_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles grdPodaci.PreviewKeyDown
         If e.KeyCode = Keys.Delete Then
+            If CInt(frmGlavna.PrijavaNaProgram(0)) <> 1 Then Exit Sub
+            If oSifarnik.fncPrebrojMerenja() <> 0 Then
+                PristupBazi.PrikaziPoruku(232, 44, "Pre brisanja zapisa, prvo obrišite povezana merenja.", "Brisanje")
+                Exit Sub
+            End If
             If PristupBazi.PrikaziPoruku(43, 44, "Jeste li sigurni da želite da obrišete zapis?", "Brisanje", PristupBazi.VrstaPoruke.Pitanje) = MsgBoxResult.Yes Then
 
                 GridView1.DeleteRow(GridView1.FocusedRowHandle)

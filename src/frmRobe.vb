@@ -49,15 +49,19 @@ Public Class frmRobe
   End Sub
 
   Private Sub frmRobe_Closing(sender As Object, e As CancelEventArgs) Handles MyBase.Closing
-    ' With an empty name, the form closes without saving and blnOtkazanoSnimanjeUnosa keeps its
-    ' previous value.
-    If Len(txtNaziv.Text) = 0 Then Return
+    ' With an empty name, the form closes without saving and blnOtkazanoSnimanjeUnosa is set to
+    ' True.
+    If Len(txtNaziv.Text) = 0 Then
+      blnOtkazanoSnimanjeUnosa = True
+      Return
+    End If
     ' Pushes the value still in the focused editor into the bound row. Without it, the last edit
     ' is missing from the change check and the save.
     Me.BindingContext(dtPodaci).EndCurrentEdit()
     If PristupBazi.SnimatiPromene(dtPodaci) Then
       If Not oSifarnik.SacuvajRobe(dtPodaci) Then
         If PristupBazi.PrikaziPoruku(37, 38, "Snimanje promena nije uspelo, želite li da prekinete unos?", "Snimanje", PristupBazi.VrstaPoruke.Pitanje) = MsgBoxResult.Yes Then
+          blnOtkazanoSnimanjeUnosa = True
         Else
           ' Keeps the form open so the user can correct the data and save again.
           e.Cancel = True
@@ -84,6 +88,7 @@ Public Class frmRobe
       If PristupBazi.PrikaziPoruku(37, 38, "Snimanje promena nije uspelo, želite li da prekinete unos?", "Snimanje", PristupBazi.VrstaPoruke.Pitanje) = MsgBoxResult.Yes Then
         ' RejectChanges undoes every unsaved change in the table, not only the row that failed.
         dtPodaci.RejectChanges()
+        If Not Me.Modal Then btnNovi.Enabled = True
       Else
 
       End If
@@ -158,6 +163,11 @@ Public Class frmRobe
 
   Private Sub grdPodaci_PreviewKeyDown(sender As Object, e As PreviewKeyDownEventArgs) Handles grdPodaci.PreviewKeyDown
     If e.KeyCode = Keys.Delete Then
+      If CInt(frmGlavna.PrijavaNaProgram(0)) <> 1 Then Return
+      If oSifarnik.fncPrebrojMerenja() <> 0 Then
+        PristupBazi.PrikaziPoruku(232, 44, "Pre brisanja zapisa, prvo obrišite povezana merenja.", "Brisanje")
+        Return
+      End If
       If PristupBazi.PrikaziPoruku(43, 44, "Jeste li sigurni da želite da obrišete zapis?", "Brisanje", PristupBazi.VrstaPoruke.Pitanje) = MsgBoxResult.Yes Then
         Me.GridView1.DeleteRow(Me.GridView1.FocusedRowHandle)
         If Not oSifarnik.SacuvajRobe(dtPodaci) Then

@@ -54,6 +54,7 @@ Public Class frmVozaci
                 ' RejectChanges discards every unsaved change in the table, not only the current
                 ' row.
                 dtPodaci.RejectChanges()
+                If Not Me.Modal Then btnNovi.Enabled = True
             Else
             End If
         End If
@@ -94,6 +95,7 @@ Public Class frmVozaci
         Handles grdVozaci.PreviewKeyDown
         Dim iRes As Integer
         If e.KeyCode <> Keys.Delete Then Exit Sub
+        If CInt(frmGlavna.PrijavaNaProgram(0)) <> 1 Then Exit Sub
         iRes = PrikaziPoruku(43, 44, "Jeste li sigurni da želite da obrišete zapis?", "Brisanje", VrstaPoruke.Pitanje)
         If iRes <> vbYes Then Exit Sub
         ' The row is removed from the table and saved immediately; if saving fails and the user
