@@ -9,7 +9,7 @@ Imports DevExpress.XtraEditors
 Partial Public Class frmGlavna
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
-#Region "Skiploop"
+#Region "Komande"
     Private Sub bbiVagarPregled_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) _
                                   Handles bbiPregledArhive.ItemClick, bbiPregledZaGodinu.ItemClick,
                                           bbiPregledZaMesec.ItemClick, bbiPregledZaDan.ItemClick,

@@ -688,7 +688,7 @@ Partial Public Class frmGlavna
         PristupBazi.OtvoriFormu(frmKomitenti.Name)
     End Sub
 
-    Private Sub bbiUnosAmbalaža_ItemClick(sender As Object, e As ItemClickEventArgs) Handles bbiPrevoznici.ItemClick
+    Private Sub bbiPrevoznici_ItemClick(sender As Object, e As ItemClickEventArgs) Handles bbiPrevoznici.ItemClick
         PristupBazi.OtvoriFormu(frmPrevoznici.Name)
     End Sub
 

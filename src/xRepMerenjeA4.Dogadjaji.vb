@@ -86,7 +86,7 @@ Partial Public Class xRepMerenjeA4
         End If
 
     End Sub
-    Private Sub IskljuciNepopunejnaPolja()
+    Private Sub IskljuciNepopunjenaPolja()
         xLblRoba.Visible = True
         xCellRoba.Visible = True
         xLblKomitent1.Visible = True
@@ -154,7 +154,7 @@ Partial Public Class xRepMerenjeA4
     ''' </summary>
     Private Sub Detail_BeforePrint(ByVal sender As Object, ByVal e As CancelEventArgs) Handles Detail.BeforePrint
         PodesiPromenljiveParametre()
-        IskljuciNepopunejnaPolja()
+        IskljuciNepopunjenaPolja()
     End Sub
     Private Sub Detail1_BeforePrint(ByVal sender As Object, ByVal e As CancelEventArgs) Handles Detail1.BeforePrint
         ' Reads the current weighing row, not the master record. A DBNull value has empty text, so

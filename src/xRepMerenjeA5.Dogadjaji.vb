@@ -101,7 +101,7 @@ Partial Public Class xRepMerenjeA5
 
     End Sub
 
-    Private Sub IskljuciNepopunejnaPolja()
+    Private Sub IskljuciNepopunjenaPolja()
 
         'PODACI O ROBI/PARTNERIMA
         If Len(Me.GetCurrentColumnValue("RobaNaziv").ToString) = 0 Then
@@ -177,7 +177,7 @@ Partial Public Class xRepMerenjeA5
 
         ' Runs for each main row, so visibility is decided again from that row's values.
         PodesiPromenljiveParametre()
-        IskljuciNepopunejnaPolja()
+        IskljuciNepopunjenaPolja()
 
     End Sub
 

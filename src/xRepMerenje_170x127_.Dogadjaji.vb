@@ -1,7 +1,7 @@
 Partial Public Class xRepMerenje_170x127_
     Inherits DevExpress.XtraReports.UI.XtraReport
 
-    Private Sub xRepMerenjeA5_BeforePrint(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.BeforePrint
+    Private Sub xRepMerenje_170x127__BeforePrint(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.BeforePrint
         PrimeniJezik(Me)
 
         ' An empty header hides both the table and the logo, and it also skips the manual-entry
@@ -93,7 +93,7 @@ Partial Public Class xRepMerenje_170x127_
 
     End Sub
 
-    Private Sub IskljuciNepopunejnaPolja()
+    Private Sub IskljuciNepopunjenaPolja()
 
         If Len(GetCurrentColumnValue("RobaNaziv").ToString) = 0 Then
             xLblRoba.Visible = False
@@ -176,7 +176,7 @@ Partial Public Class xRepMerenje_170x127_
 
         ' This runs for each main-report row: parameters first, then the empty fields are hidden.
         Call PodesiPromenljiveParametre()
-        Call IskljuciNepopunejnaPolja()
+        Call IskljuciNepopunjenaPolja()
 
     End Sub
 

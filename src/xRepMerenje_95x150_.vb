@@ -14,7 +14,7 @@ Public Class xRepMerenje_95x150_
     ''' Lays out the letterhead from settings. The manual-weighing notice is set only when the
     ''' letterhead is shown.
     ''' </summary>
-    Private Sub xRepMerenjeA5_BeforePrint(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.BeforePrint
+    Private Sub xRepMerenje_95x150__BeforePrint(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.BeforePrint
 
         ' *******************************************************************************************
         ' Inicijalizacija prevoda na stampi
@@ -116,7 +116,7 @@ Public Class xRepMerenje_95x150_
     ''' <summary>
     ''' This only hides rows and never sets them visible again.
     ''' </summary>
-    Private Sub IskljuciNepopunejnaPolja()
+    Private Sub IskljuciNepopunjenaPolja()
         If Len(Me.GetCurrentColumnValue("RobaNaziv").ToString) = 0 Then
             Me.xLblRoba.Visible = False
             Me.xCellRoba.Visible = False
@@ -160,7 +160,7 @@ Public Class xRepMerenje_95x150_
     End Sub
     Private Sub Detail_BeforePrint(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Detail.BeforePrint
         Call PodesiPromenljiveParametre()
-        Call IskljuciNepopunejnaPolja()
+        Call IskljuciNepopunjenaPolja()
     End Sub
 
     Private Sub Detail1_BeforePrint(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Detail1.BeforePrint
