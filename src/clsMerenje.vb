@@ -317,8 +317,8 @@ Public Class clsMerenje
         End If
 
 
-        Dim cmdUcitokommerenja As New OleDb.OleDbCommand
-        cmdUcitokommerenja.Connection = PristupBazi.cnDoBaze
+        Dim cmdUcitajMerenja As New OleDb.OleDbCommand
+        cmdUcitajMerenja.Connection = PristupBazi.cnDoBaze
         'dodajem uslov koji obuhvata lokalizaciju tabele
         Dim strTipMerenja As String = String.Empty
         Dim strVrsteMerenja As String = String.Empty
@@ -339,7 +339,7 @@ Public Class clsMerenje
             ' measurement step. The INNER JOIN to the steps leaves out a weighing with no steps,
             ' while the outer joins keep steps whose client, carrier, goods, operator or scale is
             ' missing. Newest weighings come first.
-            cmdUcitokommerenja.CommandText = "SELECT tblMerenjeArhiva.Godina, tblMerenjeArhiva.ID, tblMerenjeArhiva.Komitent, " &
+            cmdUcitajMerenja.CommandText = "SELECT tblMerenjeArhiva.Godina, tblMerenjeArhiva.ID, tblMerenjeArhiva.Komitent, " &
                                                     "tblKomitenti.Naziv AS KomitentNaziv, tblMerenjeArhiva.Prevoznik, tblPrevoznici.Naziv AS PrevoznikNaziv, " &
                                                     "tblMerenjeArhiva.Roba, tblRobe.Naziv AS RobaNaziv, tblMerenjeArhiva.PoznataTara, " &
                                                     "tblMerenjeArhiva.Parametar1, tblMerenjeArhiva.Parametar2, tblMerenjeArhiva.Parametar3, tblMerenjeArhiva.Parametar4, " &
@@ -366,7 +366,7 @@ Public Class clsMerenje
                                                     "AND tblDetaljiMerenjaArhiva.DatumIVreme < ? " & strDodatanUslov & " ORDER BY tblMerenjeArhiva.Godina DESC, tblMerenjeArhiva.ID DESC;"
 
         Else
-            cmdUcitokommerenja.CommandText = "SELECT tblMerenje.Godina, tblMerenje.ID, tblMerenje.Komitent, tblKomitenti.Naziv AS KomitentNaziv, " &
+            cmdUcitajMerenja.CommandText = "SELECT tblMerenje.Godina, tblMerenje.ID, tblMerenje.Komitent, tblKomitenti.Naziv AS KomitentNaziv, " &
                                                     "tblMerenje.Prevoznik, tblPrevoznici.Naziv AS PrevoznikNaziv, tblMerenje.Roba, tblRobe.Naziv AS RobaNaziv, " &
                                                     "tblMerenje.PoznataTara, tblMerenje.Parametar1, tblMerenje.Parametar2, tblMerenje.Parametar3, tblMerenje.Parametar4, " &
                                                     "tblMerenje.Zakljuceno, tblMerenje.UpisanoRucno, " &
@@ -386,19 +386,19 @@ Public Class clsMerenje
 
         ' The two '?' placeholders are bound in the order the parameters are added: start first,
         ' end second. The names are not used for binding.
-        cmdUcitokommerenja.Parameters.Add("@DatumOd", OleDb.OleDbType.[Date]).Value = datdatumOd
-        cmdUcitokommerenja.Parameters.Add("@DatumDo", OleDb.OleDbType.[Date]).Value = CDate(strDatumDo)
+        cmdUcitajMerenja.Parameters.Add("@DatumOd", OleDb.OleDbType.[Date]).Value = datdatumOd
+        cmdUcitajMerenja.Parameters.Add("@DatumDo", OleDb.OleDbType.[Date]).Value = CDate(strDatumDo)
         Try
             ' The caller's table is emptied first. If the query fails, the error is only logged
             ' and the table stays empty.
             dtTabelaZaMerenja.Clear()
-            dtTabelaZaMerenja.Load(cmdUcitokommerenja.ExecuteReader)
+            dtTabelaZaMerenja.Load(cmdUcitajMerenja.ExecuteReader)
         Catch dbx As OleDb.OleDbException
             PristupBazi.UpisiLog(dbx.GetType.ToString, dbx.Message, dbx.StackTrace, "clsMerenje - UcitajPocetaMerenja")
         Catch ex As Exception
             PristupBazi.UpisiLog(ex.GetType.ToString, ex.Message, ex.StackTrace, "clsMerenje - UcitajPocetaMerenja")
         Finally
-            cmdUcitokommerenja.Dispose()
+            cmdUcitajMerenja.Dispose()
         End Try
     End Sub
 
@@ -407,9 +407,9 @@ Public Class clsMerenje
     ''' row per such step.
     ''' </summary>
     Public Sub UcitajPocetaMerenja(ByVal dtTabelaZaMerenja As DataTable)
-        Dim cmdUcitokommerenja As New OleDb.OleDbCommand
-        cmdUcitokommerenja.Connection = PristupBazi.cnDoBaze
-        cmdUcitokommerenja.CommandText = "SELECT tblMerenje.ID, 
+        Dim cmdUcitajMerenja As New OleDb.OleDbCommand
+        cmdUcitajMerenja.Connection = PristupBazi.cnDoBaze
+        cmdUcitajMerenja.CommandText = "SELECT tblMerenje.ID, 
                     tblDetaljiMerenja.RegistarskaOznaka, 
                     tblDetaljiMerenja.DatumIVreme, 
                     tblDetaljiMerenja.Vaga, 
@@ -421,13 +421,13 @@ Public Class clsMerenje
 
         Try
             dtTabelaZaMerenja.Clear()
-            dtTabelaZaMerenja.Load(cmdUcitokommerenja.ExecuteReader)
+            dtTabelaZaMerenja.Load(cmdUcitajMerenja.ExecuteReader)
         Catch dbx As OleDb.OleDbException
             PristupBazi.UpisiLog(dbx.GetType.ToString, dbx.Message, dbx.StackTrace, "clsMerenje - UcitajPocetaMerenja")
         Catch ex As Exception
             PristupBazi.UpisiLog(ex.GetType.ToString, ex.Message, ex.StackTrace, "clsMerenje - UcitajPocetaMerenja")
         Finally
-            cmdUcitokommerenja.Dispose()
+            cmdUcitajMerenja.Dispose()
         End Try
 
 
