@@ -98,7 +98,7 @@ Public Class Poruka
         'ODLUCIVANJE: Sta se prikazuje dugme 'Ok' ili 'Da' i 'Ne'
 
         If Me.Tag Is Nothing Then
-            intVrstaPoruke = 0
+            intVrstaPoruke = VrstaPoruke.Informacija
         Else
             ' Tag selects the layout: Nothing or 0 gives OK only, 1 gives Yes/No. A Tag that CInt
             ' cannot convert throws here.
@@ -107,7 +107,7 @@ Public Class Poruka
 
         Select Case intVrstaPoruke
 
-            Case 0 'dugme 'Ok'
+            Case VrstaPoruke.Informacija 'dugme 'Ok'
 
                 btnDa.Visible = True
                 btnNe.Visible = False
@@ -120,7 +120,7 @@ Public Class Poruka
                 ' Esc clicks this button, so in OK mode Esc also returns Yes.
                 Me.CancelButton = btnDa
 
-            Case 1 'dugme 'Da' i 'Ne'
+            Case VrstaPoruke.Pitanje 'dugme 'Da' i 'Ne'
 
                 If Len(strDaLokalizacija) = 0 Then
                     Me.btnDa.Text = "&Da"

@@ -19,7 +19,7 @@ Partial Public Class frmGlavna
         Dim numPregled As Integer
         ' Option Compare Text makes these name comparisons case-insensitive. The strings must
         ' match the designer names of the buttons, or numPregled stays 0.
-        Select Case e.Item.Name.ToString.ToString
+        Select Case e.Item.Name
             Case "bbiVagarPregled"
                 numPregled = 1
             Case "bbiPregledPoKomitentu"
@@ -148,7 +148,7 @@ Partial Public Class frmGlavna
          Handles bbiRucnoSaTarom.ItemClick, bbiRucnoPrvo.ItemClick, bbiRucnoOsnovno.ItemClick,
                  bbiRucnoDrugo.ItemClick
         Dim numVrstaMerenja As Integer
-        Select Case e.Item.Name.ToString.ToString
+        Select Case e.Item.Name
             Case "bbiRucnoOsnovno"
                 numVrstaMerenja = 1
             Case "bbiRucnoPrvo"
