@@ -679,7 +679,7 @@ Public NotInheritable Class clsDFWL
     ''' codes listed below end the worker, and their text becomes the result. Replies of any other
     ''' length are ignored.
     ''' </summary>
-    Private Sub PozadinacPortJedan_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles PozadinacPort.DoWork
+    Private Sub PozadinacPort_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles PozadinacPort.DoWork
         Dim strProcitanoString As String = ""
         Dim intPogresnieOdgovori As Integer
         Dim intPutaCekao As Integer
@@ -759,7 +759,7 @@ Public NotInheritable Class clsDFWL
     ''' <summary>
     ''' Raises the result on the thread that started the worker, not on the reading thread.
     ''' </summary>
-    Private Sub PozadinacPortJedan_ProgressChanged(sender As Object, e As System.ComponentModel.ProgressChangedEventArgs) Handles PozadinacPort.ProgressChanged
+    Private Sub PozadinacPort_ProgressChanged(sender As Object, e As System.ComponentModel.ProgressChangedEventArgs) Handles PozadinacPort.ProgressChanged
         Dim clsDogadjaj As clsVagaDogadjajiPodatak
 
         clsDogadjaj = New clsVagaDogadjajiPodatak
@@ -770,7 +770,7 @@ Public NotInheritable Class clsDFWL
         RaiseEvent ProcitanaKolicina(Me, clsDogadjaj)
     End Sub
 
-    Private Sub PozadinacPortJedan_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles PozadinacPort.RunWorkerCompleted
+    Private Sub PozadinacPort_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles PozadinacPort.RunWorkerCompleted
         Dim clsDogadjaj As clsVagaDogadjajiPodatak
         If e.Cancelled = False AndAlso IsNothing(e.Result) = False Then
             clsDogadjaj = New clsVagaDogadjajiPodatak

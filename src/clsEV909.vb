@@ -233,9 +233,9 @@ Public NotInheritable Class clsEV909
     Private Function fncVratiMasu(ByVal strPodatakSaVage As String) As String
         'e+000050.0 g
 
-        Dim strDecimala As String
+        Dim strPredznak As String
         Dim strBroj As String
-        Dim strDecAsString As String
+        Dim strDecimala As String
         Dim strStatus As String = Mid(strPodatakSaVage, 5, 1)
         ' Under Option Compare Text, "V" matches "v" as well. Stability changes only on mass
         ' replies, and status replies leave it as it was.
@@ -251,11 +251,11 @@ Public NotInheritable Class clsEV909
         Else
             Me.strStabilnost = "Ne"
         End If
-        strDecimala = Mid(strPodatakSaVage, 7, 1)
+        strPredznak = Mid(strPodatakSaVage, 7, 1)
         ' Trim removes only spaces, so leading zeros in the digit field stay.
         strBroj = Trim(Mid(strPodatakSaVage, 8, 7))
-        strDecAsString = Mid(strPodatakSaVage, 16, 1)
-        Return strDecimala & strBroj & "," & strDecAsString
+        strDecimala = Mid(strPodatakSaVage, 16, 1)
+        Return strPredznak & strBroj & "," & strDecimala
 
     End Function
 

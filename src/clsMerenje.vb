@@ -142,8 +142,8 @@ Public Class clsMerenje
     ''' is no key.
     ''' </summary>
     Private Function fncPregledMerenjeDatatable() As DataTable
-        Dim dtPometnja As New DataTable
-        With dtPometnja
+        Dim dtTabela As New DataTable
+        With dtTabela
             .Columns.Add("Godina", Type.GetType("System.Int32"))
             .Columns.Add("ID", Type.GetType("System.Int32"))
             .Columns.Add("Komitent", Type.GetType("System.Int32"))
@@ -178,7 +178,7 @@ Public Class clsMerenje
             .Columns.Add("Stornirano", Type.GetType("System.Boolean"))
         End With
 
-        Return dtPometnja
+        Return dtTabela
     End Function
 
     Public Function SacuvajMerenje(ByVal dsMerenje As DataSet) As Boolean
@@ -224,8 +224,8 @@ Public Class clsMerenje
     ''' database; it is numbered there after loading.
     ''' </summary>
     Private Function fncPocetaPrvaMerenja() As DataTable
-        Dim dtPometnja As New DataTable
-        With dtPometnja
+        Dim dtTabela As New DataTable
+        With dtTabela
             .Columns.Add("ID", Type.GetType("System.Int32"))
             .Columns.Add("RegistarskaOznaka", Type.GetType("System.String"))
             .Columns.Add("DatumIVreme", Type.GetType("System.DateTime"))
@@ -233,12 +233,12 @@ Public Class clsMerenje
             .Columns.Add("Godina", Type.GetType("System.Int32"))
             .Columns.Add("RedniBroj", Type.GetType("System.Int32"))
         End With
-        Return dtPometnja
+        Return dtTabela
     End Function
 
     Private Function fncVozila() As DataTable
-        Dim dtPometnja As New DataTable
-        With dtPometnja
+        Dim dtTabela As New DataTable
+        With dtTabela
             .Columns.Add("ID", Type.GetType("System.Int32"))
             .Columns.Add("RegistarskaOznaka", Type.GetType("System.String"))
             .Columns.Add("Tezina", Type.GetType("System.Single"))
@@ -247,10 +247,10 @@ Public Class clsMerenje
         ' The registration plate, not ID, is the key. With this key, Load merges rows that share a
         ' plate into one row, and the later row's values win.
         Dim dcPrimaryKey(0) As DataColumn
-        dcPrimaryKey(0) = dtPometnja.Columns(1)
-        dtPometnja.PrimaryKey = dcPrimaryKey
+        dcPrimaryKey(0) = dtTabela.Columns(1)
+        dtTabela.PrimaryKey = dcPrimaryKey
 
-        Return dtPometnja
+        Return dtTabela
     End Function
 
     ''' <summary>
@@ -258,12 +258,12 @@ Public Class clsMerenje
     ''' fit.
     ''' </summary>
     Private Function fncTipMerenja() As DataTable
-        Dim dtPometnja As New DataTable
-        With dtPometnja
+        Dim dtTabela As New DataTable
+        With dtTabela
             .Columns.Add("ID", Type.GetType("System.Byte"))
             .Columns.Add("Opis", Type.GetType("System.String"))
         End With
-        Return dtPometnja
+        Return dtTabela
     End Function
 
     ''' <summary>
@@ -271,12 +271,12 @@ Public Class clsMerenje
     ''' fit.
     ''' </summary>
     Private Function fncVrstaMerenja() As DataTable
-        Dim dtPometnja As New DataTable
-        With dtPometnja
+        Dim dtTabela As New DataTable
+        With dtTabela
             .Columns.Add("ID", Type.GetType("System.Byte"))
             .Columns.Add("Opis", Type.GetType("System.String"))
         End With
-        Return dtPometnja
+        Return dtTabela
     End Function
     Public Sub UcitajPregledaMerenja(ByVal dtTabelaZaMerenja As DataTable, ByVal intVrstaUslova As Integer,
                                      ByVal intUslov As Integer, ByVal datdatumOd As Date, ByVal datDatumDo As Date)
@@ -1075,9 +1075,9 @@ Public Class clsMerenje
         Dim sngNetoTezina As Single
         Dim intZbirRobneTezine As Integer
         Dim intDeljilac As Integer = 1
-        Dim strTezina As String = "kg"
+        Dim strJedinica As String = "kg"
         If PristupBazi.Podesavanje("TezinaUTonama", True) Then
-            strTezina = "t"
+            strJedinica = "t"
             intDeljilac = 1000
         End If
         Dim strNazivProtokola As String = "PROTOKOL O MERENJU BROJ:"
@@ -1165,7 +1165,7 @@ Public Class clsMerenje
             StrimujRed1(SW, fncPonoviTekst("-", intDuzinaReda))
             StrimujTabelu1(SW, " ", strNazivPodaciMerenje, " ", strNazivPodaciVozilo, strNazivIzmereno)
             StrimujRed1(SW, fncPonoviTekst("-", intDuzinaReda))
-            Dim blnImaImaUpisanaTaraDaOduzmemo As Boolean
+            Dim blnPrvoMerenjeUpisano As Boolean
             ' Step fields are also read by position from the detail query: 3 DatumIVreme, 5
             ' VrstaMerenjaOpis, 7 TipMerenjaOpis, 8 Vozac, 9 LkBroj, 10 RegistarskaOznaka, 11
             ' Izmereno, 12 Ambalaza, 15 Napomena, 17 OperaterImeIPrezime and 18 Neto.
@@ -1175,26 +1175,26 @@ Public Class clsMerenje
                     StrimujTabelu1(SW, strNazivVrstaMerenja, .Item(5).ToString, strNazivVozac, .Item(8).ToString, " ")
                     StrimujTabelu1(SW, strNazivTipMerenja, .Item(7).ToString, strNazivLk, .Item(9).ToString, " ")
                     StrimujTabelu1(SW, strNazivVagar, .Item(17).ToString, strNazivRegOznaka, .Item(10).ToString, " ")
-                    StrimujTabelu1(SW, strNazivVreme, .Item(3).ToString, strNazivNapomena, Left(.Item(15).ToString, 30), CStr(CSng(.Item(11)) / intDeljilac) & strTezina)
+                    StrimujTabelu1(SW, strNazivVreme, .Item(3).ToString, strNazivNapomena, Left(.Item(15).ToString, 30), CStr(CSng(.Item(11)) / intDeljilac) & strJedinica)
                     ' This is the running net. The first step sets it to its measured weight less
                     ' its packaging, and each later step subtracts its own measured weight less
                     ' packaging. Example: a first step of 30000 kg with 200 kg packaging, then a
                     ' step of 12000 kg with none, gives 29800 - 12000 = 17800. A null Ambalaza
                     ' counts as no packaging and prints no packaging line.
-                    If blnImaImaUpisanaTaraDaOduzmemo = True Then
+                    If blnPrvoMerenjeUpisano = True Then
                         If IsDBNull(.Item(12)) Then
                             sngNetoTezina -= CSng(.Item(11).ToString)
                         Else
                             sngNetoTezina -= CSng(.Item(11).ToString) - CSng(.Item(12).ToString)
-                            StrimujTabelu1(SW, " ", " ", " ", strNazivAmbalaza, CStr(CSng(.Item(12)) / intDeljilac) & strTezina)
+                            StrimujTabelu1(SW, " ", " ", " ", strNazivAmbalaza, CStr(CSng(.Item(12)) / intDeljilac) & strJedinica)
                         End If
                     Else
-                        blnImaImaUpisanaTaraDaOduzmemo = True
+                        blnPrvoMerenjeUpisano = True
                         If IsDBNull(.Item(12)) Then
                             sngNetoTezina = CSng(.Item(11).ToString)
                         Else
                             sngNetoTezina = CSng(.Item(11).ToString) - CSng(.Item(12).ToString)
-                            StrimujTabelu1(SW, " ", " ", " ", strNazivAmbalaza, CStr(CSng(.Item(12)) / intDeljilac) & strTezina)
+                            StrimujTabelu1(SW, " ", " ", " ", strNazivAmbalaza, CStr(CSng(.Item(12)) / intDeljilac) & strJedinica)
                         End If
                     End If
                     StrimujRed1(SW, fncPonoviTekst("-", intDuzinaReda))
@@ -1206,7 +1206,7 @@ Public Class clsMerenje
             ' PoznataTara is 0. Without PoznataTara the running value prints as it stands, sign
             ' included.
             If IsDBNull(.Item(14)) = False Then
-                StrimujTabelu1(SW, " ", " ", " ", strNazivUpisanaTara, CStr(CSng(.Item(14)) / intDeljilac) & strTezina)
+                StrimujTabelu1(SW, " ", " ", " ", strNazivUpisanaTara, CStr(CSng(.Item(14)) / intDeljilac) & strJedinica)
                 sngNetoTezina = Math.Abs(sngNetoTezina) - CSng(.Item(14).ToString)
             End If
             ' The label depends only on the summed Neto of the steps. If that sum is 0, or every
@@ -1214,9 +1214,9 @@ Public Class clsMerenje
             ' itself is always the running value above. Each Neto is rounded to an Integer by CInt
             ' before it is added.
             If intZbirRobneTezine = 0 Then
-                StrimujTabelu1(SW, " ", " ", " ", strNazivBruto, CStr(sngNetoTezina / intDeljilac) & strTezina)
+                StrimujTabelu1(SW, " ", " ", " ", strNazivBruto, CStr(sngNetoTezina / intDeljilac) & strJedinica)
             Else
-                StrimujTabelu1(SW, " ", " ", " ", strNazivNeto, CStr(sngNetoTezina / intDeljilac) & strTezina)
+                StrimujTabelu1(SW, " ", " ", " ", strNazivNeto, CStr(sngNetoTezina / intDeljilac) & strJedinica)
             End If
             ' The writer is closed before the batch file starts, so the batch sees the complete
             ' file. Process.Start does not wait for the batch to finish.
@@ -1249,9 +1249,9 @@ Public Class clsMerenje
         Dim sngNetoTezina As Single
         Dim intZbirRobneTezine As Integer
         Dim intDeljilac As Integer = 1
-        Dim strTezina As String = "kg"
+        Dim strJedinica As String = "kg"
         If PristupBazi.Podesavanje("TezinaUTonama", True) Then
-            strTezina = "t"
+            strJedinica = "t"
             intDeljilac = 1000
         End If
         Dim strNazivProtokola As String = "PROTOKOL O MERENJU BROJ:"
@@ -1318,11 +1318,11 @@ Public Class clsMerenje
             StrimujTabelu2(SW, strNazivPrevoznik, Left(.Item(8).ToString, 30), Left(.Item(16).ToString, 10))
             StrimujTabelu2(SW, strNazivAdresa, Left(.Item(9).ToString & ", " & .Item(10).ToString, 30), Left(.Item(17).ToString, 10))
 
-            Dim blnImaImaUpisanaTaraDaOduzmemo As Boolean
+            Dim blnPrvoMerenjeUpisano As Boolean
             For Each drRed As DataRow In dsPodaci.Tables(1).Rows
                 With drRed
                     StrimujRed2(SW, fncPonoviTekst("-", intDuzinaReda))
-                    StrimujTabelu2(SW, " ", .Item(5).ToString, CStr(CSng(.Item(11)) / intDeljilac) & strTezina)
+                    StrimujTabelu2(SW, " ", .Item(5).ToString, CStr(CSng(.Item(11)) / intDeljilac) & strJedinica)
                     StrimujRed2(SW, fncPonoviTekst("-", intDuzinaReda))
                     If IsDBNull(.Item(18)) = False Then
                         intZbirRobneTezine += CInt(.Item(18).ToString)
@@ -1336,35 +1336,35 @@ Public Class clsMerenje
                     StrimujTabelu2(SW, strNazivNapomena, Left(.Item(15).ToString, 30), " ")
                     ' Same running net as the wide layout: the first step sets it, and each later
                     ' step subtracts its measured weight less packaging.
-                    If blnImaImaUpisanaTaraDaOduzmemo = True Then
+                    If blnPrvoMerenjeUpisano = True Then
                         If IsDBNull(.Item(12)) Then
                             sngNetoTezina -= CSng(.Item(11).ToString)
                         Else
                             sngNetoTezina -= CSng(.Item(11).ToString) - CSng(.Item(12).ToString)
                             StrimujRed2(SW, fncPonoviTekst("-", intDuzinaReda))
-                            StrimujTabelu2(SW, " ", strNazivAmbalaza, CStr(CSng(.Item(12)) / intDeljilac) & strTezina)
+                            StrimujTabelu2(SW, " ", strNazivAmbalaza, CStr(CSng(.Item(12)) / intDeljilac) & strJedinica)
                         End If
                     Else
-                        blnImaImaUpisanaTaraDaOduzmemo = True
+                        blnPrvoMerenjeUpisano = True
                         If IsDBNull(.Item(12)) Then
                             sngNetoTezina = CSng(.Item(11).ToString)
                         Else
                             sngNetoTezina = CSng(.Item(11).ToString) - CSng(.Item(12).ToString)
                             StrimujRed2(SW, fncPonoviTekst("-", intDuzinaReda))
-                            StrimujTabelu2(SW, " ", strNazivAmbalaza, CStr(CSng(.Item(12)) / intDeljilac) & strTezina)
+                            StrimujTabelu2(SW, " ", strNazivAmbalaza, CStr(CSng(.Item(12)) / intDeljilac) & strJedinica)
                         End If
                     End If
                 End With
             Next
             StrimujRed2(SW, fncPonoviTekst("-", intDuzinaReda))
             If IsDBNull(.Item(14)) = False Then
-                StrimujTabelu2(SW, " ", strNazivUpisanaTara, CStr(CSng(.Item(14)) / intDeljilac) & strTezina)
+                StrimujTabelu2(SW, " ", strNazivUpisanaTara, CStr(CSng(.Item(14)) / intDeljilac) & strJedinica)
                 sngNetoTezina = Math.Abs(sngNetoTezina) - CSng(.Item(14).ToString)
             End If
             If intZbirRobneTezine = 0 Then
-                StrimujTabelu2(SW, " ", strNazivBruto, CStr(sngNetoTezina / intDeljilac) & strTezina)
+                StrimujTabelu2(SW, " ", strNazivBruto, CStr(sngNetoTezina / intDeljilac) & strJedinica)
             Else
-                StrimujTabelu2(SW, " ", strNazivNeto, CStr(sngNetoTezina / intDeljilac) & strTezina)
+                StrimujTabelu2(SW, " ", strNazivNeto, CStr(sngNetoTezina / intDeljilac) & strJedinica)
             End If
             StrimujRed2(SW, fncPonoviTekst("_", intDuzinaReda))
             StrimujRed2(SW, "Fabrika vaga Primer; www.vage-primer.example; info@vage-primer.example")

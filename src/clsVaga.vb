@@ -173,7 +173,7 @@ Public NotInheritable Class clsVaga
         RaiseEvent ProcitanaKolicina(Me, e)
     End Sub
 
-    Private Sub objEVobjEV908L_ProcitanaKolicina(ByVal sender As Object, ByVal e As clsVagaDogadjajiPodatak) Handles objEV908L.ProcitanaKolicina
+    Private Sub objEV908L_ProcitanaKolicina(ByVal sender As Object, ByVal e As clsVagaDogadjajiPodatak) Handles objEV908L.ProcitanaKolicina
         If IsNumeric(e.PodatakSaVageString) Then StabilnostVage = objEV908L.StabilnostVage
         blnNastavitiDalje = objEV908L.NastavitiDalje
         ' Only the text is copied into new event data, so any byte array from this model is not

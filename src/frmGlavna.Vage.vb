@@ -15,13 +15,13 @@ Partial Public Class frmGlavna
     ''' </summary>
     Private Function fncInstancirajVagu1() As clsVaga
         If IsNothing(dtrAktivnaVagaPodaci) Then Return Nothing
-        Dim strPodesavanjeDispleja As DataRow = Nothing
+        Dim dtrPodesavanjeDispleja As DataRow = Nothing
 
         ' Column 15 switches the display on and is used directly as a Boolean, so it must not be
         ' null; column 14 picks the display settings and may be null.
         If dtrAktivnaVagaPodaci(15) Then
             If dtrAktivnaVagaPodaci(14) IsNot DBNull.Value Then
-                strPodesavanjeDispleja = objSifarnici.fncPodesavanjeDispleja(CByte(dtrAktivnaVagaPodaci(14)))
+                dtrPodesavanjeDispleja = objSifarnici.fncPodesavanjeDispleja(CByte(dtrAktivnaVagaPodaci(14)))
             End If
         End If
         Dim bytAktivnaAdresa As Byte
@@ -33,7 +33,7 @@ Partial Public Class frmGlavna
             bytAktivnaAdresa = CByte(dtrAktivnaVagaPodaci(8))
         End If
 
-        Dim vag1 As New clsVaga(CByte(dtrAktivnaVagaPodaci(2)), CInt(dtrAktivnaVagaPodaci(9)), CInt(dtrAktivnaVagaPodaci(4)), bytAktivnaAdresa, CStr(dtrAktivnaVagaPodaci(3)), CInt(dtrAktivnaVagaPodaci(6)), CInt(dtrAktivnaVagaPodaci(7)), CInt(dtrAktivnaVagaPodaci(5)), strPodesavanjeDispleja, CInt(dtrAktivnaVagaPodaci(11)), CInt(dtrAktivnaVagaPodaci(12)), KontinualanPrenos)
+        Dim vag1 As New clsVaga(CByte(dtrAktivnaVagaPodaci(2)), CInt(dtrAktivnaVagaPodaci(9)), CInt(dtrAktivnaVagaPodaci(4)), bytAktivnaAdresa, CStr(dtrAktivnaVagaPodaci(3)), CInt(dtrAktivnaVagaPodaci(6)), CInt(dtrAktivnaVagaPodaci(7)), CInt(dtrAktivnaVagaPodaci(5)), dtrPodesavanjeDispleja, CInt(dtrAktivnaVagaPodaci(11)), CInt(dtrAktivnaVagaPodaci(12)), KontinualanPrenos)
 
         If Not vag1.InstanciranaVaga Then
             PristupBazi.PrikaziPoruku(114, 115, "Parametri za serijski port vage nisu dobro uneti.", "Greška", PristupBazi.VrstaPoruke.Informacija)
@@ -55,11 +55,11 @@ Partial Public Class frmGlavna
     ''' </summary>
     Private Function fncInstancirajVagu2() As clsVaga
         If IsNothing(dtrAktivnaVaga2Podaci) Then Return Nothing
-        Dim strPodesavanjeDispleja As DataRow = Nothing
+        Dim dtrPodesavanjeDispleja As DataRow = Nothing
 
         If dtrAktivnaVaga2Podaci(15) Then
             If dtrAktivnaVaga2Podaci(14) IsNot DBNull.Value Then
-                strPodesavanjeDispleja = objSifarnici.fncPodesavanjeDispleja(CByte(dtrAktivnaVaga2Podaci(14)))
+                dtrPodesavanjeDispleja = objSifarnici.fncPodesavanjeDispleja(CByte(dtrAktivnaVaga2Podaci(14)))
             End If
         End If
         Dim bytAktivnaAdresa As Byte
@@ -70,7 +70,7 @@ Partial Public Class frmGlavna
             bytAktivnaAdresa = CByte(dtrAktivnaVaga2Podaci(8))
         End If
 
-        Dim vag2 As New clsVaga(CByte(dtrAktivnaVaga2Podaci(2)), CInt(dtrAktivnaVaga2Podaci(9)), CInt(dtrAktivnaVaga2Podaci(4)), bytAktivnaAdresa, CStr(dtrAktivnaVaga2Podaci(3)), CInt(dtrAktivnaVaga2Podaci(6)), CInt(dtrAktivnaVaga2Podaci(7)), CInt(dtrAktivnaVaga2Podaci(5)), strPodesavanjeDispleja, CInt(dtrAktivnaVaga2Podaci(11)), CInt(dtrAktivnaVaga2Podaci(12)), KontinualanPrenos)
+        Dim vag2 As New clsVaga(CByte(dtrAktivnaVaga2Podaci(2)), CInt(dtrAktivnaVaga2Podaci(9)), CInt(dtrAktivnaVaga2Podaci(4)), bytAktivnaAdresa, CStr(dtrAktivnaVaga2Podaci(3)), CInt(dtrAktivnaVaga2Podaci(6)), CInt(dtrAktivnaVaga2Podaci(7)), CInt(dtrAktivnaVaga2Podaci(5)), dtrPodesavanjeDispleja, CInt(dtrAktivnaVaga2Podaci(11)), CInt(dtrAktivnaVaga2Podaci(12)), KontinualanPrenos)
 
         If Not vag2.InstanciranaVaga Then
             PristupBazi.PrikaziPoruku(114, 115, "Parametri za serijski port vage nisu dobro uneti.", "Greška", PristupBazi.VrstaPoruke.Informacija)
@@ -205,9 +205,9 @@ Partial Public Class frmGlavna
             blnJednaVaga = True
             Exit Sub
         End If
-        Dim strPrvaAdresa As String = dtVage.Rows(0)(3).ToString
+        Dim strPrviPort As String = dtVage.Rows(0)(3).ToString
         For Each drwRed As DataRow In dtVage.Rows
-            If strPrvaAdresa <> CStr(drwRed(3)) Then
+            If strPrviPort <> CStr(drwRed(3)) Then
                 dtrAktivnaVaga2Podaci = drwRed
 
                 blnJednaVaga = False
@@ -638,7 +638,7 @@ Partial Public Class frmGlavna
         Dim intVrsta As Integer
 
         ' A button name not listed here leaves intVrsta at 0.
-        Select Case e.Item.Name.ToString.ToString
+        Select Case e.Item.Name
             Case "btnOsnovnoMerenje"
                 intVrsta = 1
             Case "btnPrvoMerenje"

@@ -9,7 +9,7 @@ Public Class frmJezik
 
 #Region "Forma dogadjaji"
 
-    Private Sub frmMaticniPodaci_Closed(sender As Object, e As EventArgs) Handles Me.Closed
+    Private Sub frmJezik_Closed(sender As Object, e As EventArgs) Handles Me.Closed
         If Not IsNothing(oLokalizacija) Then
             oLokalizacija.Dispose()
         End If
@@ -23,7 +23,7 @@ Public Class frmJezik
         End If
     End Sub
 
-    Private Sub frmMaticniPodaci_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub frmJezik_Load(sender As Object, e As EventArgs) Handles Me.Load
         PrimeniJezik(Me, GridView1)
         oLokalizacija = New clsLokalizacija
         dtLokalizacijaTemp = oLokalizacija.JezikEditDatatable
@@ -61,7 +61,7 @@ Public Class frmJezik
         End Set
     End Property
 
-    Private Sub frmMaticniPodaci_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub frmJezik_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' Commit the cell being edited so its value is saved and counted as a change.
         Me.BindingContext(dtLokalizacijaTemp).EndCurrentEdit()
 

@@ -199,12 +199,12 @@ Public Class frmKomitenti
     End Sub
 
     Private Sub btnObrisi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnObrisi.Click
-        Dim lngID As Integer
+        Dim intID As Integer
         Dim intCount As Integer
         Dim intNeuspesno As Integer
         Dim poruka As String
-        Dim seriya As Integer
-        Dim Setovanje As Boolean
+        Dim intIdPoruke As Integer
+        Dim blnBrisatiSve As Boolean
 
         If GridView1.RowCount = 0 Then Exit Sub
 
@@ -217,21 +217,21 @@ Public Class frmKomitenti
         ' Holding Shift while clicking switches to deleting all rows.
         If Control.ModifierKeys = Keys.Shift Then
             poruka = "Jeste li sigurni da želite da obrišete sve zapise?"
-            seriya = 229
-            Setovanje = True
+            intIdPoruke = 229
+            blnBrisatiSve = True
         Else
             poruka = "Jeste li sigurni da želite da obrišete zapis?"
-            seriya = 43
-            Setovanje = False
+            intIdPoruke = 43
+            blnBrisatiSve = False
         End If
 
-        If PristupBazi.PrikaziPoruku(seriya, 44, poruka, "Brisanje", PristupBazi.VrstaPoruke.Pitanje) = vbYes Then
-            If Setovanje Then
+        If PristupBazi.PrikaziPoruku(intIdPoruke, 44, poruka, "Brisanje", PristupBazi.VrstaPoruke.Pitanje) = vbYes Then
+            If blnBrisatiSve Then
                 ' Row handles 0 to DataRowCount - 1 cover only the data rows that pass the grid's
                 ' auto-filter. Rows are deleted one by one, and failures are counted.
                 For intCount = 0 To GridView1.DataRowCount - 1
-                    lngID = CInt(GridView1.GetRowCellValue(intCount, "ID"))
-                    If Not oSifarnik.fncObrisiKomitenta(lngID) Then intNeuspesno = intNeuspesno + 1
+                    intID = CInt(GridView1.GetRowCellValue(intCount, "ID"))
+                    If Not oSifarnik.fncObrisiKomitenta(intID) Then intNeuspesno = intNeuspesno + 1
                 Next intCount
                 If intNeuspesno = 0 Then
                     PristupBazi.PrikaziPoruku(230, 44, "Uspešno", "Brisanje", PristupBazi.VrstaPoruke.Informacija)
@@ -239,8 +239,8 @@ Public Class frmKomitenti
                     PristupBazi.PrikaziPoruku(231, 115, "Neuspešno", "Greška", PristupBazi.VrstaPoruke.Informacija)
                 End If
             Else
-                lngID = CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "ID"))
-                If oSifarnik.fncObrisiKomitenta(lngID) Then
+                intID = CInt(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "ID"))
+                If oSifarnik.fncObrisiKomitenta(intID) Then
                     PristupBazi.PrikaziPoruku(230, 44, "Uspešno", "Brisanje", PristupBazi.VrstaPoruke.Informacija)
                 Else
                     PristupBazi.PrikaziPoruku(231, 115, "Neuspešno", "Greška", PristupBazi.VrstaPoruke.Informacija)

@@ -179,11 +179,11 @@ Partial Public Class frmMerenje
             btnSnimi.Enabled = False
         End If
         ' These values are read only after the save above.
-        Dim intPostojecaVaga As Integer = dsMerenje.Tables(0).Rows(0)(1)
-        Dim intidMerenje As Integer = dsMerenje.Tables(0).Rows(0)(0)
-        Dim intCetvrtoMerenje As Integer = dsMerenje.Tables(1).Rows(0)(2)
-        Dim intPecatnjak As Integer
-        objMerenje.OdstampajMerenje(intPostojecaVaga, intidMerenje, intCetvrtoMerenje, intPecatnjak, False)
+        Dim intIdMerenja As Integer = dsMerenje.Tables(0).Rows(0)(1)
+        Dim intGodina As Integer = dsMerenje.Tables(0).Rows(0)(0)
+        Dim intRbMerenja As Integer = dsMerenje.Tables(1).Rows(0)(2)
+        Dim intVrsta As Integer
+        objMerenje.OdstampajMerenje(intIdMerenja, intGodina, intRbMerenja, intVrsta, False)
     End Sub
 	
 	Private Sub leIzborVozila_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles leIzborVozila.KeyDown

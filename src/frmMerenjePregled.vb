@@ -491,7 +491,7 @@ Public Class frmMerenjePregled
             Dim intID As Integer
             Dim intGodina As Integer
             If bSve Then
-                Dim brojIspod As Integer
+                Dim intNeuspesnih As Integer
                 ' DataRowCount and handles 0 to n-1 cover just the rows passing the grid's filter.
                 ' Each row is tried even after a failure, and the single message at the end
                 ' reports whether any delete failed.
@@ -499,10 +499,10 @@ Public Class frmMerenjePregled
                     intID = GridView1.GetRowCellValue(i, "ID")
                     intGodina = GridView1.GetRowCellValue(i, "Godina")
                     If Not oMerenja.fncObrisiMerenje(intID, intGodina) Then
-                        brojIspod += 1
+                        intNeuspesnih += 1
                     End If
                 Next
-                If brojIspod = 0 Then
+                If intNeuspesnih = 0 Then
                     PrikaziPoruku(230, 44, "Uspešno", "Brisanje", VrstaPoruke.Informacija)
                 Else
                     PrikaziPoruku(231, 115, "Neuspešno", "Greška", VrstaPoruke.Informacija)

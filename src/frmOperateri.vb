@@ -112,7 +112,7 @@ Public Class frmOperateri
     ''' <summary>
     ''' Commits each field to the current row as soon as it is left, so the grid shows it at once.
     ''' </summary>
-    Private Sub txtNaziv_Validated(sender As Object, e As System.EventArgs) Handles txtImeIPrezime.Validated, txtLozinka.Validated, chkAktivan.Validated, leNivoPrisupa.Validated, txtBrojLK.Validated
+    Private Sub txtImeIPrezime_Validated(sender As Object, e As System.EventArgs) Handles txtImeIPrezime.Validated, txtLozinka.Validated, chkAktivan.Validated, leNivoPrisupa.Validated, txtBrojLK.Validated
         Me.BindingContext(dtPodaci).EndCurrentEdit()
     End Sub
 

@@ -195,8 +195,7 @@ Public Class xRepMerenje_95x150_
     ''' </summary>
     Private Sub xCellNeto_SummaryRowChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles xCellNeto.SummaryRowChanged
 
-        Dim sngPrvo As Single
-        Dim sngDrugo As Single
+        Dim sngIzmereno As Single
         Dim sngAmbalaza As Single
         Dim sngTara As Single
 
@@ -205,7 +204,7 @@ Public Class xRepMerenje_95x150_
         End If
 
         If Len(Me.DetailReport.GetCurrentColumnValue("Izmereno").ToString) <> 0 Then
-            sngPrvo = CSng(Me.DetailReport.GetCurrentColumnValue("Izmereno"))
+            sngIzmereno = CSng(Me.DetailReport.GetCurrentColumnValue("Izmereno"))
         End If
 
         If Len(Me.DetailReport.GetCurrentColumnValue("Ambalaza").ToString) <> 0 Then
@@ -219,9 +218,9 @@ Public Class xRepMerenje_95x150_
         ' Rows with VrstaMerenja 2 go into one sum and all other rows into the other. With one row
         ' of each kind, the per-row tara cancels out in the difference.
         If CInt(Me.DetailReport.GetCurrentColumnValue("VrstaMerenja")) = 2 Then
-            sngSumPrvoMerenje += (sngPrvo - sngAmbalaza - sngTara)
+            sngSumPrvoMerenje += (sngIzmereno - sngAmbalaza - sngTara)
         Else
-            sngSumDrugoMerenje += (sngPrvo - sngAmbalaza - sngTara)
+            sngSumDrugoMerenje += (sngIzmereno - sngAmbalaza - sngTara)
         End If
 
     End Sub
