@@ -33,14 +33,13 @@ Public NotInheritable Class clsEV909
     End Sub
 
     ''' <summary>
-    ''' The timer is stopped and released, the port is closed and the stability text is cleared; disposed is set on every call.
+    ''' The timer and the port are released and the stability text is cleared; disposed is set on every call.
     ''' </summary>
     Private Sub Dispose(ByVal disposing As Boolean)
         If Not Me.disposed Then
             If disposing Then
-                Me.Stoperica.Stop()
                 Me.Stoperica.Dispose()
-                Me.objSerijskiPort.ZatvoriPort()
+                Me.objSerijskiPort.Dispose()
                 Me.strStabilnost = Nothing
             End If
         End If
