@@ -535,9 +535,10 @@ Public NotInheritable Class clsDFWL
                 strStabilnost = "Ne"
         End Select
 
-        ' The weight is taken from characters 7 to 14, trimmed. If those read "  12.500", the
-        ' result is "12,500". The point becomes a comma for the local decimal format.
-        strProcitano = Trim(Mid(strPodatakSaVage, 7, 8))
+        ' The weight is taken from characters 7 to 14, or from the whole of a four-character short
+        ' reply, trimmed. If those read "  12.500", the result is "12,500". The point becomes a
+        ' comma for the local decimal format.
+        strProcitano = Trim(If(Len(strPodatakSaVage) = 4, strPodatakSaVage, Mid(strPodatakSaVage, 7, 8)))
         strProcitano = Replace(strProcitano, ".", ",")
 
         Return strProcitano

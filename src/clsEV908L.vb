@@ -87,9 +87,9 @@ Public NotInheritable Class clsEV908L
     Private Sub PromenjenaVrednost()
         ' Clearing the flag first lets the reply handler send the next queued command.
         Me.blnZapocetaKomanda = False
-        ' A reply whose first byte is 250 raises no event. It only allows polling to continue.
+        ' A reply whose first byte is 250 raises no event. Polling goes on only while the scale is
+        ' switched on.
         If Me.bytOdgovorvage(0) = 250 Then
-            Me.blnNastavitiDalje = True
             Exit Sub
         End If
         Dim strPodatakSaVage As String = Me.fncProtumaciOdgovor(Me.bytOdgovorvage)

@@ -38,7 +38,7 @@ Public NotInheritable Class clsSerijskiPortBajt
         Try
             Vrednost.Invoke(bytPodaci)
         Catch niz As InvalidOperationException
-            ' The trailing number identifies which handler wrote the log entry; numbers 1 to 17
+            ' The trailing number identifies which handler wrote the log entry; numbers 1 to 18
             ' are each used once in this class.
             UpisiDoneto(niz.Message & vbNewLine & "1")
         Catch ioe As IOException
@@ -179,10 +179,9 @@ Public NotInheritable Class clsSerijskiPortBajt
         VrednostIzDrugeNiti(bytVraceno)
     End Sub
     Private Function fncPostaviVrednost(ByVal bytNizbatova As Byte()) As Byte()
-        ' Only the first byte is checked. A write result of &H6 starts the read, but a reply from
-        ' the scale that begins with &H6 also starts another read instead of raising the event.
-        ' Every other value, including error codes, reaches subscribers.
-        If bytNizbatova(0) = &H6 Then
+        ' The one-byte write result &H6 starts the read. Every other value, including error codes
+        ' and replies from the scale that begin with &H6, reaches subscribers.
+        If bytNizbatova.Length = 1 AndAlso bytNizbatova(0) = &H6 Then
             CitajSaPorta()
             Return Nothing
         Else

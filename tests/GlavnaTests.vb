@@ -57,11 +57,12 @@ Public Class GlavnaTests
     End Sub
 
     ' A model 3 scale at level 1: Nula of the weighing window clicked twice in a row queues the replies of both commands in the port together;
-    ' the live weight then goes on following the scale.
+    ' the live weight then goes on following the scale, also when a reply begins with byte 6.
     <Fact>
     Public Sub Model3FollowsTheScaleAfterTwoCommandsInARow()
         Dim intTezina As Integer = 12340
-        oIndikator = New Indikator(strFolder, Function(k) " " & k & " " & intTezina.ToString.PadLeft(12) & "  8", True)
+        Dim strPrvi As String = " "
+        oIndikator = New Indikator(strFolder, Function(k) strPrvi & k & " " & intTezina.ToString.PadLeft(12) & "  8", True)
         Upit("INSERT INTO tblVage (Sifra, Naziv, Model, Port, Brzina, Parnost, BrojBitova, BrojStopBitova, AdresaVage, Uzorkovanje, MerniOpsegOd, MerniOpsegDo, Lokacija, UpotrebaDispleja, Aktivna, Pretovar) VALUES (1, 'Vaga A', 3, '" & oIndikator.Port & "', 9600, 0, 8, 1, 1, 200, 0, 0, 1, 0, 1, 0)")
         PristupBazi.Podesavanje("Lokacija") = "1"
         Prijavi("servis")
@@ -76,6 +77,10 @@ Public Class GlavnaTests
             Cekaj(Function() Glavna.TezinaVaga1 = intTezina)
             Assert.Equal(intTezina, Glavna.TezinaVaga1)
         Next
+        strPrvi = Chr(6)
+        intTezina = 14000
+        Cekaj(Function() Glavna.TezinaVaga1 = intTezina)
+        Assert.Equal(intTezina, Glavna.TezinaVaga1)
         Assert.True(oIndikator.Komande.Where(Function(k) k = "O").Count >= 6)
         Odgovori(Sub() frm.Close(), DialogResult.No)
     End Sub

@@ -12,6 +12,7 @@ Public Class MerenjeTests
     Private oIndikator As Indikator
     Private intTezina As Integer = 12340
     Private strStanje As String = "ST"
+    Private blnKratko As Boolean
 
     Public Sub New()
         dicPodesavanja = ZapamtiPodesavanja("Lokacija", "AutoPanel", "OpcijaStampe", "PrikazStampe", "RadSaAmbalazom", "Parametar1", "NazivParametar1", "TezinaUTonama")
@@ -39,9 +40,10 @@ Public Class MerenjeTests
     End Sub
 
     ' A model 1 scale at location 1 on a socat pseudo-terminal, with the row the scale settings window writes; the test
-    ' plays the indicator: READ gets the current weight in the model's format, every command is noted.
+    ' plays the indicator: READ gets the current weight in the model's format (with blnKratko its four-character short
+    ' reply), every command is noted.
     Private Sub Vaga()
-        oIndikator = New Indikator(strFolder, Function(k) If(k = "READ", String.Format("{0},GS,{1,8} kg", strStanje, intTezina), "OK"))
+        oIndikator = New Indikator(strFolder, Function(k) If(k <> "READ", "OK", If(blnKratko, intTezina.ToString.PadLeft(4), String.Format("{0},GS,{1,8} kg", strStanje, intTezina))))
         Upit("INSERT INTO tblVage (Sifra, Naziv, Model, Port, Brzina, Parnost, BrojBitova, BrojStopBitova, Uzorkovanje, MerniOpsegOd, MerniOpsegDo, Lokacija, UpotrebaDispleja, Aktivna, Pretovar) VALUES (1, 'Vaga A', 1, '" & oIndikator.Port & "', 9600, 0, 8, 1, 200, 0, 0, 1, 0, 1, 0)")
         PristupBazi.Podesavanje("Lokacija") = "1"
     End Sub
@@ -301,6 +303,9 @@ Public Class MerenjeTests
         Postavi(frm, 5000)
         Cekaj(Function() frm.lblVaga.ForeColor = Color.Red)
         Assert.Contains(Snimi(frm), Function(s) s.Contains("Merenje ne može biti snimljeno. Vaga nije stabilna."))
+        ' A weight under 100 in the short reply is shown too.
+        blnKratko = True
+        Postavi(frm, 50)
         Odgovori(Sub() frm.Close(), DialogResult.No)
         Assert.Equal("0", Red("SELECT COUNT(*) FROM tblMerenje"))
     End Sub
